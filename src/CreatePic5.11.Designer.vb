@@ -1,0 +1,54 @@
+Partial Class CreatePic5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents VideosToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VIDEOSToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddVideosToList As System.Windows.Forms.PictureBox
+    Friend WithEvents NextSelection As System.Windows.Forms.PictureBox
+    Friend WithEvents CreatePictureBox9 As System.Windows.Forms.PictureBox
+    Public WithEvents Timer17 As System.Windows.Forms.Timer
+    Friend WithEvents SoundToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OffToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnnotationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreatePictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PostToDordaRixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rbDirection As System.Windows.Forms.GroupBox
+    Friend WithEvents rbLR As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRL As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTB As System.Windows.Forms.RadioButton
+    Friend WithEvents rbBT As System.Windows.Forms.RadioButton
+    Friend WithEvents gbStyle As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSpeed As System.Windows.Forms.TextBox
+    Friend WithEvents chkHide As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCenter As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSlide As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBlend As System.Windows.Forms.CheckBox
+    Friend WithEvents chkActivate As System.Windows.Forms.CheckBox
+    Friend WithEvents btnAnimate As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Timer18 As System.Windows.Forms.Timer
+    Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents BorderPictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents BorderPictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents BorderPictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents BorderPictureBox2 As System.Windows.Forms.PictureBox
+    Public WithEvents Timer19 As System.Windows.Forms.Timer
+    Public WithEvents Timer20 As System.Windows.Forms.Timer
+    Friend WithEvents ViewModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaximizedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BorderStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FixedSingleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PortraitControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PausedModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreatePictureBox11 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,81 @@
+Partial Public Class CreateText2
+    Public Overloads Sub SaveResources(ByVal filepath As String, ByVal file As Object)
+        Try
+            Dim DATA() As Byte = CType(file, Byte())
+            My.Computer.FileSystem.WriteAllBytes(filepath, DATA, True)
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CreateText2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+
+            Dim intOpacity As Integer
+            Dim intCounter As Integer
+            ' Fades from 0.9 to 0.1 at 50 ms per step, about 450 ms in all. Refresh repaints
+            ' because Sleep blocks the message loop.
+            For intCounter = 9 To 1 Step -1
+                intOpacity = intCounter * 10
+                Me.Opacity = intOpacity / 100
+
+                Me.Refresh()
+                System.Threading.Thread.Sleep(50)
+
+            Next intCounter
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CreateText2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+
+            Dim dblOpacity As Double
+            Dim dblCounter As Double
+            ' Steps above 1.0 are clamped to fully opaque. Each step blocks the UI thread for 100
+            ' ms.
+            For dblCounter = 0 To 1.1 Step 0.1
+                dblOpacity = dblCounter
+                Me.Opacity = dblOpacity
+
+                Me.Refresh()
+                System.Threading.Thread.Sleep(100)
+
+            Next dblCounter
+
+        Catch
+        End Try
+    End Sub
+
+    Public mPrevPos As Point = New Point()
+    Private Sub CreateText2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        Try
+            Dim d = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                Me.Location = Me.Location + d
+                ' The form moved by d, so the grab point is back at e.Location - d, which keeps
+                ' the cursor on the same spot.
+                mPrevPos = e.Location - d
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+
+        End Try
+    End Sub
+
+    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
+        Try
+            ' Text1 fills the form from 0,0, so its coordinates match the form's.
+            Dim d = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                Me.Location = Me.Location + d
+                mPrevPos = e.Location - d
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,63 @@
+Option Compare Text
+Option Strict On
+Option Explicit On
+Option Infer Off
+
+Public Class CreateText6
+    Public mPrevPos As Drawing.Point
+
+    Private Sub CreateText6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            ' Nine steps from 0.9 to 0.1 at 50 ms each block the UI thread for about 0.45 s.
+            For index As Integer = 90 To 10 Step -10
+                Opacity = index / 100
+                Refresh()
+                Threading.Thread.Sleep(50)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CreateText6_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            ' The bound of 1.1 lets accumulated 0.1 steps still reach full opacity.
+            For index As Double = 0 To 1.1 Step 0.1
+                Opacity = index
+                Refresh()
+                Threading.Thread.Sleep(100)
+            Next
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        Try
+            Dim mdist As New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = MouseButtons.Left Then
+                Me.Location += mdist
+                ' The window moved by mdist, so the cursor's client point shifts back by it. Prev
+                ' (10,10) and mouse (15,12) leave prev (10,10).
+                mPrevPos = e.Location - mdist
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The label fills the form, so drags usually arrive here.
+    ''' </summary>
+    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
+        Try
+            Dim mdist As New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = MouseButtons.Left Then
+                Me.Location += mdist
+                mPrevPos = e.Location - mdist
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+
+End Class
