@@ -229,6 +229,17 @@ Partial Public Class CreatePic5
 
 #Region " Timer Control -Fades Rest Images To Transition Im , too see use fademe instead of timer1"
 
+    ''' <summary>
+    ''' Shows a random picture of TransitionList in CreatePictureBox1 and keeps its path in Facelnk,
+    ''' which a double-click on the picture opens. An empty list throws to the caller's fallback.
+    ''' </summary>
+    Private Sub GetFacelink()
+        Dim pick As Integer = New Random().Next(TransitionList.Items.Count)
+        Facelnk.Text = CStr(TransitionList.Items(pick))
+        CreatePictureBox1.Visible = True
+        CreatePictureBox1.ImageLocation = Facelnk.Text
+    End Sub
+
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
 

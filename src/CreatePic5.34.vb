@@ -33,6 +33,15 @@ Imports System.Net.WebRequestMethods.File
 Partial Public Class CreatePic5
     Inherits System.Windows.Forms.Form
 
+    Private Declare Function GetDC Lib "user32" (ByVal hwnd As IntPtr) As Integer
+    Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As IntPtr, ByVal hdc As Integer) As Integer
+    Private Declare Function WindowFromPoint Lib "user32" (ByVal x As Integer, ByVal y As Integer) As IntPtr
+    Private Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Integer, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As Integer, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
+    Private Const SRCCOPY As Integer = &HCC0020
+    ' The window under the pointer at the last tick of timerShot, and the crop rectangle's size.
+    Private hwnd As IntPtr
+    Private cropWidth As Integer, cropHeight As Integer
+
 
     ''' <summary>
     ''' Captures either the window last found under the cursor or the whole screen into bitBuffer.

@@ -15,11 +15,6 @@ Partial Public Class CreatePic5
     Private winSlide As Integer
     Private winBlend As Integer
 
-    ''' <summary>
-    ''' The handle is narrowed to Int32 to match this declaration.
-    ''' </summary>
-    Private Declare Function AnimateWindow Lib "user32" (ByVal hwnd As Int32, ByVal dwTime As Int32, ByVal dwFlags As Int32) As Boolean
-
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents MainMenuLayout As System.Windows.Forms.TableLayoutPanel
 

@@ -1010,4 +1010,10 @@ Partial Class PlayerControl
         InitializeComponentPart4()
         InitializeComponentPart5()
     End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
 End Class

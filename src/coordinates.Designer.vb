@@ -1058,4 +1058,1074 @@ Partial Class coordinates
         Me.Label221.ForeColor = System.Drawing.Color.White
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Creates every control of the form, runs the designer parts that set them up, and places
+    ''' the controls that no part places on the form itself.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.CoordClosing = New System.Windows.Forms.Button()
+        Me.CoodMinim = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.POy16 = New System.Windows.Forms.TextBox()
+        Me.POy15 = New System.Windows.Forms.TextBox()
+        Me.POy14 = New System.Windows.Forms.TextBox()
+        Me.POy13 = New System.Windows.Forms.TextBox()
+        Me.POy12 = New System.Windows.Forms.TextBox()
+        Me.POy11 = New System.Windows.Forms.TextBox()
+        Me.POy10 = New System.Windows.Forms.TextBox()
+        Me.POy9 = New System.Windows.Forms.TextBox()
+        Me.POy8 = New System.Windows.Forms.TextBox()
+        Me.POy7 = New System.Windows.Forms.TextBox()
+        Me.POy6 = New System.Windows.Forms.TextBox()
+        Me.POy5 = New System.Windows.Forms.TextBox()
+        Me.POy4 = New System.Windows.Forms.TextBox()
+        Me.POy3 = New System.Windows.Forms.TextBox()
+        Me.POy2 = New System.Windows.Forms.TextBox()
+        Me.POy1 = New System.Windows.Forms.TextBox()
+        Me.FPy8 = New System.Windows.Forms.TextBox()
+        Me.FPy7 = New System.Windows.Forms.TextBox()
+        Me.FPy6 = New System.Windows.Forms.TextBox()
+        Me.FPy5 = New System.Windows.Forms.TextBox()
+        Me.FPy4 = New System.Windows.Forms.TextBox()
+        Me.FPy3 = New System.Windows.Forms.TextBox()
+        Me.FPy2 = New System.Windows.Forms.TextBox()
+        Me.FPy1 = New System.Windows.Forms.TextBox()
+        Me.POx16 = New System.Windows.Forms.TextBox()
+        Me.POx15 = New System.Windows.Forms.TextBox()
+        Me.POx14 = New System.Windows.Forms.TextBox()
+        Me.POx13 = New System.Windows.Forms.TextBox()
+        Me.POx12 = New System.Windows.Forms.TextBox()
+        Me.POx11 = New System.Windows.Forms.TextBox()
+        Me.POx10 = New System.Windows.Forms.TextBox()
+        Me.POx9 = New System.Windows.Forms.TextBox()
+        Me.POx8 = New System.Windows.Forms.TextBox()
+        Me.POx7 = New System.Windows.Forms.TextBox()
+        Me.POx6 = New System.Windows.Forms.TextBox()
+        Me.POx5 = New System.Windows.Forms.TextBox()
+        Me.POx4 = New System.Windows.Forms.TextBox()
+        Me.POx3 = New System.Windows.Forms.TextBox()
+        Me.POx2 = New System.Windows.Forms.TextBox()
+        Me.POx1 = New System.Windows.Forms.TextBox()
+        Me.FPx8 = New System.Windows.Forms.TextBox()
+        Me.FPx7 = New System.Windows.Forms.TextBox()
+        Me.FPx6 = New System.Windows.Forms.TextBox()
+        Me.FPx5 = New System.Windows.Forms.TextBox()
+        Me.FPx4 = New System.Windows.Forms.TextBox()
+        Me.FPx3 = New System.Windows.Forms.TextBox()
+        Me.FPx2 = New System.Windows.Forms.TextBox()
+        Me.FPx1 = New System.Windows.Forms.TextBox()
+        Me.POsy16 = New System.Windows.Forms.TextBox()
+        Me.POsy15 = New System.Windows.Forms.TextBox()
+        Me.POsy14 = New System.Windows.Forms.TextBox()
+        Me.POsy13 = New System.Windows.Forms.TextBox()
+        Me.POsy12 = New System.Windows.Forms.TextBox()
+        Me.POsy11 = New System.Windows.Forms.TextBox()
+        Me.POsy10 = New System.Windows.Forms.TextBox()
+        Me.POsy9 = New System.Windows.Forms.TextBox()
+        Me.POsy8 = New System.Windows.Forms.TextBox()
+        Me.POsy7 = New System.Windows.Forms.TextBox()
+        Me.POsy6 = New System.Windows.Forms.TextBox()
+        Me.POsy5 = New System.Windows.Forms.TextBox()
+        Me.POsy4 = New System.Windows.Forms.TextBox()
+        Me.POsy3 = New System.Windows.Forms.TextBox()
+        Me.POsy2 = New System.Windows.Forms.TextBox()
+        Me.POsy1 = New System.Windows.Forms.TextBox()
+        Me.FPsy8 = New System.Windows.Forms.TextBox()
+        Me.FPsy7 = New System.Windows.Forms.TextBox()
+        Me.FPsy6 = New System.Windows.Forms.TextBox()
+        Me.FPsy5 = New System.Windows.Forms.TextBox()
+        Me.FPsy4 = New System.Windows.Forms.TextBox()
+        Me.FPsy3 = New System.Windows.Forms.TextBox()
+        Me.FPsy2 = New System.Windows.Forms.TextBox()
+        Me.FPsy1 = New System.Windows.Forms.TextBox()
+        Me.POsx16 = New System.Windows.Forms.TextBox()
+        Me.POsx15 = New System.Windows.Forms.TextBox()
+        Me.POsx14 = New System.Windows.Forms.TextBox()
+        Me.POsx13 = New System.Windows.Forms.TextBox()
+        Me.POsx12 = New System.Windows.Forms.TextBox()
+        Me.POsx11 = New System.Windows.Forms.TextBox()
+        Me.POsx10 = New System.Windows.Forms.TextBox()
+        Me.POsx9 = New System.Windows.Forms.TextBox()
+        Me.POsx8 = New System.Windows.Forms.TextBox()
+        Me.POsx7 = New System.Windows.Forms.TextBox()
+        Me.POsx6 = New System.Windows.Forms.TextBox()
+        Me.POsx5 = New System.Windows.Forms.TextBox()
+        Me.POsx4 = New System.Windows.Forms.TextBox()
+        Me.POsx3 = New System.Windows.Forms.TextBox()
+        Me.POsx2 = New System.Windows.Forms.TextBox()
+        Me.POsx1 = New System.Windows.Forms.TextBox()
+        Me.FPsx8 = New System.Windows.Forms.TextBox()
+        Me.FPsx7 = New System.Windows.Forms.TextBox()
+        Me.FPsx6 = New System.Windows.Forms.TextBox()
+        Me.FPsx5 = New System.Windows.Forms.TextBox()
+        Me.FPsx4 = New System.Windows.Forms.TextBox()
+        Me.FPsx3 = New System.Windows.Forms.TextBox()
+        Me.FPsx2 = New System.Windows.Forms.TextBox()
+        Me.FPsx1 = New System.Windows.Forms.TextBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Test = New System.Windows.Forms.Label()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.Label297 = New System.Windows.Forms.Label()
+        Me.Label298 = New System.Windows.Forms.Label()
+        Me.SearchPGroupbox = New System.Windows.Forms.GroupBox()
+        Me.TabControl6 = New System.Windows.Forms.TabControl()
+        Me.TabPage13 = New System.Windows.Forms.TabPage()
+        Me.GotoNextPage = New System.Windows.Forms.Label()
+        Me.Label559 = New System.Windows.Forms.Label()
+        Me.MsFSingleGoEjec = New System.Windows.Forms.Button()
+        Me.MFuntSingSearch2 = New System.Windows.Forms.TextBox()
+        Me.doMsearch2 = New System.Windows.Forms.CheckBox()
+        Me.MFuntSingSearch = New System.Windows.Forms.TextBox()
+        Me.mouseSingActnOpt1 = New System.Windows.Forms.TextBox()
+        Me.mouseSinglePosY = New System.Windows.Forms.TextBox()
+        Me.mouseSinglePosX = New System.Windows.Forms.TextBox()
+        Me.Label561 = New System.Windows.Forms.Label()
+        Me.Label562 = New System.Windows.Forms.Label()
+        Me.Label515 = New System.Windows.Forms.Label()
+        Me.Label522 = New System.Windows.Forms.Label()
+        Me.Label521 = New System.Windows.Forms.Label()
+        Me.Button63 = New System.Windows.Forms.Button()
+        Me.Label520 = New System.Windows.Forms.Label()
+        Me.MFuntSearch2 = New System.Windows.Forms.TextBox()
+        Me.mouseOutGo = New System.Windows.Forms.Button()
+        Me.mouseGo = New System.Windows.Forms.Button()
+        Me.Label519 = New System.Windows.Forms.Label()
+        Me.mousePosY = New System.Windows.Forms.TextBox()
+        Me.Label518 = New System.Windows.Forms.Label()
+        Me.mousePosX = New System.Windows.Forms.TextBox()
+        Me.mouseOutGo2 = New System.Windows.Forms.Button()
+        Me.Label508 = New System.Windows.Forms.Label()
+        Me.doMsearch = New System.Windows.Forms.CheckBox()
+        Me.Label510 = New System.Windows.Forms.Label()
+        Me.Label517 = New System.Windows.Forms.Label()
+        Me.Label516 = New System.Windows.Forms.Label()
+        Me.MFuntSearch = New System.Windows.Forms.TextBox()
+        Me.mseSingleProChk = New System.Windows.Forms.CheckBox()
+        Me.TabPage14 = New System.Windows.Forms.TabPage()
+        Me.Label686 = New System.Windows.Forms.Label()
+        Me.Label685 = New System.Windows.Forms.Label()
+        Me.Label558 = New System.Windows.Forms.Label()
+        Me.mseSelectAllActive1 = New System.Windows.Forms.Button()
+        Me.mseSelectIT1 = New System.Windows.Forms.Button()
+        Me.MsFmultiGoEjec1 = New System.Windows.Forms.Button()
+        Me.Label541 = New System.Windows.Forms.Label()
+        Me.Label560 = New System.Windows.Forms.Label()
+        Me.mseMultiProChk5 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk4 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk3 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk2 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk1 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch5b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch5 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch5a = New System.Windows.Forms.TextBox()
+        Me.Label538 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt5 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult5 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult5 = New System.Windows.Forms.TextBox()
+        Me.Label539 = New System.Windows.Forms.Label()
+        Me.Label540 = New System.Windows.Forms.Label()
+        Me.MmultFSearch4b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch4 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch4a = New System.Windows.Forms.TextBox()
+        Me.Label535 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt4 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult4 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult4 = New System.Windows.Forms.TextBox()
+        Me.Label536 = New System.Windows.Forms.Label()
+        Me.Label537 = New System.Windows.Forms.Label()
+        Me.MmultFSearch3b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch3 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch3a = New System.Windows.Forms.TextBox()
+        Me.Label532 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt3 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult3 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult3 = New System.Windows.Forms.TextBox()
+        Me.Label533 = New System.Windows.Forms.Label()
+        Me.Label534 = New System.Windows.Forms.Label()
+        Me.MmultFSearch2b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch2 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch2a = New System.Windows.Forms.TextBox()
+        Me.Label529 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt2 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult2 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult2 = New System.Windows.Forms.TextBox()
+        Me.Label530 = New System.Windows.Forms.Label()
+        Me.Label531 = New System.Windows.Forms.Label()
+        Me.MmultFSearch1b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch1 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch1a = New System.Windows.Forms.TextBox()
+        Me.Label523 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt1 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult1 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult1 = New System.Windows.Forms.TextBox()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.Label512 = New System.Windows.Forms.Label()
+        Me.Button79 = New System.Windows.Forms.Button()
+        Me.TextBox13 = New System.Windows.Forms.TextBox()
+        Me.TabPage15 = New System.Windows.Forms.TabPage()
+        Me.Label689 = New System.Windows.Forms.Label()
+        Me.Label688 = New System.Windows.Forms.Label()
+        Me.Label687 = New System.Windows.Forms.Label()
+        Me.mseSelectIT2 = New System.Windows.Forms.Button()
+        Me.mseMultiProChk10 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk9 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk8 = New System.Windows.Forms.CheckBox()
+        Me.mseMultiProChk7 = New System.Windows.Forms.CheckBox()
+        Me.MsFmultiGoEjec2 = New System.Windows.Forms.Button()
+        Me.Label299 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.Label79 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Label109 = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.Label116 = New System.Windows.Forms.Label()
+        Me.Label117 = New System.Windows.Forms.Label()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.Label124 = New System.Windows.Forms.Label()
+        Me.Label125 = New System.Windows.Forms.Label()
+        Me.Label128 = New System.Windows.Forms.Label()
+        Me.Label129 = New System.Windows.Forms.Label()
+        Me.Label132 = New System.Windows.Forms.Label()
+        Me.Label133 = New System.Windows.Forms.Label()
+        Me.Label136 = New System.Windows.Forms.Label()
+        Me.Label137 = New System.Windows.Forms.Label()
+        Me.Label140 = New System.Windows.Forms.Label()
+        Me.Label141 = New System.Windows.Forms.Label()
+        Me.Label144 = New System.Windows.Forms.Label()
+        Me.Label145 = New System.Windows.Forms.Label()
+        Me.Label148 = New System.Windows.Forms.Label()
+        Me.Label149 = New System.Windows.Forms.Label()
+        Me.Label152 = New System.Windows.Forms.Label()
+        Me.Label153 = New System.Windows.Forms.Label()
+        Me.Label156 = New System.Windows.Forms.Label()
+        Me.Label157 = New System.Windows.Forms.Label()
+        Me.Label160 = New System.Windows.Forms.Label()
+        Me.Label161 = New System.Windows.Forms.Label()
+        Me.Label164 = New System.Windows.Forms.Label()
+        Me.Label165 = New System.Windows.Forms.Label()
+        Me.Label168 = New System.Windows.Forms.Label()
+        Me.Label169 = New System.Windows.Forms.Label()
+        Me.Label172 = New System.Windows.Forms.Label()
+        Me.Label173 = New System.Windows.Forms.Label()
+        Me.Label176 = New System.Windows.Forms.Label()
+        Me.Label177 = New System.Windows.Forms.Label()
+        Me.Label180 = New System.Windows.Forms.Label()
+        Me.Label181 = New System.Windows.Forms.Label()
+        Me.Label184 = New System.Windows.Forms.Label()
+        Me.Label185 = New System.Windows.Forms.Label()
+        Me.Label188 = New System.Windows.Forms.Label()
+        Me.Label189 = New System.Windows.Forms.Label()
+        Me.mseSelectAllActive2 = New System.Windows.Forms.Button()
+        Me.mseMultiProChk6 = New System.Windows.Forms.CheckBox()
+        Me.Label542 = New System.Windows.Forms.Label()
+        Me.MmultFSearch10b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch10 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch10a = New System.Windows.Forms.TextBox()
+        Me.Label543 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt10 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult10 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult10 = New System.Windows.Forms.TextBox()
+        Me.Label544 = New System.Windows.Forms.Label()
+        Me.Label545 = New System.Windows.Forms.Label()
+        Me.MmultFSearch9b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch9 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch9a = New System.Windows.Forms.TextBox()
+        Me.Label546 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt9 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult9 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult9 = New System.Windows.Forms.TextBox()
+        Me.Label547 = New System.Windows.Forms.Label()
+        Me.Label548 = New System.Windows.Forms.Label()
+        Me.MmultFSearch8b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch8 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch8a = New System.Windows.Forms.TextBox()
+        Me.Label549 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt8 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult8 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult8 = New System.Windows.Forms.TextBox()
+        Me.Label550 = New System.Windows.Forms.Label()
+        Me.Label551 = New System.Windows.Forms.Label()
+        Me.MmultFSearch7b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch7 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch7a = New System.Windows.Forms.TextBox()
+        Me.Label552 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt7 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult7 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult7 = New System.Windows.Forms.TextBox()
+        Me.Label553 = New System.Windows.Forms.Label()
+        Me.Label554 = New System.Windows.Forms.Label()
+        Me.MmultFSearch6b = New System.Windows.Forms.TextBox()
+        Me.doMmultiSearch6 = New System.Windows.Forms.CheckBox()
+        Me.MmultFSearch6a = New System.Windows.Forms.TextBox()
+        Me.Label555 = New System.Windows.Forms.Label()
+        Me.mouseActionOpt6 = New System.Windows.Forms.TextBox()
+        Me.mousePosYMult6 = New System.Windows.Forms.TextBox()
+        Me.mousePosXMult6 = New System.Windows.Forms.TextBox()
+        Me.Label556 = New System.Windows.Forms.Label()
+        Me.Label557 = New System.Windows.Forms.Label()
+        Me.Label511 = New System.Windows.Forms.Label()
+        Me.Label509 = New System.Windows.Forms.Label()
+        Me.MfuncXLb = New System.Windows.Forms.Label()
+        Me.MfuncYlb = New System.Windows.Forms.Label()
+        Me.srtMfuncTimer = New System.Windows.Forms.Button()
+        Me.stopMfuctimer = New System.Windows.Forms.Button()
+        Me.Timer142 = New System.Windows.Forms.Timer(Me.components)
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox13 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox14 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox16 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox17 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox20 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox21 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox22 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox23 = New System.Windows.Forms.CheckBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Label77 = New System.Windows.Forms.Label()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label114 = New System.Windows.Forms.Label()
+        Me.Label115 = New System.Windows.Forms.Label()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.Label126 = New System.Windows.Forms.Label()
+        Me.Label127 = New System.Windows.Forms.Label()
+        Me.Label130 = New System.Windows.Forms.Label()
+        Me.Label131 = New System.Windows.Forms.Label()
+        Me.Label134 = New System.Windows.Forms.Label()
+        Me.Label135 = New System.Windows.Forms.Label()
+        Me.Label138 = New System.Windows.Forms.Label()
+        Me.Label139 = New System.Windows.Forms.Label()
+        Me.Label142 = New System.Windows.Forms.Label()
+        Me.Label143 = New System.Windows.Forms.Label()
+        Me.Label146 = New System.Windows.Forms.Label()
+        Me.Label147 = New System.Windows.Forms.Label()
+        Me.Label150 = New System.Windows.Forms.Label()
+        Me.Label151 = New System.Windows.Forms.Label()
+        Me.Label154 = New System.Windows.Forms.Label()
+        Me.Label155 = New System.Windows.Forms.Label()
+        Me.Label158 = New System.Windows.Forms.Label()
+        Me.Label159 = New System.Windows.Forms.Label()
+        Me.Label162 = New System.Windows.Forms.Label()
+        Me.Label163 = New System.Windows.Forms.Label()
+        Me.Label166 = New System.Windows.Forms.Label()
+        Me.Label167 = New System.Windows.Forms.Label()
+        Me.Label170 = New System.Windows.Forms.Label()
+        Me.Label171 = New System.Windows.Forms.Label()
+        Me.Label174 = New System.Windows.Forms.Label()
+        Me.Label175 = New System.Windows.Forms.Label()
+        Me.Label178 = New System.Windows.Forms.Label()
+        Me.Label179 = New System.Windows.Forms.Label()
+        Me.Label182 = New System.Windows.Forms.Label()
+        Me.Label190 = New System.Windows.Forms.Label()
+        Me.Label191 = New System.Windows.Forms.Label()
+        Me.Label193 = New System.Windows.Forms.Label()
+        Me.Label194 = New System.Windows.Forms.Label()
+        Me.Label195 = New System.Windows.Forms.Label()
+        Me.Label196 = New System.Windows.Forms.Label()
+        Me.Label197 = New System.Windows.Forms.Label()
+        Me.Label198 = New System.Windows.Forms.Label()
+        Me.Label199 = New System.Windows.Forms.Label()
+        Me.Label200 = New System.Windows.Forms.Label()
+        Me.Label201 = New System.Windows.Forms.Label()
+        Me.Label202 = New System.Windows.Forms.Label()
+        Me.Label203 = New System.Windows.Forms.Label()
+        Me.Label204 = New System.Windows.Forms.Label()
+        Me.Label205 = New System.Windows.Forms.Label()
+        Me.Label206 = New System.Windows.Forms.Label()
+        Me.Label207 = New System.Windows.Forms.Label()
+        Me.Label208 = New System.Windows.Forms.Label()
+        Me.Label209 = New System.Windows.Forms.Label()
+        Me.Label210 = New System.Windows.Forms.Label()
+        Me.Label211 = New System.Windows.Forms.Label()
+        Me.Label212 = New System.Windows.Forms.Label()
+        Me.Label213 = New System.Windows.Forms.Label()
+        Me.Label214 = New System.Windows.Forms.Label()
+        Me.Label215 = New System.Windows.Forms.Label()
+        Me.Label216 = New System.Windows.Forms.Label()
+        Me.Label217 = New System.Windows.Forms.Label()
+        Me.Label218 = New System.Windows.Forms.Label()
+        Me.Label219 = New System.Windows.Forms.Label()
+        Me.Label220 = New System.Windows.Forms.Label()
+        Me.Label221 = New System.Windows.Forms.Label()
+        Me.Label222 = New System.Windows.Forms.Label()
+        Me.Label223 = New System.Windows.Forms.Label()
+        Me.Label224 = New System.Windows.Forms.Label()
+        Me.Label225 = New System.Windows.Forms.Label()
+        Me.Label226 = New System.Windows.Forms.Label()
+        Me.Label227 = New System.Windows.Forms.Label()
+        Me.Label228 = New System.Windows.Forms.Label()
+        Me.Label229 = New System.Windows.Forms.Label()
+        Me.Label230 = New System.Windows.Forms.Label()
+        Me.Label231 = New System.Windows.Forms.Label()
+        Me.Label232 = New System.Windows.Forms.Label()
+        Me.Label233 = New System.Windows.Forms.Label()
+        Me.Label234 = New System.Windows.Forms.Label()
+        Me.Label235 = New System.Windows.Forms.Label()
+        Me.Label236 = New System.Windows.Forms.Label()
+        Me.Label237 = New System.Windows.Forms.Label()
+        Me.Label238 = New System.Windows.Forms.Label()
+        Me.Label239 = New System.Windows.Forms.Label()
+        Me.Label240 = New System.Windows.Forms.Label()
+        Me.Label241 = New System.Windows.Forms.Label()
+        Me.Label242 = New System.Windows.Forms.Label()
+        Me.Label243 = New System.Windows.Forms.Label()
+        Me.Label244 = New System.Windows.Forms.Label()
+        Me.Label245 = New System.Windows.Forms.Label()
+        Me.Label246 = New System.Windows.Forms.Label()
+        Me.Label247 = New System.Windows.Forms.Label()
+        Me.Label248 = New System.Windows.Forms.Label()
+        Me.Label249 = New System.Windows.Forms.Label()
+        Me.Label250 = New System.Windows.Forms.Label()
+        Me.Label251 = New System.Windows.Forms.Label()
+        Me.Label252 = New System.Windows.Forms.Label()
+        Me.Label253 = New System.Windows.Forms.Label()
+        Me.Label254 = New System.Windows.Forms.Label()
+        Me.Label255 = New System.Windows.Forms.Label()
+        Me.Label256 = New System.Windows.Forms.Label()
+        Me.Label257 = New System.Windows.Forms.Label()
+        Me.Label258 = New System.Windows.Forms.Label()
+        Me.Label259 = New System.Windows.Forms.Label()
+        Me.Label260 = New System.Windows.Forms.Label()
+        Me.Label261 = New System.Windows.Forms.Label()
+        Me.Label262 = New System.Windows.Forms.Label()
+        Me.Label263 = New System.Windows.Forms.Label()
+        Me.Label264 = New System.Windows.Forms.Label()
+        Me.Label265 = New System.Windows.Forms.Label()
+        Me.Label266 = New System.Windows.Forms.Label()
+        Me.Label267 = New System.Windows.Forms.Label()
+        Me.Label268 = New System.Windows.Forms.Label()
+        Me.Label269 = New System.Windows.Forms.Label()
+        Me.Label270 = New System.Windows.Forms.Label()
+        Me.Label271 = New System.Windows.Forms.Label()
+        Me.Label272 = New System.Windows.Forms.Label()
+        Me.Label273 = New System.Windows.Forms.Label()
+        Me.Label274 = New System.Windows.Forms.Label()
+        Me.Label275 = New System.Windows.Forms.Label()
+        Me.Label276 = New System.Windows.Forms.Label()
+        Me.Label277 = New System.Windows.Forms.Label()
+        Me.Label278 = New System.Windows.Forms.Label()
+        Me.Label279 = New System.Windows.Forms.Label()
+        Me.Label280 = New System.Windows.Forms.Label()
+        Me.Label281 = New System.Windows.Forms.Label()
+        Me.Label282 = New System.Windows.Forms.Label()
+        Me.Label283 = New System.Windows.Forms.Label()
+        Me.Label284 = New System.Windows.Forms.Label()
+        Me.Label285 = New System.Windows.Forms.Label()
+        Me.Label286 = New System.Windows.Forms.Label()
+        Me.Label287 = New System.Windows.Forms.Label()
+        Me.Label288 = New System.Windows.Forms.Label()
+        Me.Label289 = New System.Windows.Forms.Label()
+        Me.Label290 = New System.Windows.Forms.Label()
+        Me.Label291 = New System.Windows.Forms.Label()
+        Me.Label292 = New System.Windows.Forms.Label()
+        Me.Label293 = New System.Windows.Forms.Label()
+        Me.Label294 = New System.Windows.Forms.Label()
+        Me.Label295 = New System.Windows.Forms.Label()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.TextBox10 = New System.Windows.Forms.TextBox()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox12 = New System.Windows.Forms.TextBox()
+        Me.TextBox14 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox17 = New System.Windows.Forms.TextBox()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.TextBox19 = New System.Windows.Forms.TextBox()
+        Me.TextBox20 = New System.Windows.Forms.TextBox()
+        Me.TextBox21 = New System.Windows.Forms.TextBox()
+        Me.TextBox22 = New System.Windows.Forms.TextBox()
+        Me.TextBox23 = New System.Windows.Forms.TextBox()
+        Me.TextBox24 = New System.Windows.Forms.TextBox()
+        Me.TextBox25 = New System.Windows.Forms.TextBox()
+        Me.TextBox26 = New System.Windows.Forms.TextBox()
+        Me.TextBox27 = New System.Windows.Forms.TextBox()
+        Me.TextBox28 = New System.Windows.Forms.TextBox()
+        Me.TextBox29 = New System.Windows.Forms.TextBox()
+        Me.TextBox30 = New System.Windows.Forms.TextBox()
+        Me.TextBox31 = New System.Windows.Forms.TextBox()
+        Me.TextBox32 = New System.Windows.Forms.TextBox()
+        Me.TextBox33 = New System.Windows.Forms.TextBox()
+        Me.TextBox34 = New System.Windows.Forms.TextBox()
+        Me.TextBox35 = New System.Windows.Forms.TextBox()
+        Me.TextBox36 = New System.Windows.Forms.TextBox()
+        Me.TextBox37 = New System.Windows.Forms.TextBox()
+        Me.TextBox38 = New System.Windows.Forms.TextBox()
+        Me.TextBox39 = New System.Windows.Forms.TextBox()
+        Me.TextBox40 = New System.Windows.Forms.TextBox()
+        Me.TextBox41 = New System.Windows.Forms.TextBox()
+        Me.TextBox42 = New System.Windows.Forms.TextBox()
+        Me.TextBox43 = New System.Windows.Forms.TextBox()
+        Me.TextBox44 = New System.Windows.Forms.TextBox()
+        Me.TextBox45 = New System.Windows.Forms.TextBox()
+        Me.TextBox46 = New System.Windows.Forms.TextBox()
+        Me.TextBox47 = New System.Windows.Forms.TextBox()
+        Me.TextBox48 = New System.Windows.Forms.TextBox()
+        Me.TextBox49 = New System.Windows.Forms.TextBox()
+        Me.TextBox50 = New System.Windows.Forms.TextBox()
+        Me.TextBox51 = New System.Windows.Forms.TextBox()
+        Me.TextBox52 = New System.Windows.Forms.TextBox()
+        Me.TextBox53 = New System.Windows.Forms.TextBox()
+        Me.TextBox54 = New System.Windows.Forms.TextBox()
+        Me.TextBox55 = New System.Windows.Forms.TextBox()
+        Me.TextBox56 = New System.Windows.Forms.TextBox()
+        Me.TextBox57 = New System.Windows.Forms.TextBox()
+        Me.TextBox58 = New System.Windows.Forms.TextBox()
+        Me.TextBox59 = New System.Windows.Forms.TextBox()
+        Me.TextBox60 = New System.Windows.Forms.TextBox()
+        Me.TextBox61 = New System.Windows.Forms.TextBox()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.SuspendLayout()
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+        InitializeComponentPart7()
+        InitializeComponentPart8()
+        InitializeComponentPart9()
+        InitializeComponentPart10()
+        '
+        'coordinates
+        '
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.POy16)
+        Me.Controls.Add(Me.POy15)
+        Me.Controls.Add(Me.POy14)
+        Me.Controls.Add(Me.POy13)
+        Me.Controls.Add(Me.POy12)
+        Me.Controls.Add(Me.POy11)
+        Me.Controls.Add(Me.POy10)
+        Me.Controls.Add(Me.POy9)
+        Me.Controls.Add(Me.POx16)
+        Me.Controls.Add(Me.POx15)
+        Me.Controls.Add(Me.POx14)
+        Me.Controls.Add(Me.POx13)
+        Me.Controls.Add(Me.POx12)
+        Me.Controls.Add(Me.POx11)
+        Me.Controls.Add(Me.POx10)
+        Me.Controls.Add(Me.POx9)
+        Me.Controls.Add(Me.POsy16)
+        Me.Controls.Add(Me.POsy15)
+        Me.Controls.Add(Me.POsy14)
+        Me.Controls.Add(Me.POsy13)
+        Me.Controls.Add(Me.POsy12)
+        Me.Controls.Add(Me.POsy11)
+        Me.Controls.Add(Me.POsy10)
+        Me.Controls.Add(Me.POsy9)
+        Me.Controls.Add(Me.POsx16)
+        Me.Controls.Add(Me.POsx15)
+        Me.Controls.Add(Me.POsx14)
+        Me.Controls.Add(Me.POsx13)
+        Me.Controls.Add(Me.POsx12)
+        Me.Controls.Add(Me.POsx11)
+        Me.Controls.Add(Me.POsx10)
+        Me.Controls.Add(Me.POsx9)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.Label297)
+        Me.Controls.Add(Me.Label128)
+        Me.Controls.Add(Me.Label129)
+        Me.Controls.Add(Me.Label132)
+        Me.Controls.Add(Me.Label133)
+        Me.Controls.Add(Me.Label136)
+        Me.Controls.Add(Me.Label137)
+        Me.Controls.Add(Me.Label140)
+        Me.Controls.Add(Me.Label141)
+        Me.Controls.Add(Me.Label144)
+        Me.Controls.Add(Me.Label145)
+        Me.Controls.Add(Me.Label148)
+        Me.Controls.Add(Me.Label149)
+        Me.Controls.Add(Me.Label152)
+        Me.Controls.Add(Me.Label153)
+        Me.Controls.Add(Me.Label156)
+        Me.Controls.Add(Me.Label157)
+        Me.Controls.Add(Me.Label160)
+        Me.Controls.Add(Me.Label161)
+        Me.Controls.Add(Me.Label164)
+        Me.Controls.Add(Me.Label165)
+        Me.Controls.Add(Me.Label168)
+        Me.Controls.Add(Me.Label169)
+        Me.Controls.Add(Me.Label172)
+        Me.Controls.Add(Me.Label173)
+        Me.Controls.Add(Me.Label176)
+        Me.Controls.Add(Me.Label177)
+        Me.Controls.Add(Me.Label180)
+        Me.Controls.Add(Me.Label181)
+        Me.Controls.Add(Me.Label184)
+        Me.Controls.Add(Me.Label185)
+        Me.Controls.Add(Me.Label188)
+        Me.Controls.Add(Me.Label189)
+        Me.Controls.Add(Me.Label126)
+        Me.Controls.Add(Me.Label127)
+        Me.Controls.Add(Me.Label130)
+        Me.Controls.Add(Me.Label131)
+        Me.Controls.Add(Me.Label134)
+        Me.Controls.Add(Me.Label135)
+        Me.Controls.Add(Me.Label138)
+        Me.Controls.Add(Me.Label139)
+        Me.Controls.Add(Me.Label142)
+        Me.Controls.Add(Me.Label143)
+        Me.Controls.Add(Me.Label146)
+        Me.Controls.Add(Me.Label147)
+        Me.Controls.Add(Me.Label150)
+        Me.Controls.Add(Me.Label151)
+        Me.Controls.Add(Me.Label154)
+        Me.Controls.Add(Me.Label155)
+        Me.Controls.Add(Me.Label158)
+        Me.Controls.Add(Me.Label159)
+        Me.Controls.Add(Me.Label162)
+        Me.Controls.Add(Me.Label163)
+        Me.Controls.Add(Me.Label166)
+        Me.Controls.Add(Me.Label167)
+        Me.Controls.Add(Me.Label170)
+        Me.Controls.Add(Me.Label171)
+        Me.Controls.Add(Me.Label174)
+        Me.Controls.Add(Me.Label175)
+        Me.Controls.Add(Me.Label178)
+        Me.Controls.Add(Me.Label179)
+        Me.Controls.Add(Me.Label182)
+        Me.Controls.Add(Me.Label201)
+        Me.Controls.Add(Me.Label202)
+        Me.Controls.Add(Me.Label203)
+        Me.Controls.Add(Me.Label204)
+        Me.Controls.Add(Me.Label205)
+        Me.Controls.Add(Me.Label206)
+        Me.Controls.Add(Me.Label207)
+        Me.Controls.Add(Me.Label208)
+        Me.Controls.Add(Me.Label219)
+        Me.Controls.Add(Me.Label220)
+        Me.Controls.Add(Me.Label221)
+        Me.Controls.Add(Me.Label222)
+        Me.Controls.Add(Me.Label223)
+        Me.Controls.Add(Me.Label224)
+        Me.Controls.Add(Me.Label225)
+        Me.Controls.Add(Me.Label226)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label247 As System.Windows.Forms.Label
+    Friend WithEvents Label248 As System.Windows.Forms.Label
+    Friend WithEvents Label249 As System.Windows.Forms.Label
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Label251 As System.Windows.Forms.Label
+    Friend WithEvents Label252 As System.Windows.Forms.Label
+    Friend WithEvents Label253 As System.Windows.Forms.Label
+    Friend WithEvents Label254 As System.Windows.Forms.Label
+    Friend WithEvents Label255 As System.Windows.Forms.Label
+    Friend WithEvents Label256 As System.Windows.Forms.Label
+    Friend WithEvents Label257 As System.Windows.Forms.Label
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label260 As System.Windows.Forms.Label
+    Friend WithEvents Label261 As System.Windows.Forms.Label
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents Label264 As System.Windows.Forms.Label
+    Friend WithEvents Label265 As System.Windows.Forms.Label
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label288 As System.Windows.Forms.Label
+    Friend WithEvents Label289 As System.Windows.Forms.Label
+    Friend WithEvents Label290 As System.Windows.Forms.Label
+    Friend WithEvents Label291 As System.Windows.Forms.Label
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents Label293 As System.Windows.Forms.Label
+    Friend WithEvents Label294 As System.Windows.Forms.Label
+    Friend WithEvents Label295 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox45 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox46 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox50 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox58 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox59 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox60 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox61 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class
