@@ -1,0 +1,59 @@
+''' <summary>
+''' Runs test code on one thread with a message loop, as the program's own UI thread is: the
+''' default form instances (My.Forms) belong to that thread, and its timers tick there.
+''' </summary>
+Public Module Ui
+    Private ReadOnly ready As New ManualResetEvent(False)
+    Private host As Control
+
+    Private Sub Start()
+        If host IsNot Nothing Then Return
+        Dim t As New Thread(Sub()
+                                host = New Control()
+                                host.CreateControl()
+                                Dim unused = host.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and hands back what it throws.</summary>
+    Public Sub Run(action As Action)
+        Start()
+        Dim failure As Exception = Nothing
+        host.Invoke(Sub()
+                        Try
+                            action()
+                        Catch ex As Exception
+                            failure = ex
+                        End Try
+                    End Sub)
+        If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
+    End Sub
+
+    Public Function [Get](Of T)(f As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = f())
+        Return result
+    End Function
+
+    ''' <summary>Lets the UI thread run its timers and events for the given time.</summary>
+    Public Sub Wait(milliseconds As Integer)
+        Thread.Sleep(milliseconds)
+        Run(Sub() Application.DoEvents())
+    End Sub
+
+    ''' <summary>Waits until the condition holds on the UI thread, or the time is up.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), milliseconds As Integer) As Boolean
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do
+            If [Get](condition) Then Return True
+            Thread.Sleep(100)
+        Loop While DateTime.Now < until
+        Return False
+    End Function
+End Module
