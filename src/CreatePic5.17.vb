@@ -121,7 +121,7 @@ Partial Public Class CreatePic5
     End Sub
 
 
-    Private Sub ClicGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClicGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClicGo.Click
         Try
             ' String.Contains is an ordinal, case-sensitive match anywhere in the text. For
             ' example, "shop.co.uk" matches ".co", but "SHOP.COM" matches none of the suffixes.

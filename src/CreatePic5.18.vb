@@ -12,7 +12,7 @@ Partial Public Class CreatePic5
     ''' path ends the handler, and every exception is swallowed, so a failed tick leaves both
     ''' tickers showing their previous text until a later tick succeeds.
     ''' </summary>
-    Private Sub Timer7_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer7_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         Try
             ' 300000 ms is five minutes. The interval is set again on every tick, so the first
             ' tick can use whatever interval Timer7 started with, and every tick after that is

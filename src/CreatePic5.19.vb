@@ -8,7 +8,7 @@ Partial Public Class CreatePic5
     ''' once per tick. Width here is the form's width, read again at each check, so resizing the
     ''' form moves the wrap bounds on the very next comparison.
     ''' </summary>
-    Private Sub Timer6_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer6_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         ' Any exception ends the tick early and is dropped, so items after the failing line
         ' neither move nor wrap until the next tick.
         Try

@@ -17,7 +17,7 @@ Partial Public Class CreatePic5
 
 #Region "webpageone"
 
-    Private Sub Timer247_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer247_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer247.Tick
         Try
             Timer247.Interval = 30000
             Dim Indexa As Integer
@@ -339,7 +339,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer249_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer249_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer249.Tick
         Try
             Timer249.Interval = 180000
             Timer249.Enabled = False
@@ -348,7 +348,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer250_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer250_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer250.Tick
         Try
             Timer250.Enabled = False
             FlushMemory()
@@ -356,7 +356,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer251_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer251_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer251.Tick
         Try
             If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                 Try

@@ -179,7 +179,7 @@ Partial Public Class CreatePic5
 
     End Sub
 
-    Private Sub RollingText_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RollingText_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles RollingText.MouseHover
         Try
             Me.Timer6.Enabled = False
             PlayerControl.Timer365.Enabled = False
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub RollingText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RollingText_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RollingText.MouseLeave
         Try
             Me.Timer6.Enabled = True
             PlayerControl.Timer365.Enabled = True
@@ -208,7 +208,7 @@ Partial Public Class CreatePic5
     Private Sub WebPreviewDisplay_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebPreviewDisplay.MouseHover
     End Sub
 
-    Private Sub TableLayoutPanel3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TableLayoutPanel3_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableLayoutPanel3.MouseHover
         Try
             ' Only a minimized UserMessage2 is changed; a normal or maximized one is left as it
             ' is.

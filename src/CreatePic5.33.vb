@@ -314,7 +314,7 @@ Partial Public Class CreatePic5
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem.Click
         Try
             If progressload.User.Text = "" Or progressload.Password.Text = "" Or My.Settings.SignStatus = "" Then
                 Dim WebDocRead6 As New System.Net.WebClient
@@ -370,7 +370,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub NextSelectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NextSelectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextSelectionToolStripMenuItem.Click
         Try
             If PlayerControl.ChordsDJWeb.Items.Count > 1 And ChordsDJList1.Items.Count <= 0 Then
                 If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
@@ -418,7 +418,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub RotateSlideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RotateSlideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RotateSlideToolStripMenuItem1.Click
         Try
             CreatePictureBox1.Dock = DockStyle.None
             CreatePictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)

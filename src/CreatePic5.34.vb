@@ -48,7 +48,7 @@ Partial Public Class CreatePic5
     ''' Desktop mode also pauses timerShot, shows a notice and hands the bitmap to the clipboard.
     ''' Any failure is swallowed, so the user sees nothing if the capture fails.
     ''' </summary>
-    Private Sub btnCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCrop.Click
 
         Try
 

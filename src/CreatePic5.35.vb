@@ -257,7 +257,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer33_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer33_Tick(sender As Object, e As EventArgs) Handles Timer33.Tick
         Try
             Timer33.Interval = 1
             TrackBar1.Value += Timer33.Interval
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer25_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer25_Tick(sender As Object, e As EventArgs) Handles Timer25.Tick
         Try
             Timer25.Interval = 1
             TrackBar1.Value -= Timer25.Interval
@@ -325,7 +325,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub OnToolStripMenuItem8_Click(sender As Object, e As EventArgs)
+    Private Sub OnToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles OnToolStripMenuItem8.Click
         Try
             If progressload.User.Text = "" Or progressload.Password.Text = "" Or My.Settings.SignStatus = "" Then
                 Dim webClient As New System.Net.WebClient
@@ -397,7 +397,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub OffToolStripMenuItem8_Click(sender As Object, e As EventArgs)
+    Private Sub OffToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles OffToolStripMenuItem8.Click
         Try
             For i = 90 To 10 Step -10
                 Me.Opacity = i / 100

@@ -431,7 +431,7 @@ Partial Public Class CreatePic5
     ''' then fades back in. All of it runs on the UI thread, so the form is unresponsive for roughly
     ''' 1.5 s.
     ''' </summary>
-    Private Sub SiteRefreshCat2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SiteRefreshCat2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiteRefreshCat2.Click
         Try
             ' Opacity goes 0.9, 0.8 … 0.1 at 100 ms each; the loop stops once n reaches 0, so the
             ' form never becomes fully invisible.
@@ -548,7 +548,7 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Opens CreateText14 only for a signed-in user; otherwise offers to open the sign-in form.
     ''' </summary>
-    Private Sub ClicToSellSomethingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClicToSellSomethingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClicToSellSomethingToolStripMenuItem.Click
         Try
             ' Signed-in means both User and Password are read-only; if either is editable the user
             ' counts as signed out.
@@ -584,7 +584,7 @@ Partial Public Class CreatePic5
     ''' Turns on colour-key transparency: every pixel exactly Color.Black becomes see-through, so
     ''' each control that should show through is painted black first.
     ''' </summary>
-    Private Sub OnToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnToolStripMenuItem7.Click
         Try
             Me.AllowTransparency = True
             Me.TransparencyKey = Color.Black
@@ -607,7 +607,7 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Only switches transparency off; every background the On handler set to black stays black.
     ''' </summary>
-    Private Sub OffToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OffToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffToolStripMenuItem7.Click
         Try
             Me.AllowTransparency = False
             CreateText13.AllowTransparency = False
@@ -618,7 +618,7 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Applies one chosen colour to Panel1 through Panel4.
     ''' </summary>
-    Private Sub BordersColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BordersColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BordersColorToolStripMenuItem.Click
         Try
             ' Cancel resets the dialog to its defaults and leaves the panels unchanged.
             If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -637,7 +637,7 @@ Partial Public Class CreatePic5
     ''' Fades out, shows the four border panels, maximizes, then fades back in with the same timing
     ''' as SiteRefreshCat2_Click.
     ''' </summary>
-    Private Sub OnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnToolStripMenuItem.Click
         Try
             Dim n As Integer = 90
             Do

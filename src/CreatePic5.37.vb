@@ -9,7 +9,7 @@ Partial Public Class CreatePic5
     ''' Picks one of two presentations at random. Random.Next(1, 3) excludes the upper bound, so RR
     ''' is only ever 1 or 2.
     ''' </summary>
-    Private Sub OffToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OffToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffToolStripMenuItem.Click
         Try
             Dim RR As Integer
             Dim R As New Random
@@ -93,7 +93,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub AutomaticToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AutomaticToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutomaticToolStripMenuItem.Click
         Try
             ' And evaluates both counts. The message appears only when both the local list and the
             ' PlayerControl list are empty.

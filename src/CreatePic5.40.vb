@@ -224,7 +224,7 @@ Partial Public Class CreatePic5
 
 
     End Sub
-    Private Sub TabControl1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TabControl1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseMove
         Try
             Dim sz As New Size(e.X - mPrevPos.X,
             e.Y - mPrevPos.Y)
@@ -484,7 +484,7 @@ Partial Public Class CreatePic5
 
         End Try
     End Sub
-    Private Sub TableLayoutPanel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TableLayoutPanel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TableLayoutPanel2.MouseMove
         Try
             If _mouseDown = True Then
                 MainMenuLayout.Width = e.X
@@ -522,7 +522,7 @@ Partial Public Class CreatePic5
         Catch
         End Try
     End Sub
-    Private Sub TableLayoutPanel2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TableLayoutPanel2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TableLayoutPanel2.MouseDoubleClick
         Try
             MainMenuLayout.Dock = DockStyle.None
             MainMenuLayout.Visible = False

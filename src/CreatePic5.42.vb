@@ -8,7 +8,7 @@ Partial Public Class CreatePic5
     ''' the MrClic resource image into all eight slots. Every network call here is synchronous, so
     ''' the handler does not return until each request has finished or failed.
     ''' </summary>
-    Private Sub Timer248_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer248_Tick(sender As System.Object, e As System.EventArgs) Handles Timer248.Tick
         ' The outer Try has an empty catch. Anything that escapes the inner handlers is dropped
         ' without a trace and the handler returns normally. One example is an exception thrown
         ' while assigning the fallback images.

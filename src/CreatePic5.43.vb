@@ -58,7 +58,7 @@ Partial Public Class CreatePic5
         End Try
 
     End Sub
-    Private Sub Timer252_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer252_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer252.Tick
         Dim ex As Exception
         Try
             If GamePictureBox1.Visible = True Then
@@ -114,7 +114,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer254_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer254_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer254.Tick
         Dim ex As Exception
         Try
             If timercount10 = 0 Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             'do nothing
         End Try
     End Sub
-    Private Sub Timer253_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer253_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer253.Tick
         Try
         Catch ex As Exception
             'do nothing
@@ -488,7 +488,7 @@ Partial Public Class CreatePic5
         Catch
         End Try
     End Sub
-    Private Sub Timer255_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer255_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer255.Tick
         Try
             Dim CulturaInfo0 As String
             Timer255.Interval = 180000
@@ -497,7 +497,7 @@ Partial Public Class CreatePic5
         Catch
         End Try
     End Sub
-    Private Sub Timer256_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer256_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer256.Tick
         Try
             Dim CulturaInfo1 As String
             Timer256.Interval = 300000

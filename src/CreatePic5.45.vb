@@ -112,7 +112,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub MainMenuLayout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MainMenuLayout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MainMenuLayout.MouseDown
         Try
             If e.Button = MouseButtons.Right Then
                 CollageMenuStrip.Show(MousePosition)
@@ -127,7 +127,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub MainMenuLayout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MainMenuLayout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MainMenuLayout.MouseUp
         Try
             _mouseDown = False
             If MainMenuLayout.Width < 10 And MainMenuLayout.Height < 10 Then

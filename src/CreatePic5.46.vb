@@ -627,9 +627,9 @@ Partial Public Class CreatePic5
     End Sub
 
     ''' <summary>
-    ''' This sub has no Handles clause, so it runs only if it is attached with AddHandler.
+    ''' A click on the ticker opens its menu at the pointer.
     ''' </summary>
-    Private Sub RollingText_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RollingText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RollingText.Click
         Try
             RollingTextStrip.Show(MousePosition)
         Catch ex As Exception
