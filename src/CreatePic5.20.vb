@@ -356,7 +356,7 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    Private Sub Timer251_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer251_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer251.Tick
         Try
             If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                 Try

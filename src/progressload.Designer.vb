@@ -247,6 +247,7 @@ Partial Class progressload
         Me.Controls.Add(Me.ProgressBar1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "progressload"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -1,0 +1,147 @@
+''' <summary>
+''' J5 sign-in, J6 subscription gate and J21 update check, through the program's own code and the
+''' stand-in server of stubs/ (started by .ci/run). Message boxes the program shows are answered
+''' from a second thread, as a user would click them.
+''' </summary>
+Public Class ServerJobsTests
+    ''' <summary>The default form instances, which belong to the thread that asks: use on the UI thread.</summary>
+    Private Shared ReadOnly Property forms As DordaRix.My.MyProject.MyForms
+        Get
+            Return DordaRix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs the action on the UI thread, answering each message box it shows; returns their texts.</summary>
+    Private Shared Function Answering(answer As DialogResult, action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answered As New List(Of Form)
+        Dim done As Boolean = False
+        Dim closer As New Thread(Sub()
+                                     Do Until done
+                                         Thread.Sleep(200)
+                                         Ui.Run(Sub()
+                                                    For Each box As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                                        Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                        If text Is Nothing OrElse answered.Contains(box) Then Continue For
+                                                        answered.Add(box)
+                                                        texts.Add(CStr(text.GetValue(box)))
+                                                        box.DialogResult = answer
+                                                    Next
+                                                End Sub)
+                                     Loop
+                                 End Sub)
+        closer.IsBackground = True
+        closer.Start()
+        Try
+            Ui.Run(action)
+        Finally
+            done = True
+            closer.Join()
+        End Try
+        Return texts
+    End Function
+
+    ''' <summary>A file of the stand-in server's folder stubs/web.</summary>
+    Private Shared Function Served(relative As String) As String
+        Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until Directory.Exists(Path.Combine(dir.FullName, "stubs", "web"))
+            dir = dir.Parent
+        Loop
+        Return Path.Combine(dir.FullName, "stubs", "web", relative)
+    End Function
+
+    ''' <summary>Serves the test's own text for the file while the action runs, then the file's own again.</summary>
+    Private Shared Sub ServingOwn(relative As String, text As String, action As Action)
+        Dim file = Served(relative)
+        Dim original = IO.File.ReadAllText(file)
+        IO.File.WriteAllText(file, text)
+        Try
+            action()
+        Finally
+            IO.File.WriteAllText(file, original)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J5_SignInRefusesAWrongPasswordAcceptsTheDemoAccountAndSignsOut()
+        Dim login = Ui.Get(Function() forms.progressload)
+        Ui.Run(Sub()
+                   login.Show()
+                   forms.CreateText14.Hide()
+                   DordaRix.My.MySettings.Default.SignStatus = ""
+                   login.User.Text = "demo"
+                   login.Password.Text = "wrong"
+               End Sub)
+        Dim texts = Answering(DialogResult.OK, Sub() login.MouseClicSIgnIn.PerformClick())
+        Assert.Contains(texts, Function(t) t.StartsWith("Invalid Login"))
+        Assert.False(Ui.Get(Function() forms.CreateText14.Visible))
+        Assert.NotEqual("Active", DordaRix.My.MySettings.Default.SignStatus)
+
+        Ui.Run(Sub()
+                   login.User.Text = "demo"
+                   login.Password.Text = "demo2024"
+                   login.MouseClicSIgnIn.PerformClick()
+                   Assert.True(forms.CreateText14.Visible)
+                   Assert.Equal("Active", DordaRix.My.MySettings.Default.SignStatus)
+                   Assert.True(login.User.ReadOnly)
+
+                   login.signout.PerformClick()
+                   Assert.Equal("", login.User.Text)
+                   Assert.Equal("", login.Password.Text)
+                   Assert.False(login.User.ReadOnly)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J6_UMixGateOffersThePriceRefusesAnUnlistedUserAndOpensFrmMainForAListedOne()
+        Dim uMix = Ui.Get(Function() forms.CreatePic5.uMix)
+        Dim login = Ui.Get(Function() forms.progressload)
+        Ui.Run(Sub()
+                   forms.frmMain.Hide()
+                   login.User.Text = ""
+                   login.Password.Text = ""
+                   DordaRix.My.MySettings.Default.SignStatus = ""
+               End Sub)
+        ' Not signed in: the price from MessageSubscription.txt and the offer.
+        Dim texts = Answering(DialogResult.No, Sub() uMix.PerformClick())
+        Assert.Contains(texts, Function(t) t.Contains("just a: $4.99 subscription plan"))
+
+        ' Signed in, but the served usersPermit.txt lists nobody: refused, then the offer.
+        Ui.Run(Sub()
+                   login.User.Text = "demo"
+                   login.Password.Text = "demo2024"
+                   DordaRix.My.MySettings.Default.SignStatus = "Active"
+               End Sub)
+        texts = Answering(DialogResult.No, Sub() uMix.PerformClick())
+        Assert.Contains(texts, Function(t) t.StartsWith("To use this feature you must have a Subscription Plan"))
+        Assert.Contains(texts, Function(t) t.Contains("[$4.99 subscription plan. ]"))
+        Assert.False(Ui.Get(Function() forms.frmMain.Visible))
+
+        ' The test's own list names the user: frmMain opens.
+        ServingOwn("files.example/Body/usersPermit.txt", "demo:demo2024" & vbLf,
+                   Sub() Assert.Empty(Answering(DialogResult.No, Sub() uMix.PerformClick())))
+        Assert.True(Ui.Get(Function() forms.frmMain.Visible))
+        Ui.Run(Sub()
+                   forms.frmMain.Hide()
+                   DordaRix.My.MySettings.Default.SignStatus = ""
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J21_UpdateCheckOffersANewerVersionAndShowsPersonalForTheSame()
+        Dim timer = Ui.Get(Function() forms.CreatePic5.Timer251)
+        Dim tick As Action = Sub() GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        Ui.Run(Sub() forms.Personal.Close())
+
+        ' A newer version served: the offer to download it; "No" goes on to Personal.
+        Dim texts As List(Of String) = Nothing
+        ServingOwn("updates.example/ULink/Body/ULinkVersion.txt", "8.0.0.3",
+                   Sub() texts = Answering(DialogResult.No, tick))
+        Assert.Contains(texts, Function(t) t.StartsWith("Newer version available!"))
+
+        ' The same version: no offer, Personal shows.
+        Ui.Run(Sub() forms.Personal.Close())
+        Assert.Empty(Answering(DialogResult.No, tick))
+        Assert.True(Ui.Get(Function() forms.Personal.Visible))
+    End Sub
+End Class
