@@ -101,8 +101,8 @@ Partial Public Class FrontPage
     Dim down As Boolean = False
 
     ''' <summary>
-    ''' Creates every control of the form, runs the designer parts that set them up, and places
-    ''' the controls that no part places on the form itself.
+    ''' Creates every control of the form, sets it up and places it in its container: the two
+    ''' cover panes of SplitContainer1 framed by Panel1-4, the scroller in the bottom panel.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -161,48 +161,525 @@ Partial Public Class FrontPage
         Me.EnterMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EntrarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Panel2.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.TableLayoutPanel2.SuspendLayout()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        Me.TableLayoutPanel3.SuspendLayout()
+        Me.TableLayoutPanel4.SuspendLayout()
+        Me.RightSearchitStrip.SuspendLayout()
+        Me.LeftSearchitStrip.SuspendLayout()
+        Me.EnterMenuStrip.SuspendLayout()
+        CType(Me.CreatePictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Help, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PauseMsg, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrontLeftPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrontRightPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxAcroPDF1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxWindowsMediaPlayer2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxAcroPDF2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'CreatePictureBox1
+        '
+        Me.CreatePictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CreatePictureBox1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.CreatePictureBox1.Location = New System.Drawing.Point(0, 0)
+        Me.CreatePictureBox1.Name = "CreatePictureBox1"
+        Me.CreatePictureBox1.Size = New System.Drawing.Size(40, 24)
+        Me.CreatePictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.CreatePictureBox1.TabIndex = 0
+        Me.CreatePictureBox1.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.CreatePictureBox1, "www.photoboard.example")
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.TableLayoutPanel1)
+        Me.Panel1.Controls.Add(Me.Text1)
+        Me.Panel1.Controls.Add(Me.CreatePictureBox1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(1024, 24)
+        Me.Panel1.TabIndex = 1
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.TableLayoutPanel2)
+        Me.Panel2.Controls.Add(Me.RollingText)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel2.Location = New System.Drawing.Point(0, 736)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(1024, 32)
+        Me.Panel2.TabIndex = 2
+        '
+        'Panel3
+        '
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panel3.Location = New System.Drawing.Point(0, 24)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(24, 712)
+        Me.Panel3.TabIndex = 3
+        '
+        'Panel4
+        '
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Panel4.Location = New System.Drawing.Point(1000, 24)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(24, 712)
+        Me.Panel4.TabIndex = 4
+        Me.ToolTip1.SetToolTip(Me.Panel4, "Double click to change the colour." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Doble clic para cambiar el color.")
+        '
+        'Timer5
+        '
+        Me.Timer5.Enabled = True
+        Me.Timer5.Interval = 50
+        '
+        'Timer6
+        '
+        Me.Timer6.Enabled = True
+        Me.Timer6.Interval = 1800000
+        '
+        'Text1
+        '
+        Me.Text1.AutoSize = True
+        Me.Text1.ForeColor = System.Drawing.Color.White
+        Me.Text1.Location = New System.Drawing.Point(48, 4)
+        Me.Text1.Name = "Text1"
+        Me.Text1.Size = New System.Drawing.Size(0, 13)
+        Me.Text1.TabIndex = 1
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 5
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.ToViewWebPreviewScrn, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ToOpenPDF, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ToOpenVideoScreen, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.WinFileExlporer, 3, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ActvtSpeech, 4, 0)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Right
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(904, 0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 1
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(120, 24)
+        Me.TableLayoutPanel1.TabIndex = 2
+        Me.TableLayoutPanel1.Visible = False
+        '
+        'ToViewWebPreviewScrn
+        '
+        Me.ToViewWebPreviewScrn.Location = New System.Drawing.Point(0, 0)
+        Me.ToViewWebPreviewScrn.Margin = New System.Windows.Forms.Padding(0)
+        Me.ToViewWebPreviewScrn.Name = "ToViewWebPreviewScrn"
+        Me.ToViewWebPreviewScrn.Size = New System.Drawing.Size(24, 24)
+        Me.ToViewWebPreviewScrn.TabIndex = 0
+        '
+        'ToOpenPDF
+        '
+        Me.ToOpenPDF.Location = New System.Drawing.Point(24, 0)
+        Me.ToOpenPDF.Margin = New System.Windows.Forms.Padding(0)
+        Me.ToOpenPDF.Name = "ToOpenPDF"
+        Me.ToOpenPDF.Size = New System.Drawing.Size(24, 24)
+        Me.ToOpenPDF.TabIndex = 1
+        '
+        'ToOpenVideoScreen
+        '
+        Me.ToOpenVideoScreen.Location = New System.Drawing.Point(48, 0)
+        Me.ToOpenVideoScreen.Margin = New System.Windows.Forms.Padding(0)
+        Me.ToOpenVideoScreen.Name = "ToOpenVideoScreen"
+        Me.ToOpenVideoScreen.Size = New System.Drawing.Size(24, 24)
+        Me.ToOpenVideoScreen.TabIndex = 2
+        '
+        'WinFileExlporer
+        '
+        Me.WinFileExlporer.Location = New System.Drawing.Point(72, 0)
+        Me.WinFileExlporer.Margin = New System.Windows.Forms.Padding(0)
+        Me.WinFileExlporer.Name = "WinFileExlporer"
+        Me.WinFileExlporer.Size = New System.Drawing.Size(24, 24)
+        Me.WinFileExlporer.TabIndex = 3
+        '
+        'ActvtSpeech
+        '
+        Me.ActvtSpeech.Location = New System.Drawing.Point(96, 0)
+        Me.ActvtSpeech.Margin = New System.Windows.Forms.Padding(0)
+        Me.ActvtSpeech.Name = "ActvtSpeech"
+        Me.ActvtSpeech.Size = New System.Drawing.Size(24, 24)
+        Me.ActvtSpeech.TabIndex = 4
+        '
+        'TableLayoutPanel2
+        '
+        Me.TableLayoutPanel2.BackColor = System.Drawing.Color.Black
+        Me.TableLayoutPanel2.ColumnCount = 3
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
+        Me.TableLayoutPanel2.Controls.Add(Me.StartMsg, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.PauseMsg, 1, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Help, 2, 0)
+        Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.TableLayoutPanel2.Location = New System.Drawing.Point(928, 0)
+        Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
+        Me.TableLayoutPanel2.RowCount = 1
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(96, 32)
+        Me.TableLayoutPanel2.TabIndex = 1
+        '
+        'StartMsg
+        '
+        Me.StartMsg.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.StartMsg.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StartMsg.FlatAppearance.BorderSize = 0
+        Me.StartMsg.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.StartMsg.Image = My.Resources.Resources.control_play
+        Me.StartMsg.Location = New System.Drawing.Point(3, 3)
+        Me.StartMsg.Name = "StartMsg"
+        Me.StartMsg.Size = New System.Drawing.Size(26, 26)
+        Me.StartMsg.TabIndex = 0
+        Me.ToolTip1.SetToolTip(Me.StartMsg, "Start Messages." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Iniciar Mensajes.")
+        '
+        'PauseMsg
+        '
+        Me.PauseMsg.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PauseMsg.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PauseMsg.Image = My.Resources.Resources.control_pause
+        Me.PauseMsg.Location = New System.Drawing.Point(35, 3)
+        Me.PauseMsg.Name = "PauseMsg"
+        Me.PauseMsg.Size = New System.Drawing.Size(26, 26)
+        Me.PauseMsg.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
+        Me.PauseMsg.TabIndex = 1
+        Me.PauseMsg.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PauseMsg, "Pause Messages." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Pausar Mensajes.")
+        '
+        'Help
+        '
+        Me.Help.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Help.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Help.Image = My.Resources.Resources.lightbulb
+        Me.Help.Location = New System.Drawing.Point(67, 3)
+        Me.Help.Name = "Help"
+        Me.Help.Size = New System.Drawing.Size(26, 26)
+        Me.Help.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
+        Me.Help.TabIndex = 2
+        Me.Help.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.Help, "User's Guide." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Guía del Usuario.")
+        '
+        'RollingText
+        '
+        Me.RollingText.AutoSize = True
+        Me.RollingText.Font = New System.Drawing.Font("Calibri", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RollingText.ForeColor = System.Drawing.Color.White
+        Me.RollingText.Location = New System.Drawing.Point(0, 4)
+        Me.RollingText.Name = "RollingText"
+        Me.RollingText.Size = New System.Drawing.Size(90, 23)
+        Me.RollingText.TabIndex = 0
+        Me.RollingText.Text = "u C l i c"
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(24, 24)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TableLayoutPanel3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.WebBrowser1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.AxAcroPDF1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.WebPageNav)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.FrontLeftPic)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.TableLayoutPanel4)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.WebBrowser2)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.AxWindowsMediaPlayer2)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.AxAcroPDF2)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.WebPageNav2)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.FrontRightPic)
+        Me.SplitContainer1.Size = New System.Drawing.Size(976, 712)
+        Me.SplitContainer1.SplitterDistance = 486
+        Me.SplitContainer1.TabIndex = 0
+        '
+        'FrontLeftPic
+        '
+        Me.FrontLeftPic.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FrontLeftPic.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FrontLeftPic.Location = New System.Drawing.Point(0, 0)
+        Me.FrontLeftPic.Name = "FrontLeftPic"
+        Me.FrontLeftPic.Size = New System.Drawing.Size(486, 712)
+        Me.FrontLeftPic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.FrontLeftPic.TabIndex = 0
+        Me.FrontLeftPic.TabStop = False
+        '
+        'FrontRightPic
+        '
+        Me.FrontRightPic.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FrontRightPic.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FrontRightPic.Location = New System.Drawing.Point(0, 0)
+        Me.FrontRightPic.Name = "FrontRightPic"
+        Me.FrontRightPic.Size = New System.Drawing.Size(486, 712)
+        Me.FrontRightPic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.FrontRightPic.TabIndex = 0
+        Me.FrontRightPic.TabStop = False
+        '
+        'WebPageNav
+        '
+        Me.WebPageNav.AutoSize = True
+        Me.WebPageNav.Location = New System.Drawing.Point(0, 0)
+        Me.WebPageNav.Name = "WebPageNav"
+        Me.WebPageNav.Size = New System.Drawing.Size(0, 13)
+        Me.WebPageNav.TabIndex = 1
+        Me.WebPageNav.Visible = False
+        '
+        'WebPageNav2
+        '
+        Me.WebPageNav2.AutoSize = True
+        Me.WebPageNav2.Location = New System.Drawing.Point(0, 0)
+        Me.WebPageNav2.Name = "WebPageNav2"
+        Me.WebPageNav2.Size = New System.Drawing.Size(0, 13)
+        Me.WebPageNav2.TabIndex = 1
+        Me.WebPageNav2.Visible = False
+        '
+        'TranspOff
+        '
+        Me.TranspOff.Location = New System.Drawing.Point(0, 0)
+        Me.TranspOff.Name = "TranspOff"
+        Me.TranspOff.Size = New System.Drawing.Size(16, 16)
+        Me.TranspOff.TabIndex = 5
+        Me.TranspOff.Visible = False
+        '
+        'TranspOn
+        '
+        Me.TranspOn.Location = New System.Drawing.Point(0, 0)
+        Me.TranspOn.Name = "TranspOn"
+        Me.TranspOn.Size = New System.Drawing.Size(16, 16)
+        Me.TranspOn.TabIndex = 6
+        Me.TranspOn.Visible = False
+        '
+        'Panel5
+        '
+        Me.Panel5.Location = New System.Drawing.Point(0, 0)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(16, 16)
+        Me.Panel5.TabIndex = 7
+        Me.Panel5.Visible = False
+        '
+        'CategorySelector
+        '
+        Me.CategorySelector.Location = New System.Drawing.Point(0, 0)
+        Me.CategorySelector.Name = "CategorySelector"
+        Me.CategorySelector.Size = New System.Drawing.Size(16, 16)
+        Me.CategorySelector.TabIndex = 8
+        Me.CategorySelector.Visible = False
+        '
+        'Pics
+        '
+        Me.Pics.Location = New System.Drawing.Point(0, 0)
+        Me.Pics.Name = "Pics"
+        Me.Pics.Size = New System.Drawing.Size(16, 16)
+        Me.Pics.TabIndex = 9
+        Me.Pics.Visible = False
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(0, 0)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(486, 712)
+        Me.AxWindowsMediaPlayer1.TabIndex = 2
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'AxAcroPDF1
+        '
+        Me.AxAcroPDF1.Location = New System.Drawing.Point(0, 0)
+        Me.AxAcroPDF1.Name = "AxAcroPDF1"
+        Me.AxAcroPDF1.Size = New System.Drawing.Size(486, 712)
+        Me.AxAcroPDF1.TabIndex = 3
+        Me.AxAcroPDF1.Visible = False
+        '
+        'WebBrowser1
+        '
+        Me.WebBrowser1.Location = New System.Drawing.Point(0, 0)
+        Me.WebBrowser1.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser1.Name = "WebBrowser1"
+        Me.WebBrowser1.Size = New System.Drawing.Size(486, 712)
+        Me.WebBrowser1.TabIndex = 4
+        Me.WebBrowser1.Visible = False
+        '
+        'AxWindowsMediaPlayer2
+        '
+        Me.AxWindowsMediaPlayer2.Location = New System.Drawing.Point(0, 0)
+        Me.AxWindowsMediaPlayer2.Name = "AxWindowsMediaPlayer2"
+        Me.AxWindowsMediaPlayer2.Size = New System.Drawing.Size(486, 712)
+        Me.AxWindowsMediaPlayer2.TabIndex = 2
+        Me.AxWindowsMediaPlayer2.Visible = False
+        '
+        'AxAcroPDF2
+        '
+        Me.AxAcroPDF2.Location = New System.Drawing.Point(0, 0)
+        Me.AxAcroPDF2.Name = "AxAcroPDF2"
+        Me.AxAcroPDF2.Size = New System.Drawing.Size(486, 712)
+        Me.AxAcroPDF2.TabIndex = 3
+        Me.AxAcroPDF2.Visible = False
+        '
+        'WebBrowser2
+        '
+        Me.WebBrowser2.Location = New System.Drawing.Point(0, 0)
+        Me.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser2.Name = "WebBrowser2"
+        Me.WebBrowser2.Size = New System.Drawing.Size(486, 712)
+        Me.WebBrowser2.TabIndex = 4
+        Me.WebBrowser2.Visible = False
+        '
+        'TableLayoutPanel3
+        '
+        Me.TableLayoutPanel3.BackColor = System.Drawing.Color.Black
+        Me.TableLayoutPanel3.ColumnCount = 1
+        Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel3.Controls.Add(Me.FrontPageTxt1, 0, 0)
+        Me.TableLayoutPanel3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TableLayoutPanel3.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel3.Name = "TableLayoutPanel3"
+        Me.TableLayoutPanel3.RowCount = 1
+        Me.TableLayoutPanel3.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel3.Size = New System.Drawing.Size(0, 0)
+        Me.TableLayoutPanel3.TabIndex = 5
+        '
+        'FrontPageTxt1
+        '
+        Me.FrontPageTxt1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FrontPageTxt1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FrontPageTxt1.Font = New System.Drawing.Font("Calibri", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FrontPageTxt1.ForeColor = System.Drawing.Color.White
+        Me.FrontPageTxt1.Location = New System.Drawing.Point(3, 0)
+        Me.FrontPageTxt1.Name = "FrontPageTxt1"
+        Me.FrontPageTxt1.Size = New System.Drawing.Size(1, 1)
+        Me.FrontPageTxt1.TabIndex = 0
+        Me.FrontPageTxt1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.FrontPageTxt1.Visible = False
+        '
+        'TableLayoutPanel4
+        '
+        Me.TableLayoutPanel4.BackColor = System.Drawing.Color.Black
+        Me.TableLayoutPanel4.ColumnCount = 1
+        Me.TableLayoutPanel4.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel4.Controls.Add(Me.FrontPageTxt2, 0, 0)
+        Me.TableLayoutPanel4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TableLayoutPanel4.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
+        Me.TableLayoutPanel4.RowCount = 1
+        Me.TableLayoutPanel4.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel4.Size = New System.Drawing.Size(0, 0)
+        Me.TableLayoutPanel4.TabIndex = 5
+        '
+        'FrontPageTxt2
+        '
+        Me.FrontPageTxt2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FrontPageTxt2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FrontPageTxt2.Font = New System.Drawing.Font("Calibri", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FrontPageTxt2.ForeColor = System.Drawing.Color.White
+        Me.FrontPageTxt2.Location = New System.Drawing.Point(3, 0)
+        Me.FrontPageTxt2.Name = "FrontPageTxt2"
+        Me.FrontPageTxt2.Size = New System.Drawing.Size(1, 1)
+        Me.FrontPageTxt2.TabIndex = 0
+        Me.FrontPageTxt2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.FrontPageTxt2.Visible = False
+        '
+        'RightSearchitStrip
+        '
+        Me.RightSearchitStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SearchToolStripMenuItem})
+        Me.RightSearchitStrip.Name = "RightSearchitStrip"
+        Me.RightSearchitStrip.Size = New System.Drawing.Size(110, 26)
+        '
+        'SearchToolStripMenuItem
+        '
+        Me.SearchToolStripMenuItem.Name = "SearchToolStripMenuItem"
+        Me.SearchToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.SearchToolStripMenuItem.Text = "Search"
+        '
+        'LeftSearchitStrip
+        '
+        Me.LeftSearchitStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1})
+        Me.LeftSearchitStrip.Name = "LeftSearchitStrip"
+        Me.LeftSearchitStrip.Size = New System.Drawing.Size(110, 26)
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(109, 22)
+        Me.ToolStripMenuItem1.Text = "Search"
+        '
+        'EnterMenuStrip
+        '
+        Me.EnterMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.EntrarToolStripMenuItem})
+        Me.EnterMenuStrip.Name = "EnterMenuStrip"
+        Me.EnterMenuStrip.Size = New System.Drawing.Size(110, 48)
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(109, 22)
+        Me.ToolStripMenuItem2.Text = "Enter"
+        '
+        'EntrarToolStripMenuItem
+        '
+        Me.EntrarToolStripMenuItem.Name = "EntrarToolStripMenuItem"
+        Me.EntrarToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.EntrarToolStripMenuItem.Text = "Entrar"
         '
         'FrontPage
         '
-        Me.Controls.Add(Me.CreatePictureBox1)
-        Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Text1)
-        Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.Controls.Add(Me.Help)
-        Me.Controls.Add(Me.ToViewWebPreviewScrn)
-        Me.Controls.Add(Me.ToOpenPDF)
-        Me.Controls.Add(Me.ToOpenVideoScreen)
-        Me.Controls.Add(Me.WinFileExlporer)
-        Me.Controls.Add(Me.ActvtSpeech)
-        Me.Controls.Add(Me.TableLayoutPanel2)
-        Me.Controls.Add(Me.RollingText)
-        Me.Controls.Add(Me.PauseMsg)
-        Me.Controls.Add(Me.StartMsg)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Black
+        Me.ClientSize = New System.Drawing.Size(1024, 768)
         Me.Controls.Add(Me.SplitContainer1)
-        Me.Controls.Add(Me.FrontLeftPic)
-        Me.Controls.Add(Me.FrontRightPic)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.TranspOff)
-        Me.Controls.Add(Me.WebPageNav)
         Me.Controls.Add(Me.TranspOn)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.CategorySelector)
         Me.Controls.Add(Me.Pics)
-        Me.Controls.Add(Me.AxWindowsMediaPlayer1)
-        Me.Controls.Add(Me.AxAcroPDF1)
-        Me.Controls.Add(Me.WebBrowser1)
-        Me.Controls.Add(Me.AxWindowsMediaPlayer2)
-        Me.Controls.Add(Me.AxAcroPDF2)
-        Me.Controls.Add(Me.WebBrowser2)
-        Me.Controls.Add(Me.WebPageNav2)
-        Me.Controls.Add(Me.TableLayoutPanel3)
-        Me.Controls.Add(Me.FrontPageTxt1)
-        Me.Controls.Add(Me.TableLayoutPanel4)
-        Me.Controls.Add(Me.FrontPageTxt2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "FrontPage"
+        Me.Text = "FrontPage"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.CreatePictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Help, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PauseMsg, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrontLeftPic, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrontRightPic, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxAcroPDF1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxWindowsMediaPlayer2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxAcroPDF2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EnterMenuStrip.ResumeLayout(False)
+        Me.LeftSearchitStrip.ResumeLayout(False)
+        Me.RightSearchitStrip.ResumeLayout(False)
+        Me.TableLayoutPanel4.ResumeLayout(False)
+        Me.TableLayoutPanel3.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.PerformLayout()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.TableLayoutPanel2.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)
-        Me.PerformLayout()
     End Sub
 End Class
