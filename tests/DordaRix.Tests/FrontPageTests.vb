@@ -12,6 +12,31 @@ Public Class FrontPageTests
         Return Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
     End Function
 
+    ''' <summary>Runs a control's protected On... method, as the control does when the event comes.</summary>
+    Friend Shared Sub Raise(target As Object, name As String, e As EventArgs)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Drops a file on a control: DragEnter, then DragDrop if the enter accepted it; hands back the accepted effect.</summary>
+    Friend Shared Function Drop(target As Control, file As String) As DragDropEffects
+        Dim data As New DataObject(DataFormats.FileDrop, New String() {file})
+        Dim enter As New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+        Raise(target, "OnDragEnter", enter)
+        If enter.Effect <> DragDropEffects.None Then Raise(target, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, enter.Effect))
+        Return enter.Effect
+    End Function
+
+    Friend Shared Function Picture(colour As Drawing.Color) As String
+        Dim file = Path.Combine(Path.GetTempPath(), "dordarix-" & colour.Name & ".png")
+        Using b As New Drawing.Bitmap(40, 30)
+            Using g = Drawing.Graphics.FromImage(b)
+                g.Clear(colour)
+            End Using
+            b.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
     <Fact>
     Public Sub EntrarMenuFadesFrontPageOutAndShowsTheMainWindow()
         Dim front = StartFront()
@@ -24,4 +49,77 @@ Public Class FrontPageTests
                    front.Show()
                End Sub)
     End Sub
+
+    ''' <summary>J2: the scroller runs from load, PauseMsg stops it with the promo timer, StartMsg starts both again.</summary>
+    <Fact>
+    Public Sub PauseAndStartTheScroller()
+        Dim front = StartFront()
+        Ui.Run(Sub()
+                   Assert.True(front.Timer5.Enabled)
+                   Assert.Equal(1800000, front.Timer6.Interval)
+                   Dim left = front.RollingText.Left
+                   Raise(front.Timer5, "OnTick", EventArgs.Empty)
+                   Assert.Equal(left - 5, front.RollingText.Left)
+                   Raise(front.PauseMsg, "OnClick", EventArgs.Empty)
+                   Assert.False(front.Timer5.Enabled Or front.Timer6.Enabled)
+                   front.StartMsg.PerformClick()
+                   Assert.True(front.Timer5.Enabled And front.Timer6.Enabled)
+               End Sub)
+    End Sub
+
+    ''' <summary>J4: a dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search; Help writes the guide.</summary>
+    <Fact>
+    Public Sub DropPromoSearchAndHelp()
+        Dim front = StartFront()
+        Dim blue = Picture(Drawing.Color.Blue), red = Picture(Drawing.Color.Red)
+        Ui.Run(Sub()
+                   Drop(front.CreatePictureBox1, blue)
+                   Assert.NotEqual(DragDropEffects.None, Drop(front.FrontLeftPic, red))
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() front.FrontLeftPic.Image IsNot Nothing AndAlso DirectCast(front.FrontLeftPic.Image, Drawing.Bitmap).GetPixel(5, 5).ToArgb() = Drawing.Color.Red.ToArgb(), 5000))
+        Ui.Run(Sub()
+                   front.FrontPageTxt1.Text = "music news"
+                   front.ToolStripMenuItem1.PerformClick()
+                   Assert.Equal("music news", DordaRix.My.MyProject.Forms.CreatePic5.CurrentWebPageDisp.Text)
+                   Assert.True(DordaRix.My.MyProject.Forms.CreatePic5.RBTextSearch.Checked)
+               End Sub)
+        File.Delete("C:\CmFiles\ClicUsersGuide.pdf")
+        Dialogs.Answer(Sub() Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
+        Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
+    End Sub
 End Class
+
+''' <summary>Answers the message boxes a handler opens, as a user would, and hands back their texts.</summary>
+Public Module Dialogs
+    Public Function Answer(action As Action, result As DialogResult) As Collections.Generic.List(Of String)
+        Dim texts As New Collections.Generic.List(Of String)
+        Dim done As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
+        Ui.Get(Function() DordaRix.My.MyProject.Forms.CreatePic5).BeginInvoke(Sub()
+                                                                                  Try
+                                                                                      action()
+                                                                                  Catch ex As Exception
+                                                                                      failure = ex
+                                                                                  End Try
+                                                                                  done.Set()
+                                                                              End Sub)
+        Dim until = DateTime.Now.AddSeconds(30)
+        While Not done.WaitOne(100) AndAlso DateTime.Now < until
+            Ui.Run(Sub()
+                       Dim open As New Collections.Generic.List(Of Form)
+                       For Each f As Form In Application.OpenForms
+                           open.Add(f)
+                       Next
+                       For Each f As Form In open
+                           If f.GetType().Name = "MessageBoxForm" Then
+                               Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                               texts.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                               f.DialogResult = result
+                           End If
+                       Next
+                   End Sub)
+        End While
+        If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
+        Return texts
+    End Function
+End Module
