@@ -548,7 +548,7 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Opens CreateText14 only for a signed-in user; otherwise offers to open the sign-in form.
     ''' </summary>
-    Private Sub ClicToSellSomethingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClicToSellSomethingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClicToSellSomethingToolStripMenuItem.Click
         Try
             ' Signed-in means both User and Password are read-only; if either is editable the user
             ' counts as signed out.

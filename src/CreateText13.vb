@@ -287,7 +287,7 @@ Public Class CreateText13
         End Try
     End Sub
 
-    Private Sub Panel3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel3.DragDrop
+    Private Sub Panel3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel3.DragEnter
         Try
             BorderPictureBox3.Visible = True
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
@@ -296,7 +296,7 @@ Public Class CreateText13
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Panel3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel3.DragEnter
+    Private Sub Panel3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel3.DragDrop
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
 
@@ -310,7 +310,7 @@ Public Class CreateText13
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Panel4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel4.DragDrop
+    Private Sub Panel4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel4.DragEnter
         Try
             BorderPictureBox4.Visible = True
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
@@ -319,7 +319,7 @@ Public Class CreateText13
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Panel4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel4.DragEnter
+    Private Sub Panel4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Panel4.DragDrop
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
 
