@@ -83,4 +83,24 @@ Partial Public Class CreatePic5
     Private Sub Timer29_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer29.Tick
 
     End Sub
+
+    ''' <summary>
+    ''' The Scenario Options menu, named for the frames, opens the frames readout (coordinates).
+    ''' </summary>
+    Private Sub FrameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameToolStripMenuItem.Click
+        Try
+            coordinates.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' "CHOOSE A WEB LINK" opens the e-mail form (LinkSender) that sends a link or adds a news link.
+    ''' </summary>
+    Private Sub CategoryLbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryLbl.Click
+        Try
+            LinkSender.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

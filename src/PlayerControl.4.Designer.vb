@@ -122,6 +122,7 @@ Partial Class PlayerControl
         'GroupBox25
         '
         GroupBox25.Controls.Add(Me.PiclistboxLbQtyn)
+        GroupBox25.Controls.Add(Me.Label1)
         GroupBox25.ForeColor = System.Drawing.Color.White
         GroupBox25.Location = New System.Drawing.Point(486, 430)
         GroupBox25.Name = "GroupBox25"
@@ -139,9 +140,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyn.TabIndex = 102
         Me.PiclistboxLbQtyn.Text = "0"
         '
+        'Label1
+        '
+        Me.Label1.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(6, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(13, 13)
+        Me.Label1.TabIndex = 102
+        Me.Label1.Text = "0"
+        '
         'GroupBox26
         '
         GroupBox26.Controls.Add(Me.PiclistboxLbQtym)
+        GroupBox26.Controls.Add(Me.Label3)
         GroupBox26.ForeColor = System.Drawing.Color.White
         GroupBox26.Location = New System.Drawing.Point(390, 430)
         GroupBox26.Name = "GroupBox26"
@@ -159,9 +171,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtym.TabIndex = 102
         Me.PiclistboxLbQtym.Text = "0"
         '
+        'Label3
+        '
+        Me.Label3.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(6, 15)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(13, 13)
+        Me.Label3.TabIndex = 102
+        Me.Label3.Text = "0"
+        '
         'GroupBox27
         '
         GroupBox27.Controls.Add(Me.PiclistboxLbQtyq)
+        GroupBox27.Controls.Add(Me.Label4)
         GroupBox27.ForeColor = System.Drawing.Color.White
         GroupBox27.Location = New System.Drawing.Point(777, 430)
         GroupBox27.Name = "GroupBox27"
@@ -179,9 +202,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyq.TabIndex = 102
         Me.PiclistboxLbQtyq.Text = "0"
         '
+        'Label4
+        '
+        Me.Label4.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(6, 15)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(13, 13)
+        Me.Label4.TabIndex = 102
+        Me.Label4.Text = "0"
+        '
         'GroupBox28
         '
         GroupBox28.Controls.Add(Me.PiclistboxLbQtyl)
+        GroupBox28.Controls.Add(Me.Label5)
         GroupBox28.ForeColor = System.Drawing.Color.White
         GroupBox28.Location = New System.Drawing.Point(297, 430)
         GroupBox28.Name = "GroupBox28"
@@ -199,9 +233,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyl.TabIndex = 102
         Me.PiclistboxLbQtyl.Text = "0"
         '
+        'Label5
+        '
+        Me.Label5.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(6, 15)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(13, 13)
+        Me.Label5.TabIndex = 102
+        Me.Label5.Text = "0"
+        '
         'GroupBox29
         '
         GroupBox29.Controls.Add(Me.PiclistboxLbQtyp)
+        GroupBox29.Controls.Add(Me.Label6)
         GroupBox29.ForeColor = System.Drawing.Color.White
         GroupBox29.Location = New System.Drawing.Point(678, 430)
         GroupBox29.Name = "GroupBox29"
@@ -219,9 +264,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyp.TabIndex = 102
         Me.PiclistboxLbQtyp.Text = "0"
         '
+        'Label6
+        '
+        Me.Label6.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(6, 15)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(13, 13)
+        Me.Label6.TabIndex = 102
+        Me.Label6.Text = "0"
+        '
         'GroupBox30
         '
         GroupBox30.Controls.Add(Me.PiclistboxLbQtyk)
+        GroupBox30.Controls.Add(Me.Label7)
         GroupBox30.ForeColor = System.Drawing.Color.White
         GroupBox30.Location = New System.Drawing.Point(198, 430)
         GroupBox30.Name = "GroupBox30"
@@ -239,9 +295,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyk.TabIndex = 102
         Me.PiclistboxLbQtyk.Text = "0"
         '
+        'Label7
+        '
+        Me.Label7.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(6, 15)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(13, 13)
+        Me.Label7.TabIndex = 102
+        Me.Label7.Text = "0"
+        '
         'GroupBox31
         '
         GroupBox31.Controls.Add(Me.PiclistboxLbQtyo)
+        GroupBox31.Controls.Add(Me.Label8)
         GroupBox31.ForeColor = System.Drawing.Color.White
         GroupBox31.Location = New System.Drawing.Point(582, 430)
         GroupBox31.Name = "GroupBox31"
@@ -259,9 +326,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyo.TabIndex = 102
         Me.PiclistboxLbQtyo.Text = "0"
         '
+        'Label8
+        '
+        Me.Label8.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(6, 15)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(13, 13)
+        Me.Label8.TabIndex = 102
+        Me.Label8.Text = "0"
+        '
         'GroupBox32
         '
         GroupBox32.Controls.Add(Me.PiclistboxLbQtyj)
+        GroupBox32.Controls.Add(Me.Label9)
         GroupBox32.ForeColor = System.Drawing.Color.White
         GroupBox32.Location = New System.Drawing.Point(105, 430)
         GroupBox32.Name = "GroupBox32"
@@ -279,9 +357,20 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyj.TabIndex = 102
         Me.PiclistboxLbQtyj.Text = "0"
         '
+        'Label9
+        '
+        Me.Label9.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(6, 15)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(13, 13)
+        Me.Label9.TabIndex = 102
+        Me.Label9.Text = "0"
+        '
         'GroupBox33
         '
         Me.GroupBox33.Controls.Add(Me.PiclistboxLbQtyr)
+        Me.GroupBox33.Controls.Add(Me.Label10)
         Me.GroupBox33.ForeColor = System.Drawing.Color.White
         Me.GroupBox33.Location = New System.Drawing.Point(6, 534)
         Me.GroupBox33.Name = "GroupBox33"
@@ -298,6 +387,16 @@ Partial Class PlayerControl
         Me.PiclistboxLbQtyr.Size = New System.Drawing.Size(13, 13)
         Me.PiclistboxLbQtyr.TabIndex = 102
         Me.PiclistboxLbQtyr.Text = "0"
+        '
+        'Label10
+        '
+        Me.Label10.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(6, 11)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(13, 13)
+        Me.Label10.TabIndex = 102
+        Me.Label10.Text = "0"
         '
         'GroupBox34
         '

@@ -438,4 +438,13 @@ Partial Public Class coordinates
     End Sub
 
     
+    ''' <summary>
+    ''' The "16" row of the text frames shows where CreateText16 stands; a click opens that frame.
+    ''' </summary>
+    Private Sub Label201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label201.Click
+        Try
+            CreateText16.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

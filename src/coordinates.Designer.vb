@@ -1063,8 +1063,8 @@ Partial Class coordinates
     End Sub
 
     ''' <summary>
-    ''' Creates every control of the form, runs the designer parts that set them up, and places
-    ''' the controls that no part places on the form itself.
+    ''' Creates every control of the form, runs the designer parts that set them up, and sets up
+    ''' and places the controls that no part places: the text frames group GroupBox4 and its rows.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -1737,122 +1737,303 @@ Partial Class coordinates
         InitializeComponentPart9()
         InitializeComponentPart10()
         '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.POy16)
+        Me.GroupBox4.Controls.Add(Me.POy15)
+        Me.GroupBox4.Controls.Add(Me.POy14)
+        Me.GroupBox4.Controls.Add(Me.POy13)
+        Me.GroupBox4.Controls.Add(Me.POy12)
+        Me.GroupBox4.Controls.Add(Me.POy11)
+        Me.GroupBox4.Controls.Add(Me.POy10)
+        Me.GroupBox4.Controls.Add(Me.POy9)
+        Me.GroupBox4.Controls.Add(Me.POx16)
+        Me.GroupBox4.Controls.Add(Me.POx15)
+        Me.GroupBox4.Controls.Add(Me.POx14)
+        Me.GroupBox4.Controls.Add(Me.POx13)
+        Me.GroupBox4.Controls.Add(Me.POx12)
+        Me.GroupBox4.Controls.Add(Me.POx11)
+        Me.GroupBox4.Controls.Add(Me.POx10)
+        Me.GroupBox4.Controls.Add(Me.POx9)
+        Me.GroupBox4.Controls.Add(Me.POsy16)
+        Me.GroupBox4.Controls.Add(Me.POsy15)
+        Me.GroupBox4.Controls.Add(Me.POsy14)
+        Me.GroupBox4.Controls.Add(Me.POsy13)
+        Me.GroupBox4.Controls.Add(Me.POsy12)
+        Me.GroupBox4.Controls.Add(Me.POsy11)
+        Me.GroupBox4.Controls.Add(Me.POsy10)
+        Me.GroupBox4.Controls.Add(Me.POsy9)
+        Me.GroupBox4.Controls.Add(Me.POsx16)
+        Me.GroupBox4.Controls.Add(Me.POsx15)
+        Me.GroupBox4.Controls.Add(Me.POsx14)
+        Me.GroupBox4.Controls.Add(Me.POsx13)
+        Me.GroupBox4.Controls.Add(Me.POsx12)
+        Me.GroupBox4.Controls.Add(Me.POsx11)
+        Me.GroupBox4.Controls.Add(Me.POsx10)
+        Me.GroupBox4.Controls.Add(Me.POsx9)
+        Me.GroupBox4.Controls.Add(Me.Label297)
+        Me.GroupBox4.Controls.Add(Me.Label128)
+        Me.GroupBox4.Controls.Add(Me.Label129)
+        Me.GroupBox4.Controls.Add(Me.Label132)
+        Me.GroupBox4.Controls.Add(Me.Label133)
+        Me.GroupBox4.Controls.Add(Me.Label136)
+        Me.GroupBox4.Controls.Add(Me.Label137)
+        Me.GroupBox4.Controls.Add(Me.Label140)
+        Me.GroupBox4.Controls.Add(Me.Label141)
+        Me.GroupBox4.Controls.Add(Me.Label144)
+        Me.GroupBox4.Controls.Add(Me.Label145)
+        Me.GroupBox4.Controls.Add(Me.Label148)
+        Me.GroupBox4.Controls.Add(Me.Label149)
+        Me.GroupBox4.Controls.Add(Me.Label152)
+        Me.GroupBox4.Controls.Add(Me.Label153)
+        Me.GroupBox4.Controls.Add(Me.Label156)
+        Me.GroupBox4.Controls.Add(Me.Label157)
+        Me.GroupBox4.Controls.Add(Me.Label160)
+        Me.GroupBox4.Controls.Add(Me.Label161)
+        Me.GroupBox4.Controls.Add(Me.Label164)
+        Me.GroupBox4.Controls.Add(Me.Label165)
+        Me.GroupBox4.Controls.Add(Me.Label168)
+        Me.GroupBox4.Controls.Add(Me.Label169)
+        Me.GroupBox4.Controls.Add(Me.Label172)
+        Me.GroupBox4.Controls.Add(Me.Label173)
+        Me.GroupBox4.Controls.Add(Me.Label176)
+        Me.GroupBox4.Controls.Add(Me.Label177)
+        Me.GroupBox4.Controls.Add(Me.Label180)
+        Me.GroupBox4.Controls.Add(Me.Label181)
+        Me.GroupBox4.Controls.Add(Me.Label184)
+        Me.GroupBox4.Controls.Add(Me.Label185)
+        Me.GroupBox4.Controls.Add(Me.Label188)
+        Me.GroupBox4.Controls.Add(Me.Label189)
+        Me.GroupBox4.Controls.Add(Me.Label126)
+        Me.GroupBox4.Controls.Add(Me.Label127)
+        Me.GroupBox4.Controls.Add(Me.Label130)
+        Me.GroupBox4.Controls.Add(Me.Label131)
+        Me.GroupBox4.Controls.Add(Me.Label134)
+        Me.GroupBox4.Controls.Add(Me.Label135)
+        Me.GroupBox4.Controls.Add(Me.Label138)
+        Me.GroupBox4.Controls.Add(Me.Label139)
+        Me.GroupBox4.Controls.Add(Me.Label142)
+        Me.GroupBox4.Controls.Add(Me.Label143)
+        Me.GroupBox4.Controls.Add(Me.Label146)
+        Me.GroupBox4.Controls.Add(Me.Label147)
+        Me.GroupBox4.Controls.Add(Me.Label150)
+        Me.GroupBox4.Controls.Add(Me.Label151)
+        Me.GroupBox4.Controls.Add(Me.Label154)
+        Me.GroupBox4.Controls.Add(Me.Label155)
+        Me.GroupBox4.Controls.Add(Me.Label158)
+        Me.GroupBox4.Controls.Add(Me.Label159)
+        Me.GroupBox4.Controls.Add(Me.Label162)
+        Me.GroupBox4.Controls.Add(Me.Label163)
+        Me.GroupBox4.Controls.Add(Me.Label166)
+        Me.GroupBox4.Controls.Add(Me.Label167)
+        Me.GroupBox4.Controls.Add(Me.Label170)
+        Me.GroupBox4.Controls.Add(Me.Label171)
+        Me.GroupBox4.Controls.Add(Me.Label174)
+        Me.GroupBox4.Controls.Add(Me.Label175)
+        Me.GroupBox4.Controls.Add(Me.Label178)
+        Me.GroupBox4.Controls.Add(Me.Label179)
+        Me.GroupBox4.Controls.Add(Me.Label182)
+        Me.GroupBox4.Controls.Add(Me.Label201)
+        Me.GroupBox4.Controls.Add(Me.Label202)
+        Me.GroupBox4.Controls.Add(Me.Label203)
+        Me.GroupBox4.Controls.Add(Me.Label204)
+        Me.GroupBox4.Controls.Add(Me.Label205)
+        Me.GroupBox4.Controls.Add(Me.Label206)
+        Me.GroupBox4.Controls.Add(Me.Label207)
+        Me.GroupBox4.Controls.Add(Me.Label208)
+        Me.GroupBox4.Controls.Add(Me.Label219)
+        Me.GroupBox4.Controls.Add(Me.Label220)
+        Me.GroupBox4.Controls.Add(Me.Label221)
+        Me.GroupBox4.Controls.Add(Me.Label222)
+        Me.GroupBox4.Controls.Add(Me.Label223)
+        Me.GroupBox4.Controls.Add(Me.Label224)
+        Me.GroupBox4.Controls.Add(Me.Label225)
+        Me.GroupBox4.Controls.Add(Me.Label226)
+        Me.GroupBox4.Location = New System.Drawing.Point(10, 399)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(649, 193)
+        Me.GroupBox4.TabIndex = 2084
+        Me.GroupBox4.TabStop = False
+        '
+        'Label297
+        '
+        Me.Label297.AutoSize = True
+        Me.Label297.BackColor = System.Drawing.Color.Transparent
+        Me.Label297.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label297.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label297.ForeColor = System.Drawing.Color.White
+        Me.Label297.Location = New System.Drawing.Point(6, 77)
+        Me.Label297.Name = "Label297"
+        Me.Label297.Size = New System.Drawing.Size(101, 41)
+        Me.Label297.TabIndex = 1972
+        Me.Label297.Text = "Pop Out " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Text Frames 1 - 16" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Locations"
+        '
+        'Label182
+        '
+        Me.Label182.AutoSize = True
+        Me.Label182.BackColor = System.Drawing.Color.Transparent
+        Me.Label182.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label182.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label182.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label182.ForeColor = System.Drawing.Color.White
+        Me.Label182.Location = New System.Drawing.Point(274, 52)
+        '
+        'Label184
+        '
+        Me.Label184.AutoSize = True
+        Me.Label184.BackColor = System.Drawing.Color.Black
+        Me.Label184.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label184.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label184.ForeColor = System.Drawing.Color.White
+        Me.Label184.Location = New System.Drawing.Point(177, 50)
+        Me.Label184.Name = "Label184"
+        Me.Label184.Size = New System.Drawing.Size(41, 19)
+        Me.Label184.TabIndex = 1807
+        Me.Label184.Text = "- - - -"
+        '
+        'Label185
+        '
+        Me.Label185.AutoSize = True
+        Me.Label185.BackColor = System.Drawing.Color.Black
+        Me.Label185.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label185.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label185.ForeColor = System.Drawing.Color.White
+        Me.Label185.Location = New System.Drawing.Point(293, 50)
+        Me.Label185.Name = "Label185"
+        Me.Label185.Size = New System.Drawing.Size(41, 19)
+        Me.Label185.TabIndex = 1808
+        Me.Label185.Text = "- - - -"
+        '
+        'Label188
+        '
+        Me.Label188.AutoSize = True
+        Me.Label188.BackColor = System.Drawing.Color.Black
+        Me.Label188.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label188.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label188.ForeColor = System.Drawing.Color.White
+        Me.Label188.Location = New System.Drawing.Point(177, 31)
+        Me.Label188.Name = "Label188"
+        Me.Label188.Size = New System.Drawing.Size(41, 19)
+        Me.Label188.TabIndex = 1809
+        Me.Label188.Text = "- - - -"
+        '
+        'Label189
+        '
+        Me.Label189.AutoSize = True
+        Me.Label189.BackColor = System.Drawing.Color.Black
+        Me.Label189.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label189.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label189.ForeColor = System.Drawing.Color.White
+        Me.Label189.Location = New System.Drawing.Point(293, 31)
+        Me.Label189.Name = "Label189"
+        Me.Label189.Size = New System.Drawing.Size(41, 19)
+        Me.Label189.TabIndex = 1810
+        Me.Label189.Text = "- - - -"
+        '
+        'POsy10
+        '
+        Me.POsy10.BackColor = System.Drawing.Color.DimGray
+        Me.POsy10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy10.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy10.ForeColor = System.Drawing.Color.Black
+        Me.POsy10.Location = New System.Drawing.Point(602, 52)
+        Me.POsy10.MaxLength = 4
+        Me.POsy10.Name = "POsy10"
+        Me.POsy10.Size = New System.Drawing.Size(37, 18)
+        Me.POsy10.TabIndex = 2124
+        Me.POsy10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy10.Visible = False
+        '
+        'POsy11
+        '
+        Me.POsy11.BackColor = System.Drawing.Color.DimGray
+        Me.POsy11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy11.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy11.ForeColor = System.Drawing.Color.Black
+        Me.POsy11.Location = New System.Drawing.Point(602, 71)
+        Me.POsy11.MaxLength = 4
+        Me.POsy11.Name = "POsy11"
+        Me.POsy11.Size = New System.Drawing.Size(37, 18)
+        Me.POsy11.TabIndex = 2125
+        Me.POsy11.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy11.Visible = False
+        '
+        'POsy12
+        '
+        Me.POsy12.BackColor = System.Drawing.Color.DimGray
+        Me.POsy12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy12.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy12.ForeColor = System.Drawing.Color.Black
+        Me.POsy12.Location = New System.Drawing.Point(602, 90)
+        Me.POsy12.MaxLength = 4
+        Me.POsy12.Name = "POsy12"
+        Me.POsy12.Size = New System.Drawing.Size(37, 18)
+        Me.POsy12.TabIndex = 2126
+        Me.POsy12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy12.Visible = False
+        '
+        'POsy13
+        '
+        Me.POsy13.BackColor = System.Drawing.Color.DimGray
+        Me.POsy13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy13.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy13.ForeColor = System.Drawing.Color.Black
+        Me.POsy13.Location = New System.Drawing.Point(602, 109)
+        Me.POsy13.MaxLength = 4
+        Me.POsy13.Name = "POsy13"
+        Me.POsy13.Size = New System.Drawing.Size(37, 18)
+        Me.POsy13.TabIndex = 2127
+        Me.POsy13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy13.Visible = False
+        '
+        'POsy14
+        '
+        Me.POsy14.BackColor = System.Drawing.Color.DimGray
+        Me.POsy14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy14.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy14.ForeColor = System.Drawing.Color.Black
+        Me.POsy14.Location = New System.Drawing.Point(602, 128)
+        Me.POsy14.MaxLength = 4
+        Me.POsy14.Name = "POsy14"
+        Me.POsy14.Size = New System.Drawing.Size(37, 18)
+        Me.POsy14.TabIndex = 2128
+        Me.POsy14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy14.Visible = False
+        '
+        'POsy15
+        '
+        Me.POsy15.BackColor = System.Drawing.Color.DimGray
+        Me.POsy15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy15.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy15.ForeColor = System.Drawing.Color.Black
+        Me.POsy15.Location = New System.Drawing.Point(602, 147)
+        Me.POsy15.MaxLength = 4
+        Me.POsy15.Name = "POsy15"
+        Me.POsy15.Size = New System.Drawing.Size(37, 18)
+        Me.POsy15.TabIndex = 2129
+        Me.POsy15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy15.Visible = False
+        '
+        'POsy16
+        '
+        Me.POsy16.BackColor = System.Drawing.Color.DimGray
+        Me.POsy16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.POsy16.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.POsy16.ForeColor = System.Drawing.Color.Black
+        Me.POsy16.Location = New System.Drawing.Point(602, 166)
+        Me.POsy16.MaxLength = 4
+        Me.POsy16.Name = "POsy16"
+        Me.POsy16.Size = New System.Drawing.Size(37, 18)
+        Me.POsy16.TabIndex = 2130
+        Me.POsy16.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.POsy16.Visible = False
+        '
         'coordinates
         '
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.POy16)
-        Me.Controls.Add(Me.POy15)
-        Me.Controls.Add(Me.POy14)
-        Me.Controls.Add(Me.POy13)
-        Me.Controls.Add(Me.POy12)
-        Me.Controls.Add(Me.POy11)
-        Me.Controls.Add(Me.POy10)
-        Me.Controls.Add(Me.POy9)
-        Me.Controls.Add(Me.POx16)
-        Me.Controls.Add(Me.POx15)
-        Me.Controls.Add(Me.POx14)
-        Me.Controls.Add(Me.POx13)
-        Me.Controls.Add(Me.POx12)
-        Me.Controls.Add(Me.POx11)
-        Me.Controls.Add(Me.POx10)
-        Me.Controls.Add(Me.POx9)
-        Me.Controls.Add(Me.POsy16)
-        Me.Controls.Add(Me.POsy15)
-        Me.Controls.Add(Me.POsy14)
-        Me.Controls.Add(Me.POsy13)
-        Me.Controls.Add(Me.POsy12)
-        Me.Controls.Add(Me.POsy11)
-        Me.Controls.Add(Me.POsy10)
-        Me.Controls.Add(Me.POsy9)
-        Me.Controls.Add(Me.POsx16)
-        Me.Controls.Add(Me.POsx15)
-        Me.Controls.Add(Me.POsx14)
-        Me.Controls.Add(Me.POsx13)
-        Me.Controls.Add(Me.POsx12)
-        Me.Controls.Add(Me.POsx11)
-        Me.Controls.Add(Me.POsx10)
-        Me.Controls.Add(Me.POsx9)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.Label297)
-        Me.Controls.Add(Me.Label128)
-        Me.Controls.Add(Me.Label129)
-        Me.Controls.Add(Me.Label132)
-        Me.Controls.Add(Me.Label133)
-        Me.Controls.Add(Me.Label136)
-        Me.Controls.Add(Me.Label137)
-        Me.Controls.Add(Me.Label140)
-        Me.Controls.Add(Me.Label141)
-        Me.Controls.Add(Me.Label144)
-        Me.Controls.Add(Me.Label145)
-        Me.Controls.Add(Me.Label148)
-        Me.Controls.Add(Me.Label149)
-        Me.Controls.Add(Me.Label152)
-        Me.Controls.Add(Me.Label153)
-        Me.Controls.Add(Me.Label156)
-        Me.Controls.Add(Me.Label157)
-        Me.Controls.Add(Me.Label160)
-        Me.Controls.Add(Me.Label161)
-        Me.Controls.Add(Me.Label164)
-        Me.Controls.Add(Me.Label165)
-        Me.Controls.Add(Me.Label168)
-        Me.Controls.Add(Me.Label169)
-        Me.Controls.Add(Me.Label172)
-        Me.Controls.Add(Me.Label173)
-        Me.Controls.Add(Me.Label176)
-        Me.Controls.Add(Me.Label177)
-        Me.Controls.Add(Me.Label180)
-        Me.Controls.Add(Me.Label181)
-        Me.Controls.Add(Me.Label184)
-        Me.Controls.Add(Me.Label185)
-        Me.Controls.Add(Me.Label188)
-        Me.Controls.Add(Me.Label189)
-        Me.Controls.Add(Me.Label126)
-        Me.Controls.Add(Me.Label127)
-        Me.Controls.Add(Me.Label130)
-        Me.Controls.Add(Me.Label131)
-        Me.Controls.Add(Me.Label134)
-        Me.Controls.Add(Me.Label135)
-        Me.Controls.Add(Me.Label138)
-        Me.Controls.Add(Me.Label139)
-        Me.Controls.Add(Me.Label142)
-        Me.Controls.Add(Me.Label143)
-        Me.Controls.Add(Me.Label146)
-        Me.Controls.Add(Me.Label147)
-        Me.Controls.Add(Me.Label150)
-        Me.Controls.Add(Me.Label151)
-        Me.Controls.Add(Me.Label154)
-        Me.Controls.Add(Me.Label155)
-        Me.Controls.Add(Me.Label158)
-        Me.Controls.Add(Me.Label159)
-        Me.Controls.Add(Me.Label162)
-        Me.Controls.Add(Me.Label163)
-        Me.Controls.Add(Me.Label166)
-        Me.Controls.Add(Me.Label167)
-        Me.Controls.Add(Me.Label170)
-        Me.Controls.Add(Me.Label171)
-        Me.Controls.Add(Me.Label174)
-        Me.Controls.Add(Me.Label175)
-        Me.Controls.Add(Me.Label178)
-        Me.Controls.Add(Me.Label179)
-        Me.Controls.Add(Me.Label182)
-        Me.Controls.Add(Me.Label201)
-        Me.Controls.Add(Me.Label202)
-        Me.Controls.Add(Me.Label203)
-        Me.Controls.Add(Me.Label204)
-        Me.Controls.Add(Me.Label205)
-        Me.Controls.Add(Me.Label206)
-        Me.Controls.Add(Me.Label207)
-        Me.Controls.Add(Me.Label208)
-        Me.Controls.Add(Me.Label219)
-        Me.Controls.Add(Me.Label220)
-        Me.Controls.Add(Me.Label221)
-        Me.Controls.Add(Me.Label222)
-        Me.Controls.Add(Me.Label223)
-        Me.Controls.Add(Me.Label224)
-        Me.Controls.Add(Me.Label225)
-        Me.Controls.Add(Me.Label226)
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

@@ -1,0 +1,145 @@
+''' <summary>
+''' J27 collage sender (PlayerControl), J28 text links (CreateText1-8), J29 frames readout
+''' (coordinates) and J20 e-mail form (LinkSender), through the program's own handlers.
+''' </summary>
+Public Class CollageSenderTests
+    Private Shared ReadOnly Property Forms As DordaRix.My.MyProject.MyForms
+        Get
+            Return DordaRix.My.MyProject.Forms
+        End Get
+    End Property
+    Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+
+    ''' <summary>Raises a protected On... method of a control or component, as the control itself does.</summary>
+    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, Flags, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action on the UI thread while a timer there closes each message box it opens,
+    ''' and hands back the texts of the boxes it closed.
+    ''' </summary>
+    Private Shared Function RunClosingMessages(action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Ui.Run(Sub()
+                   Dim t As New Windows.Forms.Timer With {.Interval = 200}
+                   AddHandler t.Tick, Sub()
+                                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                              If f.GetType().Name.Contains("MessageBox") Then
+                                                  texts.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " &
+                                                            CStr(If(f.GetType().GetField("msgbox_text", Flags)?.GetValue(f), "")))
+                                                  f.Close()
+                                              End If
+                                          Next
+                                      End Sub
+                   t.Start()
+                   Try
+                       action()
+                   Finally
+                       t.Stop()
+                   End Try
+               End Sub)
+        Return texts
+    End Function
+
+    <Fact>
+    Public Sub DroppedFileReachesTextLinksAndListOneIsSavedToTxt()
+        Dim dropped = Path.GetFullPath("sender-song.mp3")
+        Dim saved = Path.Combine(Path.GetTempPath(), "dordarix-list1.txt")
+        File.Delete(saved)
+        Ui.Run(Sub()
+                   Dim pc = Forms.PlayerControl
+                   pc.ClearSelecFiles.PerformClick()
+                   Dim data As New DataObject(DataFormats.FileDrop, New String() {dropped})
+                   Raise(pc.SenderListBox, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+                   Assert.Equal("1", pc.PiclistboxLbQty1.Text)
+                   Assert.Equal(dropped, pc.SenderGroupBoxG.SelectedItem)
+               End Sub)
+        ' clic() writes the selection of a randomly picked list into one of CreateText1-8; lists
+        ' 1 to 10 hold the dropped file, the others are empty.
+        Dim texts = Function() {Forms.CreateText1.Text1.Text, Forms.CreateText2.Text1.Text, Forms.CreateText3.Text1.Text,
+                                Forms.CreateText4.Text1.Text, Forms.CreateText5.Text1.Text, Forms.CreateText6.Text1.Text,
+                                Forms.CreateText7.Text1.Text, Forms.CreateText8.Text1.Text}
+        Assert.True(Ui.WaitFor(Function()
+                                   Forms.PlayerControl.clic()
+                                   Return texts().Contains(dropped)
+                               End Function, 5000))
+
+        Dim boxes = RunClosingMessages(Sub()
+                                           Dim dialog = Forms.PlayerControl.SaveFileDialog1
+                                           dialog.FileName = saved
+                                           Raise(dialog, "OnFileOk", New ComponentModel.CancelEventArgs())
+                                       End Sub)
+        Assert.Equal({dropped}, File.ReadAllLines(saved))
+        Assert.Single(boxes)
+    End Sub
+
+    <Fact>
+    Public Sub GoogleItHandsTheSearchUrlToTheBrowser()
+        ' Mono looks a URL up on PATH as a program before it turns to a browser opener, so a
+        ' recording program at the expected URL's path catches what the handler hands on.
+        Dim url = "http://www.google.com/search?h1=en&q=dorda%20rix&aq=f&oq="
+        Dim bin = Path.Combine(Path.GetTempPath(), "dordarix-bin")
+        Dim log = Path.Combine(bin, "urls.log")
+        Dim recorder = Path.Combine(bin, "http:", "www.google.com", "search?h1=en&q=dorda%20rix&aq=f&oq=")
+        Directory.CreateDirectory(Path.GetDirectoryName(recorder))
+        File.Delete(log)
+        File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$0"" >> """ & log & """" & vbLf)
+        Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Ui.Run(Sub()
+                   Forms.CreateText1.Text1.Text = "dorda rix"
+                   Forms.CreateText1.GoogleSearchToolStripMenuItem.PerformClick()
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() File.Exists(log), 5000))
+        Assert.Equal(Path.Combine(bin, url), File.ReadAllLines(log).Single())
+    End Sub
+
+    <Fact>
+    Public Sub ScenarioOptionsOpensFramesReadoutWhosePlayButtonWritesPlacesAndSizes()
+        Ui.Run(Sub()
+                   Forms.CreatePic5.FrameToolStripMenuItem.PerformClick()
+                   Dim co = Forms.coordinates
+                   Assert.True(co.Visible)
+                   Forms.CreateText1.Location = New Drawing.Point(123, 45)
+                   co.srtMfuncTimer.PerformClick()
+               End Sub)
+        Dim pic = Forms.CreatePic5
+        Assert.True(Ui.WaitFor(Function() Forms.coordinates.MfuncXLb.Text = CStr(pic.Width), 3000))
+        Ui.Run(Sub()
+                   Dim co = Forms.coordinates
+                   Assert.Equal(CStr(pic.Height), co.MfuncYlb.Text)
+                   Assert.Equal(CStr(pic.Location.X), co.Label7.Text)
+                   Assert.Equal("123", co.Label188.Text)
+                   Assert.Equal("45", co.Label189.Text)
+                   co.stopMfuctimer.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmailFormAddsAndResetsNewsLinksAndTriesTheMailServer()
+        Dim boxes = RunClosingMessages(Sub()
+                                           Raise(Forms.CreatePic5.CategoryLbl, "OnClick", EventArgs.Empty)
+                                           Dim ls = Forms.LinkSender
+                                           Assert.True(ls.Visible)
+                                           ' The news link controls are hidden by the designer: their clicks are raised.
+                                           ls.anadirUnEnlace.Text = "news.example/today"
+                                           Raise(ls.anadirEnlace, "OnClick", EventArgs.Empty)
+                                           Dim news = Forms.PlayerControl.SenderGroupBoxF
+                                           Assert.Equal("news.example/today", news.Items(news.Items.Count - 1))
+                                           Assert.Equal(CStr(news.Items.Count), Forms.PlayerControl.PiclistboxLbQtyf.Text)
+                                           Raise(ls.ClearAddedLinks, "OnClick", EventArgs.Empty)
+                                           Assert.Equal(19, news.Items.Count)
+                                           Assert.Equal("news.yahoo.com", news.Items(0))
+                                           ' Without message and attachment nothing is sent.
+                                           ls.Button2.PerformClick()
+                                           ls.txtMsg.Text = "Link: news.example/today"
+                                           ls.Button2.PerformClick()
+                                       End Sub)
+        Assert.Equal(4, boxes.Count)
+        Assert.Contains("Add a Message or Attachment", boxes(2))
+        ' The send reaches SmtpClient.Send: with no mail server here it ends in the busy message,
+        ' with the mail stand-in running the progress timer starts.
+        Assert.True(boxes(3).Contains("Server is Busy") OrElse Ui.Get(Function() Forms.LinkSender.Timer1.Enabled))
+    End Sub
+End Class
