@@ -2028,6 +2028,13 @@ Partial Class coordinates
         Me.POsy16.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.POsy16.Visible = False
         '
+        'SearchPGroupbox
+        '
+        Me.SearchPGroupbox.Name = "SearchPGroupbox"
+        Me.SearchPGroupbox.Size = New System.Drawing.Size(0, 0)
+        Me.SearchPGroupbox.TabStop = False
+        Me.SearchPGroupbox.Visible = False
+        '
         'coordinates
         '
         Me.Controls.Add(Me.GroupBox1)
