@@ -170,11 +170,11 @@ Partial Public Class frmMain
 
                 Dim NameTemplate As String = InputBox("Write a name for this Template." & vbCr & "Escribir un Nombre para esta Plantilla.", "dordaRix Templates", "")
 
-                TemplateName2.Text = NameTemplate.ToString
+                TemplateName3.Text = NameTemplate.ToString
 
             Else
 
-                TemplateName2.Text = "[.]"
+                TemplateName3.Text = "[.]"
 
             End If
 
@@ -222,11 +222,11 @@ Partial Public Class frmMain
 
                 Dim NameTemplate As String = InputBox("Write a name for this Template." & vbCr & "Escribir un Nombre para esta Plantilla.", "dordaRix Templates", "")
 
-                TemplateName2.Text = NameTemplate.ToString
+                TemplateName4.Text = NameTemplate.ToString
 
             Else
 
-                TemplateName2.Text = "[.]"
+                TemplateName4.Text = "[.]"
 
             End If
 
