@@ -1,0 +1,152 @@
+''' <summary>
+''' J24 and J25: the uMix panel (frmMain) and its caption windows. frmMain is opened directly, as a
+''' try begun behind the subscription check; every control a test uses must sit on the panel.
+''' </summary>
+Public Class FrmMainTests
+    ''' <summary>The default instances of the calling thread (the UI thread inside Ui.Run).</summary>
+    Private Shared ReadOnly Property Forms As DordaRix.My.MyProject.MyForms
+        Get
+            Return DordaRix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Runs the action while a user answers each modal dialog it opens: a question with the given
+    ''' button, any other message with OK, an input box with the typed text, a file or colour dialog
+    ''' with OK on what it holds.
+    ''' </summary>
+    Private Shared Sub Answering(button As DialogResult, typed As String, action As Action)
+        Dim user As New System.Windows.Forms.Timer() With {.Interval = 200}
+        AddHandler user.Tick, Sub()
+                                  For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                      If Not dialog.Modal Then Continue For
+                                      Dim buttons = dialog.Controls.OfType(Of Button)()
+                                      If buttons.Any(Function(b) b.Text = "Yes") Then
+                                          dialog.DialogResult = button
+                                      ElseIf buttons.Any(Function(b) b.Text = "Open") Then
+                                          buttons.First(Function(b) b.Text = "Open").PerformClick()
+                                      Else
+                                          For Each box In dialog.Controls.OfType(Of TextBox)()
+                                              box.Text = typed
+                                          Next
+                                          dialog.DialogResult = DialogResult.OK
+                                      End If
+                                  Next
+                              End Sub
+        user.Start()
+        Try
+            action()
+        Finally
+            user.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Raises a control's Click or MouseDown/MouseUp as the mouse does.</summary>
+    Private Shared Sub Raise(control As Control, onEvent As String, e As EventArgs)
+        control.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {e})
+    End Sub
+
+    Private Shared Function OnPanel(ParamArray controls As Control()) As Boolean
+        Return controls.All(Function(c) c.FindForm() Is Forms.frmMain AndAlso c.Parent IsNot Forms.frmMain)
+    End Function
+
+    <Fact>
+    Public Sub TemplateSavedToSlotThreeAndAppliedGivesBackThePlacesAndSizes()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim pic5 = Forms.CreatePic5
+                   Assert.True(OnPanel(f.SaveCreationRbtn3, f.CreationRbtn3, f.TemplateName3))
+                   pic5.WebPreviewDisplay.Dock = DockStyle.None
+                   pic5.WebPreviewDisplay.Bounds = New Rectangle(10, 20, 300, 200)
+                   pic5.cmplayer2.Dock = DockStyle.None
+                   pic5.cmplayer2.Bounds = New Rectangle(30, 40, 250, 150)
+                   ' Saved without a name: the slot's own label shows "[.]".
+                   Answering(DialogResult.No, "", Sub() Raise(f.SaveCreationRbtn3, "OnClick", EventArgs.Empty))
+                   Assert.Equal("[.]", f.TemplateName3.Text)
+                   Assert.Equal("", f.TemplateName2.Text)
+                   pic5.WebPreviewDisplay.Bounds = New Rectangle(0, 0, 50, 50)
+                   pic5.cmplayer2.Bounds = New Rectangle(5, 5, 60, 60)
+                   f.CreationRbtn3.PerformClick()
+                   Assert.Equal(New Rectangle(10, 20, 300, 200), pic5.WebPreviewDisplay.Bounds)
+                   Assert.Equal(New Rectangle(30, 40, 250, 150), pic5.cmplayer2.Bounds)
+                   Assert.False(f.CreationRbtn3.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LinkFileLinesReachTheListsTheTextLinksAndTheTickerThenClear()
+        ' 31 links: the category captions that uConnect refreshes (PlayerControl.webing) read up to
+        ' the 31st entry of each list.
+        Dim lines = Enumerable.Range(1, 31).Select(Function(i) "https://site" & i & ".example").ToArray()
+        Dim file = Path.GetTempFileName()
+        IO.File.WriteAllLines(file, {"", "  " & lines(0) & "  "}.Concat(lines.Skip(1)))
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim player = Forms.PlayerControl
+                   Assert.True(OnPanel(f.AddBodyTexts, f.ClearAlTexts))
+                   ' The category list that the start loads from the lists server.
+                   player.SenderListBox.Items.AddRange({"news.example", "media.example"})
+                   f.OpenFileDialog10.FileName = file
+                   Answering(DialogResult.Yes, "", Sub() f.AddBodyTexts.PerformClick())
+                   Assert.Equal(lines, player.TransferGroupBox.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+                   Assert.Contains(lines(30), player.ListBox15.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+                   Assert.Contains(Forms.CreateText1.Text1.Text, lines)
+                   Assert.Contains(Forms.CreateText8.Text1.Text, lines)
+                   Assert.Equal(Forms.CreateText8.Text1.Text, Forms.CreatePic5.RollingText8.Text)
+                   Assert.True(player.Timer11.Enabled)
+                   f.ClearAlTexts.PerformClick()
+                   Assert.Equal(0, player.TransferGroupBox.Items.Count)
+                   Assert.Equal(0, player.SenderGroupBoxs.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CaptionSetFromThePanelShowsOnItsWindowWithColourAndFrameAndCloses()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Assert.True(OnPanel(f.AddText2, f.ColorText2, f.StyleText2, f.TextNone2))
+                   Answering(DialogResult.Yes, "Hello uMix", Sub() f.AddText2.PerformClick())
+                   Dim caption = Forms.CreateText10
+                   Assert.True(caption.Visible)
+                   Assert.Equal("Hello uMix", caption.ScenarioText1.Text)
+                   f.ColorDialog1.Color = Color.Red
+                   Answering(DialogResult.OK, "", Sub() f.ColorText2.PerformClick())
+                   Assert.Equal(Color.Red.ToArgb(), caption.ScenarioText1.ForeColor.ToArgb())
+                   f.StyleText2.PerformClick()
+                   Assert.Equal(BorderStyle.FixedSingle, caption.ScenarioText1.BorderStyle)
+                   f.TextNone2.PerformClick()
+                   Assert.True(caption.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PaneButtonsHoldToResizeAndVolumeSliderWorkOnThePlayers()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim pic5 = Forms.CreatePic5
+                   Assert.True(OnPanel(f.RestoreAll, f.ChngVideoSz4, f.PlayerTrackBar2, f.PlayerVolume2))
+                   f.RestoreAll.PerformClick()
+                   Assert.Equal(DockStyle.Top, pic5.cmplayer2.Dock)
+                   Assert.Equal(DockStyle.Left, pic5.cmplayer4.Dock)
+                   pic5.cmplayer4.Dock = DockStyle.None
+                   pic5.cmplayer4.Size = New Size(400, 300)
+                   Raise(f.ChngVideoSz4, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+               End Sub)
+        Ui.Wait(700)
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   Raise(f.ChngVideoSz4, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                   Dim shrunk = Forms.CreatePic5.cmplayer4.Width
+                   Assert.True(shrunk < 400 AndAlso shrunk Mod 5 = 0)
+                   Assert.False(f.Timer7.Enabled)
+                   f.PlayerTrackBar2.Value = 40
+                   Raise(f.PlayerTrackBar2, "OnScroll", EventArgs.Empty)
+                   Assert.Equal("41%", f.PlayerVolume2.Text)
+                   Assert.Equal(40, Forms.CreatePic5.cmplayer2.settings.volume)
+               End Sub)
+    End Sub
+End Class
