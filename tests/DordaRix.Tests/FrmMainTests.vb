@@ -12,8 +12,8 @@ Public Class FrmMainTests
 
     ''' <summary>
     ''' Runs the action while a user answers each modal dialog it opens: a question with the given
-    ''' button, any other message with OK, an input box with the typed text, a file or colour dialog
-    ''' with OK on what it holds.
+    ''' button, any other message with OK, an input box with the typed text, a file dialog with Open on
+    ''' the file it names, a colour dialog with OK on the colour it holds.
     ''' </summary>
     Private Shared Sub Answering(button As DialogResult, typed As String, action As Action)
         Dim user As New System.Windows.Forms.Timer() With {.Interval = 200}
