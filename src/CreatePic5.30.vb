@@ -17,8 +17,8 @@ Partial Public Class CreatePic5
                         Dim WTotal As Integer
                         WTotal = PlayerControl.ChordsDJWeb.Items.Count()
                         ' Random.Next excludes its upper bound, so with 5 entries this yields 1 to
-                        ' 4 and selects index 0 to 3.
-                        PlayerControl.WebJukeRan.Text = rand.Next(1, WTotal)
+                        ' 5 and selects index 0 to 4.
+                        PlayerControl.WebJukeRan.Text = rand.Next(1, WTotal + 1)
                         PlayerControl.ChordsDJWeb.SelectedIndex = CInt(PlayerControl.WebJukeRan.Text) - 1
                     Catch
                     End Try
@@ -50,7 +50,7 @@ Partial Public Class CreatePic5
                         WTotal = ChordsDJList1.Items.Count()
                         ' The number goes through the label text and back into an integer before
                         ' it becomes a zero-based index.
-                        randomnum.Text = rand.Next(1, WTotal)
+                        randomnum.Text = rand.Next(1, WTotal + 1)
                         WRandom = randomnum.Text
                         ChordsDJList1.SelectedIndex = WRandom - 1
                         If My.Settings.SoundOff = "Yes" Then

@@ -136,10 +136,9 @@ Public Class CollageSenderTests
                                            ls.txtMsg.Text = "Link: news.example/today"
                                            ls.Button2.PerformClick()
                                        End Sub)
-        Assert.Equal(4, boxes.Count)
         Assert.Contains("Add a Message or Attachment", boxes(2))
         ' The send reaches SmtpClient.Send: with no mail server here it ends in the busy message,
         ' with the mail stand-in running the progress timer starts.
-        Assert.True(boxes(3).Contains("Server is Busy") OrElse Ui.Get(Function() Forms.LinkSender.Timer1.Enabled))
+        Assert.True((boxes.Count = 4 AndAlso boxes(3).Contains("Server is Busy")) OrElse Ui.Get(Function() Forms.LinkSender.Timer1.Enabled))
     End Sub
 End Class

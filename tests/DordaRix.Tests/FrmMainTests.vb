@@ -17,14 +17,20 @@ Public Class FrmMainTests
     ''' </summary>
     Private Shared Sub Answering(button As DialogResult, typed As String, action As Action)
         Dim user As New System.Windows.Forms.Timer() With {.Interval = 200}
+        Dim ticks As New Dictionary(Of Form, Integer)
         AddHandler user.Tick, Sub()
                                   For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                       If Not dialog.Modal Then Continue For
+                                      ticks(dialog) = If(ticks.ContainsKey(dialog), ticks(dialog), 0) + 1
                                       Dim buttons = dialog.Controls.OfType(Of Button)()
+                                      ' A box whose buttons are not made yet is answered on a later tick.
+                                      If Not buttons.Any() Then Continue For
                                       If buttons.Any(Function(b) b.Text = "Yes") Then
                                           dialog.DialogResult = button
                                       ElseIf buttons.Any(Function(b) b.Text = "Open") Then
-                                          buttons.First(Function(b) b.Text = "Open").PerformClick()
+                                          ' Mono's file dialog makes thumbnails of the pictures in its folder on
+                                          ' another thread; Open while that runs deadlocks, so wait 3 s first.
+                                          If ticks(dialog) >= 15 Then buttons.First(Function(b) b.Text = "Open").PerformClick()
                                       Else
                                           For Each box In dialog.Controls.OfType(Of TextBox)()
                                               box.Text = typed

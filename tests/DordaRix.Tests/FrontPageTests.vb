@@ -1,12 +1,9 @@
 ''' <summary>J2, J3, J4: the front page, reached from the program's start.</summary>
 Public Class FrontPageTests
-    ''' <summary>Starts the program as StartTests does and hands back FrontPage, shown again if an earlier test left it.</summary>
+    ''' <summary>Starts the program (Program.Start) and hands back FrontPage, shown again if an earlier test left it.</summary>
     Friend Shared Function StartFront() As DordaRix.FrontPage
+        Program.Start()
         Ui.Run(Sub()
-                   Dim app As New DordaRix.My.MyApplication()
-                   Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-                   GetType(DordaRix.My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-                   DordaRix.My.MyProject.Forms.CreatePic5.Show()
                    If Not DordaRix.My.MyProject.Forms.FrontPage.Visible Then DordaRix.My.MyProject.Forms.FrontPage.Show()
                End Sub)
         Return Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
@@ -27,7 +24,7 @@ Public Class FrontPageTests
     End Function
 
     Friend Shared Function Picture(colour As Drawing.Color) As String
-        Dim file = Path.Combine(Path.GetTempPath(), "dordarix-" & colour.Name & ".png")
+        Dim file = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dordarix-pictures")).FullName, colour.Name & ".png")
         Using b As New Drawing.Bitmap(40, 30)
             Using g = Drawing.Graphics.FromImage(b)
                 g.Clear(colour)
@@ -67,9 +64,9 @@ Public Class FrontPageTests
                End Sub)
     End Sub
 
-    ''' <summary>J4: a dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search; Help writes the guide.</summary>
+    ''' <summary>J4: a dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search.</summary>
     <Fact>
-    Public Sub DropPromoSearchAndHelp()
+    Public Sub DropAndPromoSearch()
         Dim front = StartFront()
         Dim blue = Picture(Drawing.Color.Blue), red = Picture(Drawing.Color.Red)
         Ui.Run(Sub()
@@ -83,8 +80,20 @@ Public Class FrontPageTests
                    Assert.Equal("music news", DordaRix.My.MyProject.Forms.CreatePic5.CurrentWebPageDisp.Text)
                    Assert.True(DordaRix.My.MyProject.Forms.CreatePic5.RBTextSearch.Checked)
                End Sub)
+    End Sub
+End Class
+
+''' <summary>
+''' J4's Help, with FrontPage alone shown: Mono's WebBrowser throws from Refresh when a message box
+''' disables a form whose browser has a window, as the main window's have once the start shows it.
+''' </summary>
+Public Class HelpTests
+    <Fact>
+    Public Sub HelpWritesTheUserGuide()
+        Dim front = Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
+        Ui.Run(Sub() front.Show())
         File.Delete("C:\CmFiles\ClicUsersGuide.pdf")
-        Dialogs.Answer(Sub() Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
+        Dialogs.Answer(Sub() FrontPageTests.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
         Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
     End Sub
 End Class
@@ -95,7 +104,7 @@ Public Module Dialogs
         Dim texts As New Collections.Generic.List(Of String)
         Dim done As New ManualResetEvent(False)
         Dim failure As Exception = Nothing
-        Ui.Get(Function() DordaRix.My.MyProject.Forms.CreatePic5).BeginInvoke(Sub()
+        Ui.BeginRun(Sub()
                                                                                   Try
                                                                                       action()
                                                                                   Catch ex As Exception

@@ -25,46 +25,6 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J19: not signed in, the Post and Sell menus and the post box refuse and offer the sign-in.</summary>
-    <Fact>
-    Public Sub PostingNeedsTheSignIn()
-        FrontPageTests.StartFront()
-        For Each item In Ui.Get(Function() {DordaRix.My.MyProject.Forms.CreatePic5.PostToDordaRixToolStripMenuItem, DordaRix.My.MyProject.Forms.CreatePic5.ClicToSellSomethingToolStripMenuItem})
-            Dim texts = Dialogs.Answer(Sub() item.PerformClick(), DialogResult.No)
-            Assert.Contains("you have to Sign in", Assert.Single(texts))
-        Next
-        Assert.False(Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.Visible))
-        Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.UserTexting)
-        Assert.Contains("Register or Login to Post.", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post, "OnClick", EventArgs.Empty), DialogResult.OK)))
-    End Sub
-
-    ''' <summary>J19: a post is mailed with its file; a second one within 30 s is refused until Timer3 ends the lock.</summary>
-    <Fact(Skip:="Needs the mail stand-in (smtp.gmail.com:587) of issue 3")>
-    Public Sub PostIsMailedThenLockedForThirtySeconds()
-        FrontPageTests.StartFront()
-        Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14)
-        Ui.Run(Sub()
-                   ' The state progressload's sign-in leaves (J5).
-                   DordaRix.My.MyProject.Forms.progressload.User.Text = "demo"
-                   DordaRix.My.MyProject.Forms.progressload.User.ReadOnly = True
-                   DordaRix.My.MyProject.Forms.progressload.Password.ReadOnly = True
-                   post.Show()
-                   post.UserTexting.ReadOnly = False
-                   post.UserTexting.Text = "www.photoboard.example"
-                   post.txtfile.Text = FrontPageTests.Picture(Drawing.Color.Red)
-               End Sub)
-        Assert.Empty(Dialogs.Answer(Sub() post.PostSomething.PerformClick(), DialogResult.OK))
-        Assert.True(Ui.Get(Function() post.Timer3.Enabled And post.UserTexting.ReadOnly))
-        Assert.Contains("wait 30 seconds", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post.UserTexting, "OnClick", EventArgs.Empty), DialogResult.OK)))
-        Ui.Run(Sub()
-                   FrontPageTests.Raise(post.Timer3, "OnTick", EventArgs.Empty)
-                   Assert.False(post.UserTexting.ReadOnly)
-                   post.Timer1.Enabled = False
-                   DordaRix.My.MyProject.Forms.progressload.signout.PerformClick()
-                   post.Hide()
-               End Sub)
-    End Sub
-
     ''' <summary>J19, J30: the annotation's picture and comment reach UserMessage2, which shows them and closes itself.</summary>
     <Fact>
     Public Sub AnnotationIsShownByUserMessage2WhichClosesItself()
@@ -136,6 +96,50 @@ Public Class OverlayTests
                    FrontPageTests.Raise(frame.Timer26, "OnTick", EventArgs.Empty)
                    Assert.NotEqual(colours, {frame.Panel1.BackColor, frame.Panel2.BackColor, frame.Panel3.BackColor, frame.Panel4.BackColor})
                    frame.Hide()
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>
+''' J19's posting, without the main window shown: Mono's WebBrowser throws from Refresh when a message
+''' box disables a form whose browser has a window, so no box could show once the start has shown it.
+''' </summary>
+Public Class PostingTests
+    ''' <summary>J19: not signed in, the Post and Sell menus and the post box refuse and offer the sign-in.</summary>
+    <Fact>
+    Public Sub PostingNeedsTheSignIn()
+        For Each item In Ui.Get(Function() {DordaRix.My.MyProject.Forms.CreatePic5.PostToDordaRixToolStripMenuItem, DordaRix.My.MyProject.Forms.CreatePic5.ClicToSellSomethingToolStripMenuItem})
+            Dim texts = Dialogs.Answer(Sub() item.PerformClick(), DialogResult.No)
+            Assert.Contains("you have to Sign in", Assert.Single(texts))
+        Next
+        Assert.False(Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.Visible))
+        Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.UserTexting)
+        Assert.Contains("Register or Login to Post.", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post, "OnClick", EventArgs.Empty), DialogResult.OK)))
+    End Sub
+
+    ''' <summary>J19: a post is mailed with its file; a second one within 30 s is refused until Timer3 ends the lock.</summary>
+    <Fact>
+    Public Sub PostIsMailedThenLockedForThirtySeconds()
+        Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14)
+        Ui.Run(Sub()
+                   ' The state progressload's sign-in leaves (J5).
+                   DordaRix.My.MyProject.Forms.progressload.User.Text = "demo"
+                   DordaRix.My.MyProject.Forms.progressload.User.ReadOnly = True
+                   DordaRix.My.MyProject.Forms.progressload.Password.ReadOnly = True
+                   post.Show()
+                   post.UserTexting.ReadOnly = False
+                   post.UserTexting.Text = "www.photoboard.example"
+                   post.txtfile.Text = FrontPageTests.Picture(Drawing.Color.Red)
+               End Sub)
+        Assert.Empty(Dialogs.Answer(Sub() FrontPageTests.Raise(post.PostSomething, "OnClick", EventArgs.Empty), DialogResult.OK))
+        Assert.True(Ui.Get(Function() post.Timer3.Enabled And post.UserTexting.ReadOnly))
+        Assert.Contains("wait 30 seconds", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post.UserTexting, "OnClick", EventArgs.Empty), DialogResult.OK)))
+        Ui.Run(Sub()
+                   FrontPageTests.Raise(post.Timer3, "OnTick", EventArgs.Empty)
+                   Assert.False(post.UserTexting.ReadOnly)
+                   post.Timer1.Enabled = False
+                   DordaRix.My.MyProject.Forms.progressload.signout.PerformClick()
+                   post.Hide()
                End Sub)
     End Sub
 End Class

@@ -13,6 +13,18 @@ Public Module Ui
                                 host.CreateControl()
                                 Dim unused = host.Handle
                                 ready.Set()
+                                ' A modal box that no test answers is closed after about 8 s, so one test
+                                ' cannot hold the UI thread for the others.
+                                Dim seen As New Dictionary(Of Form, Integer)
+                                Dim watchdog As New Windows.Forms.Timer With {.Interval = 1000}
+                                AddHandler watchdog.Tick, Sub()
+                                                              For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                                  If Not f.Modal Then Continue For
+                                                                  seen(f) = If(seen.ContainsKey(f), seen(f), 0) + 1
+                                                                  If seen(f) >= 8 Then seen.Remove(f) : f.Close()
+                                                              Next
+                                                          End Sub
+                                watchdog.Start()
                                 Application.Run()
                             End Sub)
         t.IsBackground = True
@@ -25,13 +37,15 @@ Public Module Ui
     Public Sub Run(action As Action)
         Start()
         Dim failure As Exception = Nothing
-        host.Invoke(Sub()
-                        Try
-                            action()
-                        Catch ex As Exception
-                            failure = ex
-                        End Try
-                    End Sub)
+        Dim result = host.BeginInvoke(Sub()
+                                          Try
+                                              action()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          End Try
+                                      End Sub)
+        ' A modal box left open would hold the UI thread: the test fails instead of hanging.
+        If Not result.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The UI thread is held, e.g. by a modal box.")
         If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
     End Sub
 
@@ -40,6 +54,12 @@ Public Module Ui
         Run(Sub() result = f())
         Return result
     End Function
+
+    ''' <summary>Starts the action on the UI thread without waiting for it.</summary>
+    Public Sub BeginRun(action As Action)
+        Start()
+        host.BeginInvoke(action)
+    End Sub
 
     ''' <summary>Lets the UI thread run its timers and events for the given time.</summary>
     Public Sub Wait(milliseconds As Integer)

@@ -1,0 +1,82 @@
+''' <summary>
+''' J7–J10: the main window's media jobs, from the program's start (Program.Start), which scans the
+''' short WAV files it made in C:\CmMusic.
+''' </summary>
+Public Class MainWindowTests
+    Private Shared Function Raise(target As Object, name As String, e As EventArgs) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Function
+
+    <Fact>
+    Public Sub ScanFillsTheListsAndAPlayerPlaysAScannedFile()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim list = Program.Main.ChordsDJList1.Items.Cast(Of String).ToList()
+                   Assert.Contains(list, Function(f) f.EndsWith("one.wav"))
+                   Assert.Contains(list, Function(f) f.EndsWith("two.wav"))
+                   Assert.Contains(Program.Main.cmplayer1.URL, list)
+                   Assert.True(Program.Main.cmplayer1.currentMedia.duration > 0)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NextCanPickEveryFileAndAStoppedPlayerGetsAnother()
+        Program.Start()
+        Dim played As New HashSet(Of String)
+        Ui.Run(Sub()
+                   For i = 1 To 40
+                       Raise(Program.Main.NextSelection, "OnClick", EventArgs.Empty)
+                       played.Add(Program.Main.cmplayer1.URL)
+                   Next
+               End Sub)
+        ' Two files in the list: a pick that leaves out the last entry plays only the first.
+        Assert.Equal(2, played.Count)
+        Ui.Run(Sub()
+                   Program.Main.cmplayer1.URL = Program.Main.ChordsDJList1.Items.Cast(Of String).First(Function(f) f.EndsWith("one.wav"))
+                   Program.Main.Timer8.Start()
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() Program.Main.cmplayer1.playState = WMPLib.WMPPlayState.wmppsStopped, 3000))
+        Assert.True(Ui.WaitFor(Function() Program.Main.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPlaying, 3000))
+        Ui.Run(Sub() Program.Main.Timer8.Stop())
+    End Sub
+
+    <Fact>
+    Public Sub VideoScenarioDocksThePlayersThenTheTrialEndsAndEscRestoresTheMenu()
+        Program.Start()
+        Ui.Run(Sub()
+                   Raise(Program.Main.ActivateMultipleVideos, "OnClick", EventArgs.Empty)
+                   Assert.True(Program.Main.cmplayer2.Visible)
+                   Assert.Equal(DockStyle.Fill, Program.Main.cmplayer2.Dock)
+                   Assert.False(Program.Main.MainMenuLayout.Visible)
+                   ' Not signed in: the 30 ticks of the trial run, sped up here.
+                   Assert.True(Program.Main.Timer27.Enabled)
+                   Program.Main.Timer27.Interval = 10
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() DordaRix.My.MyProject.Forms.UserMessage2.ExtWebTimingMsg2.Text.StartsWith("Please Subscribe"), 10000))
+        Ui.Run(Sub()
+                   Assert.False(Program.Main.cmplayer2.Visible)
+                   Raise(Program.Main.ActivateMultipleVideos, "OnClick", EventArgs.Empty)
+                   Raise(Program.Main, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+                   Assert.False(Program.Main.Timer27.Enabled)
+                   Assert.True(Program.Main.MainMenuLayout.Visible)
+                   Assert.False(Program.Main.cmplayer1.Visible)
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>J23: closing the main window resets the session's settings and stops the players.</summary>
+Public Class CloseTests
+    <Fact>
+    Public Sub ExitButtonResetsTheSettingsAndClosesTheMainWindow()
+        Program.Start()
+        Ui.Run(Sub()
+                   DordaRix.My.MySettings.Default.SignStatus = "Active"
+                   DordaRix.My.MySettings.Default.Paused = "Yes"
+                   Program.Main.ProgramExit.PerformClick()
+                   Assert.Equal("", DordaRix.My.MySettings.Default.SignStatus)
+                   Assert.Equal("", DordaRix.My.MySettings.Default.Paused)
+                   Assert.Equal(0, DordaRix.My.MyProject.Forms.CreatePic12.cmplayer12.settings.volume)
+                   Assert.False(Program.Main.Visible)
+               End Sub)
+    End Sub
+End Class
