@@ -62,6 +62,24 @@ Public Class MainWindowTests
                    Assert.False(Program.Main.cmplayer1.Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SlideshowShowsAScannedPictureAndTickerRotationShowsTheTextLinks()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   Raise(m.Timer9, "OnTick", EventArgs.Empty)
+                   Assert.Contains(m.CreatePictureBox1.ImageLocation, m.TransitionList.Items.Cast(Of String).Where(Function(f) f.EndsWith(".png")))
+                   ' J12: the rotation copies a text link (CreateText1-8, picked from the lists) into its ticker line.
+                   DordaRix.My.MyProject.Forms.CreateText1.Text1.Text = "linkone.example"
+                   DordaRix.My.MyProject.Forms.CreateText2.Text1.Text = "linktwo.example"
+                   For i = 1 To 300
+                       Raise(m.Timer247, "OnTick", EventArgs.Empty)
+                       If m.RollingText1.Text = "linkone.example" OrElse m.RollingText2.Text = "linktwo.example" Then Exit For
+                   Next
+                   Assert.True(m.RollingText1.Text = "linkone.example" OrElse m.RollingText2.Text = "linktwo.example")
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>J23: closing the main window resets the session's settings and stops the players.</summary>
