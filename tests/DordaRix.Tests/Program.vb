@@ -10,7 +10,7 @@ Public Module Program
 
     Public Sub Start()
         If started Then Return
-        For Each folder In {Environment.GetFolderPath(Environment.SpecialFolder.MyMusic), Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), "C:\CmMusic", "C:\CmPictures"}
+        For Each folder In {Environment.GetFolderPath(Environment.SpecialFolder.MyMusic), Environment.GetFolderPath(Environment.SpecialFolder.MyPictures), Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), "C:\CmMusic", "C:\CmPictures"}
             Directory.CreateDirectory(folder)
         Next
         Wav(Path.Combine("C:\CmMusic", "one.wav"), 1)
