@@ -2,9 +2,6 @@
 ' Strongly typed access to My/Resources.resx. Every image is a blank placeholder.
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
 Namespace My.Resources
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
