@@ -80,6 +80,19 @@ Public Class MainWindowTests
                    Assert.True(m.RollingText1.Text = "linkone.example" OrElse m.RollingText2.Text = "linktwo.example")
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CategoryBoardCaptionThatIsNoLinkIsSearched()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   m.RBTextSearch.Checked = False
+                   m.RadioButton2.Text = "dorda rix news"
+                   Raise(m.RadioButton2, "OnClick", EventArgs.Empty)
+                   Assert.Equal("dorda rix news", m.CurrentWebPageDisp.Text)
+                   Assert.True(m.RBTextTop.Checked And m.RBTextSearch.Checked)
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>J23: closing the main window resets the session's settings and stops the players.</summary>
