@@ -93,6 +93,19 @@ Public Class MainWindowTests
                    Assert.True(m.RBTextTop.Checked And m.RBTextSearch.Checked)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SoundOnGivesThePlayerFullVolumeAndSilencesTheSecondOne()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   m.cmplayer1.settings.volume = 5
+                   m.OnToolStripMenuItem6.PerformClick()
+                   Assert.Equal(100, m.cmplayer1.settings.volume)
+                   Assert.Equal(0, DordaRix.My.MyProject.Forms.CreatePic12.cmplayer12.settings.volume)
+                   Assert.Equal("", DordaRix.My.MySettings.Default.SoundOff)
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>J23: closing the main window resets the session's settings and stops the players.</summary>
