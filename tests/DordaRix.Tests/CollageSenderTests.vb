@@ -10,10 +10,6 @@ Public Class CollageSenderTests
     End Property
     Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
 
-    ''' <summary>Raises a protected On... method of a control or component, as the control itself does.</summary>
-    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
-        target.GetType().GetMethod(method, Flags, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
-    End Sub
 
     ''' <summary>
     ''' Runs the action on the UI thread while a timer there closes each message box it opens,

@@ -47,10 +47,6 @@ Public Class FrmMainTests
         End Try
     End Sub
 
-    ''' <summary>Raises a control's Click or MouseDown/MouseUp as the mouse does.</summary>
-    Private Shared Sub Raise(control As Control, onEvent As String, e As EventArgs)
-        control.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {e})
-    End Sub
 
     Private Shared Function OnPanel(ParamArray controls As Control()) As Boolean
         Return controls.All(Function(c) c.FindForm() Is Forms.frmMain AndAlso c.Parent IsNot Forms.frmMain)

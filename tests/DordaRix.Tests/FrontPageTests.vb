@@ -9,10 +9,6 @@ Public Class FrontPageTests
         Return Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
     End Function
 
-    ''' <summary>Runs a control's protected On... method, as the control does when the event comes.</summary>
-    Friend Shared Sub Raise(target As Object, name As String, e As EventArgs)
-        target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {e})
-    End Sub
 
     ''' <summary>Drops a file on a control: DragEnter, then DragDrop if the enter accepted it; hands back the accepted effect.</summary>
     Friend Shared Function Drop(target As Control, file As String) As DragDropEffects
@@ -93,7 +89,7 @@ Public Class HelpTests
         Dim front = Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
         Ui.Run(Sub() front.Show())
         File.Delete("C:\CmFiles\ClicUsersGuide.pdf")
-        Dialogs.Answer(Sub() FrontPageTests.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
+        Dialogs.Answer(Sub() Ui.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
         Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
     End Sub
 End Class

@@ -3,9 +3,6 @@
 ''' short WAV files it made in C:\CmMusic.
 ''' </summary>
 Public Class MainWindowTests
-    Private Shared Function Raise(target As Object, name As String, e As EventArgs) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
-    End Function
 
     <Fact>
     Public Sub ScanFillsTheListsAndAPlayerPlaysAScannedFile()

@@ -14,10 +14,10 @@ Public Class OverlayTests
                    Dim personal = DordaRix.My.MyProject.Forms.Personal
                    personal.Show()
                    For i = 0 To 10
-                       FrontPageTests.Raise(personal.Timer3, "OnTick", EventArgs.Empty)
+                       Ui.Raise(personal.Timer3, "OnTick", EventArgs.Empty)
                    Next
                    Assert.True(personal.Timer5.Enabled)
-                   FrontPageTests.Raise(personal.Timer5, "OnTick", EventArgs.Empty)
+                   Ui.Raise(personal.Timer5, "OnTick", EventArgs.Empty)
                    Assert.True(personal.IsDisposed)
                    Assert.True(DordaRix.My.MyProject.Forms.progressload.Visible And DordaRix.My.MyProject.Forms.progressload.TopMost)
                    Assert.True(DordaRix.My.MyProject.Forms.CreatePic5.Timer17.Enabled)
@@ -42,7 +42,7 @@ Public Class OverlayTests
                    Assert.Equal("Before the song", pop.ExtWebTimingMsg2.Text)
                    Assert.True(pop.Timer2.Enabled)
                    Assert.Equal(10000, pop.Timer2.Interval)
-                   FrontPageTests.Raise(pop.Timer2, "OnTick", EventArgs.Empty)
+                   Ui.Raise(pop.Timer2, "OnTick", EventArgs.Empty)
                    Assert.True(pop.IsDisposed)
                    note.Include.Checked = False
                    note.Close()
@@ -58,7 +58,7 @@ Public Class OverlayTests
                    banner.Show()
                    Assert.True(banner.Timer1.Enabled)
                    Assert.Equal(10000, banner.Timer1.Interval)
-                   FrontPageTests.Raise(banner.Timer1, "OnTick", EventArgs.Empty)
+                   Ui.Raise(banner.Timer1, "OnTick", EventArgs.Empty)
                    Assert.True(banner.IsDisposed)
                End Sub)
     End Sub
@@ -73,16 +73,16 @@ Public Class OverlayTests
                    Dim frame = DordaRix.My.MyProject.Forms.CreateText13
                    Assert.True(frame.Visible And frame.Panel1.Visible And frame.Panel2.Visible And frame.Panel3.Visible And frame.Panel4.Visible)
                    Dim width = frame.Panel3.Width
-                   FrontPageTests.Raise(frame.Panel3, "OnMouseDown", Down(1, 1))
+                   Ui.Raise(frame.Panel3, "OnMouseDown", Down(1, 1))
                    Assert.True(frame.Timer19.Enabled)
-                   FrontPageTests.Raise(frame.Timer19, "OnTick", EventArgs.Empty)
-                   FrontPageTests.Raise(frame.Panel3, "OnMouseUp", Down(1, 1))
+                   Ui.Raise(frame.Timer19, "OnTick", EventArgs.Empty)
+                   Ui.Raise(frame.Panel3, "OnMouseUp", Down(1, 1))
                    Assert.False(frame.Timer19.Enabled)
                    Assert.Equal(width + 5, frame.Panel3.Width)
                    DordaRix.My.MyProject.Forms.frmMain.BorderCreateOn.Checked = True
-                   FrontPageTests.Raise(frame.Panel1, "OnMouseDown", Down(1, 1))
-                   FrontPageTests.Raise(frame.Panel1, "OnMouseMove", Down(40, 220))
-                   FrontPageTests.Raise(frame.Panel1, "OnMouseUp", Down(40, 220))
+                   Ui.Raise(frame.Panel1, "OnMouseDown", Down(1, 1))
+                   Ui.Raise(frame.Panel1, "OnMouseMove", Down(40, 220))
+                   Ui.Raise(frame.Panel1, "OnMouseUp", Down(40, 220))
                    DordaRix.My.MyProject.Forms.frmMain.BorderCreateOn.Checked = False
                    Assert.Equal(New Drawing.Size(40, 220), frame.Panel1.Size)
                    For Each border In {frame.Panel3, frame.Panel4}
@@ -93,7 +93,7 @@ Public Class OverlayTests
                        Assert.Equal(red, picture.ImageLocation)
                    Next
                    Dim colours = {frame.Panel1.BackColor, frame.Panel2.BackColor, frame.Panel3.BackColor, frame.Panel4.BackColor}
-                   FrontPageTests.Raise(frame.Timer26, "OnTick", EventArgs.Empty)
+                   Ui.Raise(frame.Timer26, "OnTick", EventArgs.Empty)
                    Assert.NotEqual(colours, {frame.Panel1.BackColor, frame.Panel2.BackColor, frame.Panel3.BackColor, frame.Panel4.BackColor})
                    frame.Hide()
                End Sub)
@@ -114,7 +114,7 @@ Public Class PostingTests
         Next
         Assert.False(Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.Visible))
         Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14.UserTexting)
-        Assert.Contains("Register or Login to Post.", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post, "OnClick", EventArgs.Empty), DialogResult.OK)))
+        Assert.Contains("Register or Login to Post.", Assert.Single(Dialogs.Answer(Sub() Ui.Raise(post, "OnClick", EventArgs.Empty), DialogResult.OK)))
     End Sub
 
     ''' <summary>J19: a post is mailed with its file; a second one within 30 s is refused until Timer3 ends the lock.</summary>
@@ -131,11 +131,11 @@ Public Class PostingTests
                    post.UserTexting.Text = "www.photoboard.example"
                    post.txtfile.Text = FrontPageTests.Picture(Drawing.Color.Red)
                End Sub)
-        Assert.Empty(Dialogs.Answer(Sub() FrontPageTests.Raise(post.PostSomething, "OnClick", EventArgs.Empty), DialogResult.OK))
+        Assert.Empty(Dialogs.Answer(Sub() Ui.Raise(post.PostSomething, "OnClick", EventArgs.Empty), DialogResult.OK))
         Assert.True(Ui.Get(Function() post.Timer3.Enabled And post.UserTexting.ReadOnly))
-        Assert.Contains("wait 30 seconds", Assert.Single(Dialogs.Answer(Sub() FrontPageTests.Raise(post.UserTexting, "OnClick", EventArgs.Empty), DialogResult.OK)))
+        Assert.Contains("wait 30 seconds", Assert.Single(Dialogs.Answer(Sub() Ui.Raise(post.UserTexting, "OnClick", EventArgs.Empty), DialogResult.OK)))
         Ui.Run(Sub()
-                   FrontPageTests.Raise(post.Timer3, "OnTick", EventArgs.Empty)
+                   Ui.Raise(post.Timer3, "OnTick", EventArgs.Empty)
                    Assert.False(post.UserTexting.ReadOnly)
                    post.Timer1.Enabled = False
                    DordaRix.My.MyProject.Forms.progressload.signout.PerformClick()

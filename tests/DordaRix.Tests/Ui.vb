@@ -55,6 +55,11 @@ Public Module Ui
         Return result
     End Function
 
+    ''' <summary>Runs a control's protected On... method, as the control does when its event comes.</summary>
+    Public Sub Raise(target As Object, name As String, e As EventArgs)
+        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
     ''' <summary>Starts the action on the UI thread without waiting for it.</summary>
     Public Sub BeginRun(action As Action)
         Start()
