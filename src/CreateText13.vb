@@ -743,7 +743,7 @@ Public Class CreateText13
                             Dim rndjuke2 As New Random
                             Try
                                 Dim dockposi12 As Integer = CInt(CStr(PlayerControl.ChordsDJWeb.Items.Count))
-                                PlayerControl.WebJukeRan.Text = rndjuke2.Next(1, dockposi12)
+                                PlayerControl.WebJukeRan.Text = rndjuke2.Next(1, dockposi12 + 1)
                                 PlayerControl.ChordsDJWeb.SelectedIndex = CInt(PlayerControl.WebJukeRan.Text) - 1
                             Catch
                             End Try
@@ -760,7 +760,7 @@ Public Class CreateText13
                         Try
                             Dim rnd As New Random
                             Dim montoaddresrand As Integer = CInt(CStr(CreatePic5.ChordsDJList1.Items.Count))
-                            CreatePic5.randomnum.Text = rnd.Next(1, montoaddresrand)
+                            CreatePic5.randomnum.Text = rnd.Next(1, montoaddresrand + 1)
                             CreatePic5.ChordsDJList1.SelectedIndex = CInt(CreatePic5.randomnum.Text) - 1
                             CreatePic5.cmplayer1.URL = CreatePic5.ChordsDJList1.SelectedItem
                             CreatePic12.cmplayer12.URL = CreatePic5.ChordsDJList1.SelectedItem

@@ -294,7 +294,7 @@ Public Class progressload
                             Dim rnd As New Random()
                             Try
                                 Dim value As Integer = CType(PlayerControl.ChordsDJWeb.Items.Count, String)
-                                PlayerControl.WebJukeRan.Text = rnd.Next(1, value)
+                                PlayerControl.WebJukeRan.Text = rnd.Next(1, value + 1)
                                 PlayerControl.ChordsDJWeb.SelectedIndex = CType(PlayerControl.WebJukeRan.Text, Integer) - 1
                             Catch
                             End Try
@@ -310,7 +310,7 @@ Public Class progressload
                         Try
                             Dim rnd As New Random()
                             Dim value As Integer = CType(CreatePic5.ChordsDJList1.Items.Count, String)
-                            CreatePic5.randomnum.Text = rnd.Next(1, value)
+                            CreatePic5.randomnum.Text = rnd.Next(1, value + 1)
                             CreatePic5.ChordsDJList1.SelectedIndex = CType(CreatePic5.randomnum.Text, Integer) - 1
                             CreatePic5.cmplayer1.URL = CreatePic5.ChordsDJList1.SelectedItem
                             CreatePic12.cmplayer12.URL = CreatePic5.ChordsDJList1.SelectedItem

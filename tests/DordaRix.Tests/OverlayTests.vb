@@ -98,6 +98,38 @@ Public Class OverlayTests
                    frame.Hide()
                End Sub)
     End Sub
+
+    ''' <summary>J26: the frame's hotkeys: Esc ends a scenario, Ctrl+N can play every scanned file, Ctrl+A shows the scanned pictures.</summary>
+    <Fact>
+    Public Sub BorderFrameHotkeys()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim frame = DordaRix.My.MyProject.Forms.CreateText13
+                   Dim main = Program.Main
+                   frame.Show()
+                   Ui.Raise(main.ActivateMultipleVideos, "OnClick", EventArgs.Empty)
+                   Assert.False(main.MainMenuLayout.Visible)
+                   Ui.Raise(frame, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+                   Assert.True(main.MainMenuLayout.Visible)
+                   Assert.False(main.Timer27.Enabled)
+                   Dim played As New HashSet(Of String)
+                   main.CreatePictureBox1.ImageLocation = Nothing
+                   Ui.HoldCtrl(True)
+                   Try
+                       For i = 1 To 40
+                           Ui.Raise(frame, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.N))
+                           played.Add(main.cmplayer1.URL)
+                       Next
+                       Ui.Raise(frame, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.A))
+                   Finally
+                       Ui.HoldCtrl(False)
+                   End Try
+                   ' Two files scanned: a pick that leaves out the last entry plays only the first.
+                   Assert.Equal(2, played.Count)
+                   Assert.Contains(main.CreatePictureBox1.ImageLocation, main.ListBox31.Items.Cast(Of String))
+                   frame.Hide()
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>

@@ -144,4 +144,22 @@ Public Class ServerJobsTests
         Assert.Empty(Answering(DialogResult.No, tick))
         Assert.True(Ui.Get(Function() forms.Personal.Visible))
     End Sub
+
+    ''' <summary>J2: the selector files on the server decide what FrontPage's panes show.</summary>
+    <Fact>
+    Public Sub J2_SelectorFilesDecideWhatThePanesShow()
+        Dim promos = "files.photoboard.example/ClicBrowse/PROMOPICS/"
+        ServingOwn(promos & "IndividualSelectors/FrontPageRightText.txt", "Own promo text",
+                   Sub() Ui.Run(Sub()
+                                    Dim front = forms.FrontPage
+                                    front.Show()
+                                    front.FrontLeftPic.Image = Nothing
+                                    front.FrontPageTxt2.Text = ""
+                                    Ui.Raise(front, "OnLoad", EventArgs.Empty)
+                                    ' The served selectors: "Picture1" on the left gives the served cover, "WebText2" on the right the served text.
+                                    Assert.Equal(New Size(64, 48), front.FrontLeftPic.Image.Size)
+                                    Assert.Equal("Own promo text", front.FrontPageTxt2.Text)
+                                    Assert.True(front.FrontPageTxt2.Visible)
+                                End Sub))
+    End Sub
 End Class

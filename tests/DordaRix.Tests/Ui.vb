@@ -60,6 +60,17 @@ Public Module Ui
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
 
+    ''' <summary>
+    ''' Holds Ctrl down or lets it go in the keyboard state that Mono's X11 driver keeps from the key
+    ''' events it receives, which is what My.Computer.Keyboard.CtrlKeyDown reads.
+    ''' </summary>
+    Public Sub HoldCtrl(down As Boolean)
+        Dim forms = GetType(Control).Assembly
+        Dim keyboard = forms.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim state = DirectCast(keyboard.GetType().GetField("key_state_table", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(keyboard), Byte())
+        state(Keys.ControlKey) = If(down, CByte(&H80), CByte(0))
+    End Sub
+
     ''' <summary>Starts the action on the UI thread without waiting for it.</summary>
     Public Sub BeginRun(action As Action)
         Start()
