@@ -151,4 +151,92 @@ Public Class FrmMainTests
                    Assert.Equal(40, Forms.CreatePic5.cmplayer2.settings.volume)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DragHandleCollageTimerAndOpacitySlider()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim pic5 = Forms.CreatePic5
+                   Assert.True(OnPanel(f.MoveVideoScr1, f.ActivateCollaging2, f.CText13OpaTrackBar, f.LabelOpacity3))
+                   ' Drag handle: the preview pane follows the pointer's moves.
+                   pic5.WebPreviewDisplay.Dock = DockStyle.Fill
+                   Raise(f.MoveVideoScr1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                   Dim place = pic5.WebPreviewDisplay.Location
+                   Raise(f.MoveVideoScr1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+                   Raise(f.MoveVideoScr1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 25, 15, 0))
+                   Assert.Equal(DockStyle.None, pic5.WebPreviewDisplay.Dock)
+                   Assert.Equal(place + New Size(20, 10), pic5.WebPreviewDisplay.Location)
+                   ' Collage timer: each tick takes one of the four players out of its dock to a random place.
+                   Dim players = {pic5.cmplayer1, pic5.cmplayer2, pic5.cmplayer3, pic5.cmplayer4}
+                   For Each player In players
+                       player.Dock = DockStyle.Fill
+                   Next
+                   Raise(f.ActivateCollaging2, "OnClick", EventArgs.Empty)
+                   Assert.True(f.Timer9.Enabled)
+                   Raise(f.Timer9, "OnTick", EventArgs.Empty)
+                   Raise(f.DisactivateCollaging2, "OnClick", EventArgs.Empty)
+                   Assert.Equal(1, players.Count(Function(p) p.Dock = DockStyle.None))
+                   ' Opacity slider: the bar runs inverted, 30 of 100 gives 71 %.
+                   f.CText13OpaTrackBar.Value = 30
+                   Raise(f.CText13OpaTrackBar, "OnScroll", EventArgs.Empty)
+                   Assert.Equal("71%", f.LabelOpacity3.Text)
+                   Assert.Equal(0.71, Forms.CreateText13.Opacity, 2)
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>
+''' J24's media and timed close, with the main window shown from the program's start (Program.Start),
+''' apart from FrmMainTests, whose input and file boxes need the main window not shown.
+''' </summary>
+Public Class UMixMediaTests
+    <Fact>
+    Public Sub ScanPlayNextAndStopAll()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim f = DordaRix.My.MyProject.Forms.frmMain
+                   Dim main = Program.Main
+                   f.Show()
+                   main.ChordsDJList1.Items.Add("gone.wav")
+                   Raise(f.ScanSelectionsComputer, "OnClick", EventArgs.Empty)
+                   Dim scanned = main.ChordsDJList1.Items.Cast(Of String).ToList()
+                   Assert.DoesNotContain("gone.wav", scanned)
+                   Assert.Contains(scanned, Function(file) file.EndsWith("two.wav"))
+                   main.cmplayer1.URL = ""
+                   Raise(f.PlayVideos, "OnClick", EventArgs.Empty)
+                   Assert.Contains(main.cmplayer1.URL, scanned)
+                   main.cmplayer1.URL = ""
+                   Raise(f.NextSelection, "OnClick", EventArgs.Empty)
+                   Assert.Contains(main.cmplayer1.URL, scanned)
+                   Assert.Equal(main.cmplayer1.URL, DordaRix.My.MyProject.Forms.CreatePic12.cmplayer12.URL)
+                   Raise(f.StopVideoPlayers, "OnClick", EventArgs.Empty)
+                   Assert.Equal("", main.cmplayer1.URL & DordaRix.My.MyProject.Forms.CreatePic12.cmplayer12.URL)
+                   main.Timer8.Stop()
+               End Sub)
+    End Sub
+
+    ''' <summary>The close set for the date and time that the panel's clock shows ends the main window, as its close does (J23).</summary>
+    <Fact>
+    Public Sub TimedCloseEndsTheMainWindow()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim f = DordaRix.My.MyProject.Forms.frmMain
+                   Program.Main.Show()
+                   f.Show()
+                   DordaRix.My.MySettings.Default.SignStatus = "Active"
+                   f.TaTmeChckBox1.Checked = True
+                   Assert.True(f.Timer99.Enabled)
+                   Raise(f.Timer98, "OnTick", EventArgs.Empty)
+                   Raise(f.TAinstdatePutter1, "OnClick", EventArgs.Empty)
+                   f.TAtimeBox1.Text = "never"
+                   Raise(f.Timer99, "OnTick", EventArgs.Empty)
+                   Assert.True(Program.Main.Visible)
+                   Raise(f.TAinstTimePutter1, "OnClick", EventArgs.Empty)
+                   Raise(f.Timer99, "OnTick", EventArgs.Empty)
+                   f.TaTmeChckBox1.Checked = False
+                   Assert.False(Program.Main.Visible)
+                   Assert.Equal("", DordaRix.My.MySettings.Default.SignStatus)
+               End Sub)
+    End Sub
 End Class
