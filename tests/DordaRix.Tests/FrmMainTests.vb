@@ -105,11 +105,11 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub CaptionSetFromThePanelShowsOnItsWindowWithColourAndFrameAndCloses()
+    Public Sub CaptionSetFromThePanelShowsOnItsWindowWithColourFontAndFrameAndCloses()
         Ui.Run(Sub()
                    Dim f = Forms.frmMain
                    f.Show()
-                   Assert.True(OnPanel(f.AddText2, f.ColorText2, f.StyleText2, f.TextNone2))
+                   Assert.True(OnPanel(f.AddText2, f.ColorText2, f.FontSize2, f.StyleText2, f.TextNone2))
                    Answering(DialogResult.Yes, "Hello uMix", Sub() f.AddText2.PerformClick())
                    Dim caption = Forms.CreateText10
                    Assert.True(caption.Visible)
@@ -117,6 +117,9 @@ Public Class FrmMainTests
                    f.ColorDialog1.Color = Color.Red
                    Answering(DialogResult.OK, "", Sub() f.ColorText2.PerformClick())
                    Assert.Equal(Color.Red.ToArgb(), caption.ScenarioText1.ForeColor.ToArgb())
+                   f.FontDialog1.Font = New Font(FontFamily.GenericSerif, 20)
+                   Answering(DialogResult.OK, "", Sub() f.FontSize2.PerformClick())
+                   Assert.Equal(20, caption.ScenarioText1.Font.Size)
                    f.StyleText2.PerformClick()
                    Assert.Equal(BorderStyle.FixedSingle, caption.ScenarioText1.BorderStyle)
                    f.TextNone2.PerformClick()
@@ -149,6 +152,27 @@ Public Class FrmMainTests
                    Raise(f.PlayerTrackBar2, "OnScroll", EventArgs.Empty)
                    Assert.Equal("41%", f.PlayerVolume2.Text)
                    Assert.Equal(40, Forms.CreatePic5.cmplayer2.settings.volume)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadAndClearTheMainMediaList()
+        Dim file = Path.Combine(Path.GetTempPath(), "dordarix-load.wav")
+        Program.Wav(file, 1)
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim web = Forms.PlayerControl.ChordsDJWeb
+                   Assert.True(OnPanel(f.LoadMainSelections, f.MiddleSideSelections, f.MainSelQty))
+                   web.Items.Add("earlier.wav")
+                   f.OpenFileDialog1.FileName = file
+                   Answering(DialogResult.OK, "", Sub() f.LoadMainSelections.PerformClick())
+                   Assert.Equal({file}, web.Items.Cast(Of String))
+                   Assert.Equal(0, web.SelectedIndex)
+                   Assert.Equal("1", f.MainSelQty.Text)
+                   f.MiddleSideSelections.PerformClick()
+                   Assert.Equal(0, web.Items.Count)
+                   Assert.Equal("0", f.MainSelQty.Text)
                End Sub)
     End Sub
 
