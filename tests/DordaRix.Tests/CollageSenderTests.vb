@@ -72,23 +72,13 @@ Public Class CollageSenderTests
 
     <Fact>
     Public Sub GoogleItHandsTheSearchUrlToTheBrowser()
-        ' Mono looks a URL up on PATH as a program before it turns to a browser opener, so a
-        ' recording program at the expected URL's path catches what the handler hands on.
         Dim url = "http://www.google.com/search?h1=en&q=dorda%20rix&aq=f&oq="
-        Dim bin = Path.Combine(Path.GetTempPath(), "dordarix-bin")
-        Dim log = Path.Combine(bin, "urls.log")
-        Dim recorder = Path.Combine(bin, "http:", "www.google.com", "search?h1=en&q=dorda%20rix&aq=f&oq=")
-        Directory.CreateDirectory(Path.GetDirectoryName(recorder))
-        File.Delete(log)
-        File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$0"" >> """ & log & """" & vbLf)
-        Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Browser.Expect(url)
         Ui.Run(Sub()
                    Forms.CreateText1.Text1.Text = "dorda rix"
                    Forms.CreateText1.GoogleSearchToolStripMenuItem.PerformClick()
                End Sub)
-        Assert.True(Ui.WaitFor(Function() File.Exists(log), 5000))
-        Assert.Equal(Path.Combine(bin, url), File.ReadAllLines(log).Single())
+        Assert.Equal({url}, Browser.Opened(1))
     End Sub
 
     <Fact>

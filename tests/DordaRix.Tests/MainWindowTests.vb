@@ -1,5 +1,5 @@
 ''' <summary>
-''' J7–J10: the main window's media jobs, from the program's start (Program.Start), which scans the
+''' J7–J14, J22: the main window's jobs, from the program's start (Program.Start), which scans the
 ''' short WAV files it made in C:\CmMusic.
 ''' </summary>
 Public Class MainWindowTests
@@ -78,17 +78,46 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ''' <summary>The four search URLs doIt may hand on for the address box's text, one per engine.</summary>
+    Private Shared Function Searches(text As String) As String()
+        Return {"http://www.google.com/search?h1=en&q=" & text & "&aq=f&oq=", "http://www.bing.com/search?q=" & text & "&qs=ds&form=QBLH",
+                "http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" & text & "&ql=", "https://duckduckgo.com/?q=" & text & "&ia="}
+    End Function
+
+    ''' <summary>J13: Enter in the address box opens a site address and searches any other text with one of the four engines.</summary>
     <Fact>
-    Public Sub CategoryBoardCaptionThatIsNoLinkIsSearched()
+    Public Sub AddressBoxOpensASiteAndSearchesOtherText()
         Program.Start()
-        Ui.Run(Sub()
-                   Dim m = Program.Main
-                   m.RBTextSearch.Checked = False
-                   m.RadioButton2.Text = "dorda rix news"
-                   Raise(m.RadioButton2, "OnClick", EventArgs.Empty)
-                   Assert.Equal("dorda rix news", m.CurrentWebPageDisp.Text)
-                   Assert.True(m.RBTextTop.Checked And m.RBTextSearch.Checked)
-               End Sub)
+        Browser.Expect({"http://dordarix.net"}.Concat(Searches("dordarix")).ToArray())
+        For Each typed In {"dordarix.net", "dordarix"}
+            Ui.Run(Sub()
+                       Program.Main.CurrentWebPageDisp.Text = typed
+                       Raise(Program.Main.CurrentWebPageDisp, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                   End Sub)
+        Next
+        Dim opened = Browser.Opened(2)
+        Assert.Equal(2, opened.Length)
+        Assert.Equal("http://dordarix.net", opened(0))
+        Assert.Contains(opened(1), Searches("dordarix"))
+    End Sub
+
+    ''' <summary>J14: a category caption that is a site address opens the site; any other caption is searched.</summary>
+    <Fact>
+    Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
+        Program.Start()
+        Browser.Expect({"http://news.dordarix.net"}.Concat(Searches("dordanews")).ToArray())
+        For Each caption In {"news.dordarix.net", "dordanews"}
+            Ui.Run(Sub()
+                       Dim m = Program.Main
+                       m.RBTextSearch.Checked = False
+                       m.RadioButton2.Text = caption
+                       Raise(m.RadioButton2, "OnClick", EventArgs.Empty)
+                   End Sub)
+        Next
+        Dim opened = Browser.Opened(2)
+        Assert.Equal(2, opened.Length)
+        Assert.Equal("http://news.dordarix.net", opened(0))
+        Assert.Contains(opened(1), Searches("dordanews"))
     End Sub
 
     <Fact>

@@ -93,3 +93,34 @@ Public Module Ui
         Return False
     End Function
 End Module
+
+''' <summary>
+''' Catches the URLs the program hands to the browser: Mono looks a URL up on PATH as a program before
+''' it turns to a browser opener, so a recording program at each expected URL's path writes it down.
+''' </summary>
+Public Module Browser
+    Private ReadOnly bin As String = Path.Combine(Path.GetTempPath(), "dordarix-bin")
+    Private ReadOnly log As String = Path.Combine(bin, "urls.log")
+
+    ''' <summary>Records the given URLs from now on, when they are opened, and forgets earlier ones.</summary>
+    Public Sub Expect(ParamArray urls As String())
+        File.Delete(log)
+        For Each url In urls
+            Dim recorder = Path.Combine(bin, url.Replace("://", ":/"))
+            Directory.CreateDirectory(Path.GetDirectoryName(recorder))
+            File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$0"" >> """ & log & """" & vbLf)
+            Process.Start("chmod", "+x """ & recorder & """").WaitForExit()
+        Next
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(bin) Then Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    ''' <summary>Waits until the given number of URLs has been opened, and hands back what was.</summary>
+    Public Function Opened(count As Integer) As String()
+        Dim urls = Function() If(File.Exists(log), File.ReadAllLines(log).Select(Function(line) line.Substring(bin.Length + 1)).ToArray(), New String() {})
+        Dim until = DateTime.Now.AddSeconds(5)
+        Do While urls().Length < count AndAlso DateTime.Now < until
+            Thread.Sleep(100)
+        Loop
+        Return urls()
+    End Function
+End Module
