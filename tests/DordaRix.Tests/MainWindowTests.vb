@@ -101,10 +101,13 @@ Public Class MainWindowTests
         Assert.Contains(opened(1), Searches("dordarix"))
     End Sub
 
-    ''' <summary>J14: a category caption that is a site address opens the site; any other caption is searched.</summary>
+    ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
         Program.Start()
+        ' The start's captions come from the link list of the lists server, one row per button.
+        Assert.Equal("site2.example.net", Ui.Get(Function() Program.Main.RadioButton1.Text))
+        Assert.Equal("site31.example.net", Ui.Get(Function() Program.Main.RadioButton30.Text))
         Browser.Expect({"http://news.dordarix.net"}.Concat(Searches("dordanews")).ToArray())
         For Each caption In {"news.dordarix.net", "dordanews"}
             Ui.Run(Sub()
