@@ -1,5 +1,5 @@
 ''' <summary>
-''' J7–J14, J22: the main window's jobs, from the program's start (Program.Start), which scans the
+''' J7–J15, J22: the main window's jobs, from the program's start (Program.Start), which scans the
 ''' short WAV files it made in C:\CmMusic.
 ''' </summary>
 Public Class MainWindowTests
@@ -121,6 +121,26 @@ Public Class MainWindowTests
         Assert.Equal(2, opened.Length)
         Assert.Equal("http://news.dordarix.net", opened(0))
         Assert.Contains(opened(1), Searches("dordanews"))
+    End Sub
+
+    ''' <summary>J15, behind its subscription check: a juke box button plays its own list's entry and starts the fade.</summary>
+    <Fact>
+    Public Sub JukeBoxButtonPlaysItsListsEntry()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   m.ListBox2.SelectedIndex = m.ListBox2.Items.Count - 1
+                   m.ListBox1.SelectedIndex = 0
+                   m.TrackBar1.Value = 50
+                   Raise(m.RadioButton32, "OnClick", EventArgs.Empty)
+                   Assert.Equal(m.ListBox2.SelectedItem, m.cmplayer1.URL)
+                   Assert.NotEqual(m.ListBox1.SelectedItem, m.cmplayer1.URL)
+                   Assert.Equal(m.cmplayer1.URL, DordaRix.My.MyProject.Forms.CreatePic12.cmplayer12.URL)
+                   Assert.True(m.Timer25.Enabled)
+                   Raise(m.Timer25, "OnTick", EventArgs.Empty)
+                   Assert.Equal(49, m.TrackBar1.Value)
+                   m.Timer25.Stop()
+               End Sub)
     End Sub
 
     <Fact>
