@@ -1,5 +1,5 @@
 ''' <summary>
-''' J7–J15, J22: the main window's jobs, from the program's start (Program.Start), which scans the
+''' J7–J17, J22: the main window's jobs, from the program's start (Program.Start), which scans the
 ''' short WAV files it made in C:\CmMusic.
 ''' </summary>
 Public Class MainWindowTests
@@ -140,6 +140,49 @@ Public Class MainWindowTests
                    Raise(m.Timer25, "OnTick", EventArgs.Empty)
                    Assert.Equal(49, m.TrackBar1.Value)
                    m.Timer25.Stop()
+               End Sub)
+    End Sub
+
+    ''' <summary>J16's Web Digest, behind its subscription check: ten ticks after it starts, the current page is opened.</summary>
+    <Fact>
+    Public Sub WebDigestOpensTheCurrentPageAfterTenTicks()
+        Program.Start()
+        Browser.Expect("http://digest.dordarix.net")
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   m.Timer28.Start()
+                   For i = 1 To 10
+                       Raise(m.Timer28, "OnTick", EventArgs.Empty)
+                   Next
+                   m.CurrentWebPageDisp.Text = "digest.dordarix.net"
+                   Assert.True(m.Timer28.Enabled)
+                   Raise(m.Timer28, "OnTick", EventArgs.Empty)
+                   Assert.False(m.Timer28.Enabled)
+               End Sub)
+        Assert.Equal({"http://digest.dordarix.net"}, Browser.Opened(1))
+    End Sub
+
+    ''' <summary>J17, behind its subscription check: a game picture comes from the content server; the last one dragged off the top is saved.</summary>
+    <Fact>
+    Public Sub GamePictureComesFromTheServerAndTheLastOneIsSaved()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   Dim games = {m.GamePictureBox1, m.GamePictureBox2, m.GamePictureBox3, m.GamePictureBox4, m.GamePictureBox5, m.GamePictureBox6, m.GamePictureBox7, m.GamePictureBox8}
+                   ' What the Games menu does for a listed user.
+                   m.MainMenuLayout.Visible = False
+                   m.GamePictureBox1.Visible = True
+                   m.GamePicSelect()
+                   ' Served pictures are 48 x 48; the mascot that stands for a failed download is not.
+                   Assert.Contains(games, Function(g) g.Image IsNot Nothing AndAlso g.Image.Size = New Size(48, 48))
+                   m.GamePictureBox8.Visible = True
+                   m.GamePictureBox8.Location = New Point(40, 100)
+                   Raise(m.GamePictureBox8, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+                   Raise(m.GamePictureBox8, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 5, -200, 0))
+                   Assert.False(m.GamePictureBox8.Visible)
+                   Assert.StartsWith("You saved me!", DordaRix.My.MyProject.Forms.UserMessage2.ExtWebTimingMsg2.Text)
+                   m.Timer28.Stop()
+                   m.GamesOff.PerformClick()
                End Sub)
     End Sub
 
