@@ -13,9 +13,9 @@ Public Class FrmMainTests
     ''' <summary>
     ''' Runs the action while a user answers each modal dialog it opens: a question with the given
     ''' button, any other message with OK, an input box with the typed text, a file dialog with Open on
-    ''' the file it names, a colour dialog with OK on the colour it holds.
+    ''' the file it names, a colour or font dialog (typed Nothing) with OK on what it holds.
     ''' </summary>
-    Private Shared Sub Answering(button As DialogResult, typed As String, action As Action)
+    Friend Shared Sub Answering(button As DialogResult, typed As String, action As Action)
         Dim user As New System.Windows.Forms.Timer() With {.Interval = 200}
         Dim ticks As New Dictionary(Of Form, Integer)
         AddHandler user.Tick, Sub()
@@ -32,9 +32,11 @@ Public Class FrmMainTests
                                           ' another thread; Open while that runs deadlocks, so wait 3 s first.
                                           If ticks(dialog) >= 15 Then buttons.First(Function(b) b.Text = "Open").PerformClick()
                                       Else
-                                          For Each box In dialog.Controls.OfType(Of TextBox)()
-                                              box.Text = typed
-                                          Next
+                                          If typed IsNot Nothing Then
+                                              For Each box In dialog.Controls.OfType(Of TextBox)()
+                                                  box.Text = typed
+                                              Next
+                                          End If
                                           dialog.DialogResult = DialogResult.OK
                                       End If
                                   Next

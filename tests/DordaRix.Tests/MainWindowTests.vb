@@ -216,3 +216,22 @@ Public Class CloseTests
                End Sub)
     End Sub
 End Class
+
+''' <summary>
+''' J22's dialog menus, with the main window not shown: Mono's WebBrowser throws from Refresh when a
+''' modal dialog disables a form whose browser has a window, as the main window's have once shown.
+''' </summary>
+Public Class AppearanceDialogTests
+    <Fact>
+    Public Sub MessageBoardColourAndFontMenusChangeTheScrollingText()
+        Ui.Run(Sub()
+                   Dim m = DordaRix.My.MyProject.Forms.CreatePic5
+                   m.ColorDialog1.Color = Color.Red
+                   FrmMainTests.Answering(DialogResult.OK, "", Sub() m.MessageBoardToolStripMenuItem1.PerformClick())
+                   Assert.Equal(Color.Red.ToArgb(), m.RollingText.ForeColor.ToArgb())
+                   m.FontDialog1.Font = New Font(FontFamily.GenericSerif, 20)
+                   FrmMainTests.Answering(DialogResult.OK, Nothing, Sub() m.MessageBoardToolStripMenuItem.PerformClick())
+                   Assert.Equal(20.0F, m.RollingText.Font.Size)
+               End Sub)
+    End Sub
+End Class
