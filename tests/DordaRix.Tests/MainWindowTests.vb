@@ -102,6 +102,28 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
+    ''' <summary>J11: the pictures scenario asks for pictures while the scan found none, and frames a scanned one once it has.</summary>
+    <Fact>
+    Public Sub PicturesScenarioAsksForPicturesUntilTheScanFindsSome()
+        Program.Start()
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   Dim frame = DordaRix.My.MyProject.Forms.CreateText13
+                   For Each list In {m.ListBox31, m.ListBox32, m.ListBox33}
+                       list.Items.Clear()
+                   Next
+                   frame.Hide()
+                   m.PicturesPanoramaToolStripMenuItem.PerformClick()
+                   Assert.StartsWith("Add Pictures", DordaRix.My.MyProject.Forms.UserMessage2.ExtWebTimingMsg2.Text)
+                   Assert.False(frame.Visible)
+                   m.GetPictures()
+                   m.PicturesPanoramaToolStripMenuItem.PerformClick()
+                   Assert.True(frame.Visible)
+                   Assert.Contains(frame.CreatePictureBox1.ImageLocation, m.ListBox31.Items.Cast(Of String))
+                   frame.Hide()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
         Program.Start()
