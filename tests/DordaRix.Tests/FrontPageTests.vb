@@ -60,6 +60,17 @@ Public Class FrontPageTests
                End Sub)
     End Sub
 
+    ''' <summary>J2: the promo timer shows a message from the content server in the front page's scroller.</summary>
+    <Fact>
+    Public Sub PromoTimerShowsAServedMessage()
+        Dim front = StartFront()
+        Ui.Run(Sub()
+                   front.RollingText.Text = ""
+                   Raise(front.Timer6, "OnTick", EventArgs.Empty)
+                   Assert.Matches("^Front page news \d+ from the stand-in server\.$", front.RollingText.Text)
+               End Sub)
+    End Sub
+
     ''' <summary>J4: a dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search.</summary>
     <Fact>
     Public Sub DropAndPromoSearch()

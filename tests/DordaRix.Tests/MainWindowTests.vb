@@ -124,6 +124,17 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ''' <summary>J12: the news timer puts a message from the news server in the main window's scroller.</summary>
+    <Fact>
+    Public Sub NewsTimerShowsAServedMessage()
+        Program.Start()
+        Ui.Run(Sub()
+                   Program.Main.RollingText.Text = ""
+                   Raise(Program.Main.Timer7, "OnTick", EventArgs.Empty)
+                   Assert.EndsWith("from the stand-in server.", Program.Main.RollingText.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
         Program.Start()
