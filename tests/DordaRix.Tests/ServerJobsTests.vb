@@ -145,7 +145,7 @@ Public Class ServerJobsTests
         Assert.True(Ui.Get(Function() forms.Personal.Visible))
     End Sub
 
-    ''' <summary>J2: the selector files on the server decide what FrontPage's panes show.</summary>
+    ''' <summary>J2: the selector files on the server decide what FrontPage's panes show; an empty one gives the built-in art.</summary>
     <Fact>
     Public Sub J2_SelectorFilesDecideWhatThePanesShow()
         Dim promos = "files.photoboard.example/ClicBrowse/PROMOPICS/"
@@ -160,6 +160,13 @@ Public Class ServerJobsTests
                                     Assert.Equal(New Size(64, 48), front.FrontLeftPic.Image.Size)
                                     Assert.Equal("Own promo text", front.FrontPageTxt2.Text)
                                     Assert.True(front.FrontPageTxt2.Visible)
+                                End Sub))
+        ' An empty selector gives the built-in art.
+        ServingOwn(promos & "FrontPageSelector/FrontPageLeftSelection.txt", "",
+                   Sub() Ui.Run(Sub()
+                                    Dim front = forms.FrontPage
+                                    Ui.Raise(front, "OnLoad", EventArgs.Empty)
+                                    Assert.Equal(DordaRix.My.Resources.FinalArt2.Size, front.FrontLeftPic.Image.Size)
                                 End Sub))
     End Sub
 End Class
