@@ -128,7 +128,7 @@ Partial Public Class CreatePic5
                         Dim picRandom As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList1.Items.Count))
-                            Me.randomnum.Text = picRandom.Next(1, rand)
+                            Me.randomnum.Text = picRandom.Next(1, rand + 1)
                             Me.ChordsDJList1.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -138,7 +138,7 @@ Partial Public Class CreatePic5
                         Dim picRandom2 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList2.Items.Count))
-                            Me.randomnum.Text = picRandom2.Next(1, rand)
+                            Me.randomnum.Text = picRandom2.Next(1, rand + 1)
                             Me.ChordsDJList2.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -151,7 +151,7 @@ Partial Public Class CreatePic5
                         Dim picRandom3 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList3.Items.Count))
-                            Me.randomnum.Text = picRandom3.Next(1, rand)
+                            Me.randomnum.Text = picRandom3.Next(1, rand + 1)
                             Me.ChordsDJList3.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
                         Dim picRandom4 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList4.Items.Count))
-                            Me.randomnum.Text = picRandom4.Next(1, rand)
+                            Me.randomnum.Text = picRandom4.Next(1, rand + 1)
                             Me.ChordsDJList4.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -236,7 +236,7 @@ Partial Public Class CreatePic5
                         Dim picRandom As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList1.Items.Count))
-                            Me.randomnum.Text = picRandom.Next(1, rand)
+                            Me.randomnum.Text = picRandom.Next(1, rand + 1)
                             Me.ChordsDJList1.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -246,7 +246,7 @@ Partial Public Class CreatePic5
                         Dim picRandom2 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList2.Items.Count))
-                            Me.randomnum.Text = picRandom2.Next(1, rand)
+                            Me.randomnum.Text = picRandom2.Next(1, rand + 1)
                             Me.ChordsDJList2.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -258,7 +258,7 @@ Partial Public Class CreatePic5
                         Dim picRandom3 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList3.Items.Count))
-                            Me.randomnum.Text = picRandom3.Next(1, rand)
+                            Me.randomnum.Text = picRandom3.Next(1, rand + 1)
                             Me.ChordsDJList3.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try
@@ -271,7 +271,7 @@ Partial Public Class CreatePic5
                         Dim picRandom4 As Random = New Random()
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList4.Items.Count))
-                            Me.randomnum.Text = picRandom4.Next(1, rand)
+                            Me.randomnum.Text = picRandom4.Next(1, rand + 1)
                             Me.ChordsDJList4.SelectedIndex = CInt(Me.randomnum.Text) - 1
                         Catch
                         End Try

@@ -89,7 +89,7 @@ Partial Public Class CreatePic5
                                 Dim r9 As New Random
                                 Try
                                     Dim AN3 As Integer = CInt((ChordsDJList1.Items.Count))
-                                    randomnum.Text = r9.Next(1, AN3)
+                                    randomnum.Text = r9.Next(1, AN3 + 1)
                                     ChordsDJList1.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -99,7 +99,7 @@ Partial Public Class CreatePic5
                                 Dim r10 As New Random
                                 Try
                                     Dim AN4 As Integer = CInt((ChordsDJList2.Items.Count))
-                                    randomnum.Text = r10.Next(1, AN4)
+                                    randomnum.Text = r10.Next(1, AN4 + 1)
                                     ChordsDJList2.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -111,7 +111,7 @@ Partial Public Class CreatePic5
                                 Dim r11 As New Random
                                 Try
                                     Dim AN5 As Integer = CInt((ChordsDJList3.Items.Count))
-                                    randomnum.Text = r11.Next(1, AN5)
+                                    randomnum.Text = r11.Next(1, AN5 + 1)
                                     ChordsDJList3.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -123,7 +123,7 @@ Partial Public Class CreatePic5
                                 Dim r12 As New Random
                                 Try
                                     Dim AN6 As Integer = CInt((ChordsDJList4.Items.Count))
-                                    randomnum.Text = r12.Next(1, AN6)
+                                    randomnum.Text = r12.Next(1, AN6 + 1)
                                     ChordsDJList4.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -246,7 +246,7 @@ Partial Public Class CreatePic5
                                 Dim r9 As New Random
                                 Try
                                     Dim AN3 As Integer = CInt((ChordsDJList1.Items.Count))
-                                    randomnum.Text = r9.Next(1, AN3)
+                                    randomnum.Text = r9.Next(1, AN3 + 1)
                                     ChordsDJList1.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
                                 Dim r10 As New Random
                                 Try
                                     Dim AN4 As Integer = CInt((ChordsDJList2.Items.Count))
-                                    randomnum.Text = r10.Next(1, AN4)
+                                    randomnum.Text = r10.Next(1, AN4 + 1)
                                     ChordsDJList2.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -268,7 +268,7 @@ Partial Public Class CreatePic5
                                 Dim r11 As New Random
                                 Try
                                     Dim AN5 As Integer = CInt((ChordsDJList3.Items.Count))
-                                    randomnum.Text = r11.Next(1, AN5)
+                                    randomnum.Text = r11.Next(1, AN5 + 1)
                                     ChordsDJList3.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try
@@ -280,7 +280,7 @@ Partial Public Class CreatePic5
                                 Dim r12 As New Random
                                 Try
                                     Dim AN6 As Integer = CInt((ChordsDJList4.Items.Count))
-                                    randomnum.Text = r12.Next(1, AN6)
+                                    randomnum.Text = r12.Next(1, AN6 + 1)
                                     ChordsDJList4.SelectedIndex = CInt((randomnum.Text)) - 1
                                 Catch
                                 End Try

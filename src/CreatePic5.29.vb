@@ -118,7 +118,7 @@ Partial Public Class CreatePic5
                             oRandom = New Random
                             Try
                                 iMaxRandomNumber = CStr(ChordsDJList1.Items.Count)
-                                randomnum.Text = oRandom.Next(1, iMaxRandomNumber)
+                                randomnum.Text = oRandom.Next(1, iMaxRandomNumber + 1)
                                 ChordsDJList1.SelectedIndex = CInt(randomnum.Text) - 1
                             Catch
                             End Try
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
                             oRandom2 = New Random
                             Try
                                 iMaxRandomNumber2 = CStr(ChordsDJList2.Items.Count)
-                                randomnum.Text = oRandom2.Next(1, iMaxRandomNumber2)
+                                randomnum.Text = oRandom2.Next(1, iMaxRandomNumber2 + 1)
                                 ChordsDJList2.SelectedIndex = CInt(randomnum.Text) - 1
                             Catch
                             End Try
@@ -146,7 +146,7 @@ Partial Public Class CreatePic5
                             oRandom3 = New Random
                             Try
                                 iMaxRandomNumber3 = CStr(ChordsDJList3.Items.Count)
-                                randomnum.Text = oRandom3.Next(1, iMaxRandomNumber3)
+                                randomnum.Text = oRandom3.Next(1, iMaxRandomNumber3 + 1)
                                 ChordsDJList3.SelectedIndex = CInt(randomnum.Text) - 1
                             Catch
                             End Try
@@ -161,7 +161,7 @@ Partial Public Class CreatePic5
                             oRandom4 = New Random
                             Try
                                 iMaxRandomNumber4 = CStr(ChordsDJList4.Items.Count)
-                                randomnum.Text = oRandom4.Next(1, iMaxRandomNumber4)
+                                randomnum.Text = oRandom4.Next(1, iMaxRandomNumber4 + 1)
                                 ChordsDJList4.SelectedIndex = CInt(randomnum.Text) - 1
                             Catch
                             End Try

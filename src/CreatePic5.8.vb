@@ -195,10 +195,10 @@ Partial Public Class CreatePic5
                 Dim w As Integer
                 w = CInt(CStr(TransitionList.Items.Count))
                 ' randomnum carries each pick as text, so after this method it shows the value
-                ' drawn for ListBox34. When w is 1, Next(1, 1) returns 1 and the index is 0. When
-                ' w is 0, Next throws because the minimum exceeds the maximum, and the empty Catch
-                ' leaves the earlier selection in place.
-                randomnum.Text = CStr(r.Next(1, w))
+                ' drawn for ListBox34. Next(1, w + 1) returns 1 to w, so the index is 0 to w - 1.
+                ' When w is 0, index 0 does not exist, and the empty Catch leaves the earlier
+                ' selection in place.
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 TransitionList.SelectedIndex = temp
@@ -210,7 +210,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ListBox31.Items.Count))
-                randomnum.Text = CStr(r.Next(1, w))
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ListBox31.SelectedIndex = temp
@@ -220,7 +220,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ListBox32.Items.Count))
-                randomnum.Text = CStr(r.Next(1, w))
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ListBox32.SelectedIndex = temp
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ListBox33.Items.Count))
-                randomnum.Text = CStr(r.Next(1, w))
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ListBox33.SelectedIndex = temp
@@ -240,7 +240,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ListBox34.Items.Count))
-                randomnum.Text = CStr(r.Next(1, w))
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ListBox34.SelectedIndex = temp
@@ -268,9 +268,9 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ChordsDJList2.Items.Count))
-                ' The same bounds apply as in GetPictures: with one item the index is 0, and with
-                ' none Next throws and the selection is left as it was.
-                randomnum.Text = CStr(r.Next(1, w))
+                ' The same bounds apply as in GetPictures: any item can be drawn, and with none the
+                ' selection is left as it was.
+                randomnum.Text = CStr(r.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ChordsDJList2.SelectedIndex = temp
@@ -292,7 +292,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ChordsDJList3.Items.Count))
-                randomnum.Text = CStr(rs.Next(1, w))
+                randomnum.Text = CStr(rs.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ChordsDJList3.SelectedIndex = temp
@@ -311,7 +311,7 @@ Partial Public Class CreatePic5
             Try
                 Dim w As Integer
                 w = CInt(CStr(ChordsDJList4.Items.Count))
-                randomnum.Text = CStr(rss.Next(1, w))
+                randomnum.Text = CStr(rss.Next(1, w + 1))
 
                 Dim temp As Integer = CInt(randomnum.Text) - 1
                 ChordsDJList4.SelectedIndex = temp

@@ -102,6 +102,25 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
+    ''' <summary>J11: the picture scan's random pick can reach every picture it found.</summary>
+    <Fact>
+    Public Sub PictureScanCanPickEveryPicture()
+        Program.Start()
+        Dim picked As New HashSet(Of String)
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   For i = 1 To 40
+                       For Each list In {m.TransitionList, m.ListBox31, m.ListBox32, m.ListBox33, m.ListBox34}
+                           list.Items.Clear()
+                       Next
+                       m.GetPictures()
+                       picked.Add(CStr(m.ListBox31.SelectedItem))
+                   Next
+               End Sub)
+        ' Two pictures made in C:\CmPictures: a pick that leaves out the last entry finds only the first.
+        Assert.Equal(2, picked.Count)
+    End Sub
+
     ''' <summary>J11: the pictures scenario asks for pictures while the scan found none, and frames a scanned one once it has.</summary>
     <Fact>
     Public Sub PicturesScenarioAsksForPicturesUntilTheScanFindsSome()
