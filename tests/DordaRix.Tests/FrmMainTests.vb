@@ -178,6 +178,23 @@ Public Class FrmMainTests
                End Sub)
     End Sub
 
+    ''' <summary>J26 from the panel: one colour for all four borders, their pictures hidden so it shows.</summary>
+    <Fact>
+    Public Sub OneColourForAllBorders()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmMain
+                   f.Show()
+                   Dim frame = Forms.CreateText13
+                   Assert.True(OnPanel(f.ManualColor, f.TurnBordersOn))
+                   f.TurnBordersOn.PerformClick()
+                   frame.BorderPictureBox2.Visible = True
+                   f.ColorDialog1.Color = Color.Blue
+                   Answering(DialogResult.OK, Nothing, Sub() f.ManualColor.PerformClick())
+                   Assert.All({frame.Panel1, frame.Panel2, frame.Panel3, frame.Panel4}, Sub(p) Assert.Equal(Color.Blue.ToArgb(), p.BackColor.ToArgb()))
+                   Assert.False(frame.BorderPictureBox2.Visible)
+                   frame.Hide()
+               End Sub)
+    End Sub
     <Fact>
     Public Sub DragHandleCollageTimerAndOpacitySlider()
         Ui.Run(Sub()
