@@ -101,7 +101,6 @@ Public Class MainWindowTests
         Assert.Contains(opened(1), Searches("dordarix"))
     End Sub
 
-    ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
     ''' <summary>J11: the picture scan's random pick can reach every picture it found.</summary>
     <Fact>
     Public Sub PictureScanCanPickEveryPicture()
@@ -154,6 +153,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
         Program.Start()
