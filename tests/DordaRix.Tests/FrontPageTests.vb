@@ -91,10 +91,11 @@ Public Class FrontPageTests
 End Class
 
 ''' <summary>
-''' J4's Help, with FrontPage alone shown: Mono's WebBrowser throws from Refresh when a message box
-''' disables a form whose browser has a window, as the main window's have once the start shows it.
+''' J4's Help and colour, with FrontPage alone shown: Mono's WebBrowser throws from Refresh when a
+''' message box or dialog disables a form whose browser has a window, as the main window's have once
+''' the start shows it.
 ''' </summary>
-Public Class HelpTests
+Public Class FrontPageDialogTests
     <Fact>
     Public Sub HelpWritesTheUserGuide()
         Dim front = Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
@@ -102,6 +103,21 @@ Public Class HelpTests
         File.Delete("C:\CmFiles\ClicUsersGuide.pdf")
         Dialogs.Answer(Sub() Ui.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
         Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
+    End Sub
+
+    ''' <summary>Double-clicking Panel4 gives all four panels the colour picked; double-clicking the picture opens the site.</summary>
+    <Fact>
+    Public Sub Panel4PicksTheColourAndThePictureOpensTheSite()
+        Dim front = Ui.Get(Function() DordaRix.My.MyProject.Forms.FrontPage)
+        Browser.Expect("http://www.photoboard.example")
+        Ui.Run(Sub()
+                   front.Show()
+                   front.ColorDialog1.Color = Drawing.Color.Green
+                   FrmMainTests.Answering(DialogResult.OK, Nothing, Sub() Raise(front.Panel4, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)))
+                   Assert.All({front.Panel1, front.Panel2, front.Panel3, front.Panel4}, Sub(p) Assert.Equal(Drawing.Color.Green.ToArgb(), p.BackColor.ToArgb()))
+                   Raise(front.CreatePictureBox1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+               End Sub)
+        Assert.Equal({"http://www.photoboard.example"}, Browser.Opened(1))
     End Sub
 End Class
 
