@@ -8,35 +8,6 @@ Public Class CollageSenderTests
             Return DordaRix.My.MyProject.Forms
         End Get
     End Property
-    Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-
-
-    ''' <summary>
-    ''' Runs the action on the UI thread while a timer there closes each message box it opens,
-    ''' and hands back the texts of the boxes it closed.
-    ''' </summary>
-    Private Shared Function RunClosingMessages(action As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Ui.Run(Sub()
-                   Dim t As New Windows.Forms.Timer With {.Interval = 200}
-                   AddHandler t.Tick, Sub()
-                                          For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                              If f.GetType().Name.Contains("MessageBox") Then
-                                                  texts.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " &
-                                                            CStr(If(f.GetType().GetField("msgbox_text", Flags)?.GetValue(f), "")))
-                                                  f.Close()
-                                              End If
-                                          Next
-                                      End Sub
-                   t.Start()
-                   Try
-                       action()
-                   Finally
-                       t.Stop()
-                   End Try
-               End Sub)
-        Return texts
-    End Function
 
     <Fact>
     Public Sub DroppedFileReachesTextLinksAndListOneIsSavedToTxt()
@@ -61,11 +32,11 @@ Public Class CollageSenderTests
                                    Return texts().Contains(dropped)
                                End Function, 5000))
 
-        Dim boxes = RunClosingMessages(Sub()
+        Dim boxes = Dialogs.Answer(Sub()
                                            Dim dialog = Forms.PlayerControl.SaveFileDialog1
                                            dialog.FileName = saved
                                            Raise(dialog, "OnFileOk", New ComponentModel.CancelEventArgs())
-                                       End Sub)
+                                       End Sub, DialogResult.OK)
         Assert.Equal({dropped}, File.ReadAllLines(saved))
         Assert.Single(boxes)
     End Sub
@@ -104,7 +75,7 @@ Public Class CollageSenderTests
 
     <Fact>
     Public Sub EmailFormAddsAndResetsNewsLinksAndTriesTheMailServer()
-        Dim boxes = RunClosingMessages(Sub()
+        Dim boxes = Dialogs.Answer(Sub()
                                            Raise(Forms.CreatePic5.CategoryLbl, "OnClick", EventArgs.Empty)
                                            Dim ls = Forms.LinkSender
                                            Assert.True(ls.Visible)
@@ -121,7 +92,7 @@ Public Class CollageSenderTests
                                            ls.Button2.PerformClick()
                                            ls.txtMsg.Text = "Link: news.example/today"
                                            ls.Button2.PerformClick()
-                                       End Sub)
+                                       End Sub, DialogResult.OK)
         Assert.Contains("Add a Message or Attachment", boxes(2))
         ' The send reaches SmtpClient.Send: with no mail server here it ends in the busy message,
         ' with the mail stand-in running the progress timer starts.

@@ -120,38 +120,3 @@ Public Class FrontPageDialogTests
         Assert.Equal({"http://www.photoboard.example"}, Browser.Opened(1))
     End Sub
 End Class
-
-''' <summary>Answers the message boxes a handler opens, as a user would, and hands back their texts.</summary>
-Public Module Dialogs
-    Public Function Answer(action As Action, result As DialogResult) As Collections.Generic.List(Of String)
-        Dim texts As New Collections.Generic.List(Of String)
-        Dim done As New ManualResetEvent(False)
-        Dim failure As Exception = Nothing
-        Ui.BeginRun(Sub()
-                                                                                  Try
-                                                                                      action()
-                                                                                  Catch ex As Exception
-                                                                                      failure = ex
-                                                                                  End Try
-                                                                                  done.Set()
-                                                                              End Sub)
-        Dim until = DateTime.Now.AddSeconds(30)
-        While Not done.WaitOne(100) AndAlso DateTime.Now < until
-            Ui.Run(Sub()
-                       Dim open As New Collections.Generic.List(Of Form)
-                       For Each f As Form In Application.OpenForms
-                           open.Add(f)
-                       Next
-                       For Each f As Form In open
-                           If f.GetType().Name = "MessageBoxForm" Then
-                               Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                               texts.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                               f.DialogResult = result
-                           End If
-                       Next
-                   End Sub)
-        End While
-        If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
-        Return texts
-    End Function
-End Module

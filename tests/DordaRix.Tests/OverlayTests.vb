@@ -1,7 +1,5 @@
 ''' <summary>J1's start flow after the version check, J19, J26, J30: the overlay windows, reached from the program's start.</summary>
 Public Class OverlayTests
-    Private Shared ReadOnly Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-
     Private Shared Function Down(x As Integer, y As Integer) As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
     End Function

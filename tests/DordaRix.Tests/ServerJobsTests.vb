@@ -11,36 +11,6 @@ Public Class ServerJobsTests
         End Get
     End Property
 
-    ''' <summary>Runs the action on the UI thread, answering each message box it shows; returns their texts.</summary>
-    Private Shared Function Answering(answer As DialogResult, action As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim answered As New List(Of Form)
-        Dim done As Boolean = False
-        Dim closer As New Thread(Sub()
-                                     Do Until done
-                                         Thread.Sleep(200)
-                                         Ui.Run(Sub()
-                                                    For Each box As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                                                        Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                                        If text Is Nothing OrElse answered.Contains(box) Then Continue For
-                                                        answered.Add(box)
-                                                        texts.Add(CStr(text.GetValue(box)))
-                                                        box.DialogResult = answer
-                                                    Next
-                                                End Sub)
-                                     Loop
-                                 End Sub)
-        closer.IsBackground = True
-        closer.Start()
-        Try
-            Ui.Run(action)
-        Finally
-            done = True
-            closer.Join()
-        End Try
-        Return texts
-    End Function
-
     ''' <summary>A file of the stand-in server's folder stubs/web.</summary>
     Private Shared Function Served(relative As String) As String
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -72,7 +42,7 @@ Public Class ServerJobsTests
                    login.User.Text = "demo"
                    login.Password.Text = "wrong"
                End Sub)
-        Dim texts = Answering(DialogResult.OK, Sub() login.MouseClicSIgnIn.PerformClick())
+        Dim texts = Dialogs.Answer(Sub() login.MouseClicSIgnIn.PerformClick(), DialogResult.OK)
         Assert.Contains(texts, Function(t) t.StartsWith("Invalid Login"))
         Assert.False(Ui.Get(Function() forms.CreateText14.Visible))
         Assert.NotEqual("Active", DordaRix.My.MySettings.Default.SignStatus)
@@ -103,7 +73,7 @@ Public Class ServerJobsTests
                    DordaRix.My.MySettings.Default.SignStatus = ""
                End Sub)
         ' Not signed in: the price from MessageSubscription.txt and the offer.
-        Dim texts = Answering(DialogResult.No, Sub() uMix.PerformClick())
+        Dim texts = Dialogs.Answer(Sub() uMix.PerformClick(), DialogResult.No)
         Assert.Contains(texts, Function(t) t.Contains("just a: $4.99 subscription plan"))
 
         ' Signed in, but the served usersPermit.txt lists nobody: refused, then the offer.
@@ -112,14 +82,14 @@ Public Class ServerJobsTests
                    login.Password.Text = "demo2024"
                    DordaRix.My.MySettings.Default.SignStatus = "Active"
                End Sub)
-        texts = Answering(DialogResult.No, Sub() uMix.PerformClick())
+        texts = Dialogs.Answer(Sub() uMix.PerformClick(), DialogResult.No)
         Assert.Contains(texts, Function(t) t.StartsWith("To use this feature you must have a Subscription Plan"))
         Assert.Contains(texts, Function(t) t.Contains("[$4.99 subscription plan. ]"))
         Assert.False(Ui.Get(Function() forms.frmMain.Visible))
 
         ' The test's own list names the user: frmMain opens.
         ServingOwn("files.example/Body/usersPermit.txt", "demo:demo2024" & vbLf,
-                   Sub() Assert.Empty(Answering(DialogResult.No, Sub() uMix.PerformClick())))
+                   Sub() Assert.Empty(Dialogs.Answer(Sub() uMix.PerformClick(), DialogResult.No)))
         Assert.True(Ui.Get(Function() forms.frmMain.Visible))
         Ui.Run(Sub()
                    forms.frmMain.Hide()
@@ -136,12 +106,12 @@ Public Class ServerJobsTests
         ' A newer version served: the offer to download it; "No" goes on to Personal.
         Dim texts As List(Of String) = Nothing
         ServingOwn("updates.example/ULink/Body/ULinkVersion.txt", "8.0.0.3",
-                   Sub() texts = Answering(DialogResult.No, tick))
+                   Sub() texts = Dialogs.Answer(tick, DialogResult.No))
         Assert.Contains(texts, Function(t) t.StartsWith("Newer version available!"))
 
         ' The same version: no offer, Personal shows.
         Ui.Run(Sub() forms.Personal.Close())
-        Assert.Empty(Answering(DialogResult.No, tick))
+        Assert.Empty(Dialogs.Answer(tick, DialogResult.No))
         Assert.True(Ui.Get(Function() forms.Personal.Visible))
     End Sub
 

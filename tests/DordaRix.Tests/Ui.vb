@@ -124,3 +124,36 @@ Public Module Browser
         Return urls()
     End Function
 End Module
+
+''' <summary>Answers the message boxes a handler opens, as a user would, and hands back their texts.</summary>
+Public Module Dialogs
+    ''' <summary>Runs the action on the UI thread while each message box it opens is answered with the result, from this thread.</summary>
+    Public Function Answer(action As Action, result As DialogResult) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answered As New List(Of Form)
+        Dim done As New ManualResetEvent(False)
+        Dim failure As Exception = Nothing
+        Ui.BeginRun(Sub()
+                        Try
+                            action()
+                        Catch ex As Exception
+                            failure = ex
+                        End Try
+                        done.Set()
+                    End Sub)
+        Dim until = DateTime.Now.AddSeconds(30)
+        While Not done.WaitOne(100) AndAlso DateTime.Now < until
+            Ui.Run(Sub()
+                       For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                           Dim text = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                           If text Is Nothing OrElse answered.Contains(box) Then Continue For
+                           answered.Add(box)
+                           texts.Add(CStr(text.GetValue(box)))
+                           box.DialogResult = result
+                       Next
+                   End Sub)
+        End While
+        If failure IsNot Nothing Then Throw New Exception("On the UI thread: " & failure.ToString(), failure)
+        Return texts
+    End Function
+End Module
