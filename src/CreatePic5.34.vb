@@ -168,8 +168,8 @@ Partial Public Class CreatePic5
     End Sub
     ''' <summary>
     ''' Fades the form out, swaps the menu layout for the web preview, maximizes, fades back in,
-    ''' then switches which timers run. Hiding happens between the two fades so the panel swap is
-    ''' not seen at full opacity.
+    ''' then switches which timers run and refreshes the links (SiteRefresher). Hiding happens
+    ''' between the two fades so the panel swap is not seen at full opacity.
     ''' </summary>
     Private Sub SiteRefreshCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiteRefreshCat.Click
         Try
@@ -232,6 +232,8 @@ Partial Public Class CreatePic5
             ' blocking opacity loops.
             Timer9.Enabled = False : Timer2.Enabled = True
             Timer13.Enabled = False : Timer18.Enabled = True
+            ' Then the links: the category and juke box captions come from the lists server.
+            SiteRefresher()
 
             ' When FrontPage is visible, focus is left where it is. Otherwise this form takes
             ' focus, and CreateText13 takes it when its Panel1 is showing.

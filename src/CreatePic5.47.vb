@@ -103,4 +103,15 @@ Partial Public Class CreatePic5
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' "Links / Texts Options" opens the collage sender (PlayerControl), whose lists give the text
+    ''' links and tickers their texts.
+    ''' </summary>
+    Private Sub WebAddressColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebAddressColorToolStripMenuItem.Click
+        Try
+            PlayerControl.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

@@ -79,7 +79,7 @@ Public Class CreateText1
     Private Sub BingToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BingToolStripMenuItem.Click
         Try
 
-            System.Diagnostics.Process.Start("http://www.bing.com/search?q=" & Uri.EscapeDataString(Text1.Text) & "=Submit+Query&qs=ds&form=QBLH")
+            System.Diagnostics.Process.Start("http://www.bing.com/search?q=" & Uri.EscapeDataString(Text1.Text) & "&qs=ds&form=QBLH")
         Catch ex As Exception
         End Try
     End Sub

@@ -42,6 +42,8 @@ Partial Public Class CreateText16
                 System.Threading.Thread.Sleep(100)
 
             Next dblCounter
+            ' The countdown starts as the frame opens; Timer3 and Timer4 then hand over to each other.
+            Timer3.Enabled = True
 
             Try
                 Me.FormBorderStyle = FormBorderStyle.None ' hides the form border

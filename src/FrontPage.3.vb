@@ -480,7 +480,7 @@ Partial Public Class FrontPage
                 '-----------------------------------------------------------------------------
                 FrontLeftPic.ImageLocation = fileName
                 '-----------------------------------------------------------------------------
-                Dim img As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
+                Dim img As New Bitmap(FrontLeftPic.Image, New Size(320, 240))
                 img.SetResolution(320, 240)
                 FrontLeftPic.Image = img
                 '-----------------------------------------------------------------------------
@@ -617,7 +617,7 @@ Partial Public Class FrontPage
 
                 '-----------------------------------------------------------------------------
 
-                Dim img As New Bitmap(FrontLeftPic.Image, New Size(320, 240))
+                Dim img As New Bitmap(FrontRightPic.Image, New Size(320, 240))
                 img.SetResolution(320, 240)
 
                 FrontRightPic.Image = img

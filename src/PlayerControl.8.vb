@@ -328,5 +328,20 @@ Partial Public Class PlayerControl
         End Try
     End Sub
 
-   
+    ''' <summary>
+    ''' "Access Collage with Text" shows the text pop-outs CreateText1-8 with the links picked for them.
+    ''' </summary>
+    Private Sub CallCollageText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CallCollageText.Click
+        Try
+            CreateText1.Show()
+            CreateText2.Show()
+            CreateText3.Show()
+            CreateText4.Show()
+            CreateText5.Show()
+            CreateText6.Show()
+            CreateText7.Show()
+            CreateText8.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

@@ -9,17 +9,22 @@ Public Class CollageSenderTests
         End Get
     End Property
 
+    ''' <summary>J27: "Links / Texts Options" opens the sender; a typed page and a dropped file join its list, reach the text links and are saved to a .txt.</summary>
     <Fact>
-    Public Sub DroppedFileReachesTextLinksAndListOneIsSavedToTxt()
+    Public Sub SenderOpensFromTheMainMenuAndItsTypedAndDroppedListIsSavedToTxt()
         Dim dropped = Path.GetFullPath("sender-song.mp3")
         Dim saved = Path.Combine(Path.GetTempPath(), "dordarix-list1.txt")
         File.Delete(saved)
         Ui.Run(Sub()
+                   Forms.CreatePic5.WebAddressColorToolStripMenuItem.PerformClick()
                    Dim pc = Forms.PlayerControl
+                   Assert.True(pc.Visible)
                    pc.ClearSelecFiles.PerformClick()
+                   pc.LoadPage.Text = "typed.example.net"
+                   pc.addtoSenderList.PerformClick()
                    Dim data As New DataObject(DataFormats.FileDrop, New String() {dropped})
                    Raise(pc.SenderListBox, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
-                   Assert.Equal("1", pc.PiclistboxLbQty1.Text)
+                   Assert.Equal("2", pc.PiclistboxLbQty1.Text)
                    Assert.Equal(dropped, pc.SenderGroupBoxG.SelectedItem)
                End Sub)
         ' clic() writes the selection of a randomly picked list into one of CreateText1-8; lists
@@ -37,19 +42,34 @@ Public Class CollageSenderTests
                                            dialog.FileName = saved
                                            Raise(dialog, "OnFileOk", New ComponentModel.CancelEventArgs())
                                        End Sub, DialogResult.OK)
-        Assert.Equal({dropped}, File.ReadAllLines(saved))
+        Assert.Equal({"typed.example.net", dropped}, File.ReadAllLines(saved))
         Assert.Single(boxes)
+        Ui.Run(Sub() Forms.PlayerControl.Hide())
     End Sub
 
+    ''' <summary>J28: the right-click Google and Bing searches hand on the text alone.</summary>
     <Fact>
-    Public Sub GoogleItHandsTheSearchUrlToTheBrowser()
-        Dim url = "http://www.google.com/search?h1=en&q=dorda%20rix&aq=f&oq="
-        Browser.Expect(url)
+    Public Sub GoogleAndBingHandTheSearchUrlToTheBrowser()
+        Dim urls = {"http://www.google.com/search?h1=en&q=dorda%20rix&aq=f&oq=", "http://www.bing.com/search?q=dorda%20rix&qs=ds&form=QBLH"}
+        Browser.Expect(urls)
         Ui.Run(Sub()
                    Forms.CreateText1.Text1.Text = "dorda rix"
                    Forms.CreateText1.GoogleSearchToolStripMenuItem.PerformClick()
+                   Forms.CreateText1.BingToolStripMenuItem.PerformClick()
                End Sub)
-        Assert.Equal({url}, Browser.Opened(1))
+        Assert.Equal(urls, Browser.Opened(2))
+    End Sub
+
+    ''' <summary>J29: the readout's "16" opens CreateText16, whose countdown starts and counts down.</summary>
+    <Fact>
+    Public Sub SixteenOfTheReadoutOpensACountdownThatCounts()
+        Ui.Run(Sub()
+                   Forms.CreatePic5.FrameToolStripMenuItem.PerformClick()
+                   Raise(Forms.coordinates.Label201, "OnClick", EventArgs.Empty)
+                   Assert.True(Forms.CreateText16.Visible)
+               End Sub)
+        Assert.True(Ui.WaitFor(Function() Forms.CreateText16.Text1.Text = "34", 5000))
+        Ui.Run(Sub() Forms.CreateText16.Close())
     End Sub
 
     <Fact>

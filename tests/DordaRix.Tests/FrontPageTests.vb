@@ -75,12 +75,18 @@ Public Class FrontPageTests
     <Fact>
     Public Sub DropAndPromoSearch()
         Dim front = StartFront()
-        Dim blue = Picture(Drawing.Color.Blue), red = Picture(Drawing.Color.Red)
-        Ui.Run(Sub()
-                   Drop(front.CreatePictureBox1, blue)
-                   Assert.NotEqual(DragDropEffects.None, Drop(front.FrontLeftPic, red))
-               End Sub)
-        Assert.True(Ui.WaitFor(Function() front.FrontLeftPic.Image IsNot Nothing AndAlso DirectCast(front.FrontLeftPic.Image, Drawing.Bitmap).GetPixel(5, 5).ToArgb() = Drawing.Color.Red.ToArgb(), 5000))
+        Dim shows = Function(box As PictureBox, colour As Drawing.Color) box.Image IsNot Nothing AndAlso DirectCast(box.Image, Drawing.Bitmap).GetPixel(5, 5).ToArgb() = colour.ToArgb()
+        Dim panes = {front.CreatePictureBox1, front.FrontLeftPic, front.FrontRightPic}
+        Dim colours = {Drawing.Color.Blue, Drawing.Color.Red, Drawing.Color.Green}
+        ' Each pane comes to its own picture, never showing the pane before's on the way.
+        For i = 0 To 2
+            Dim n = i
+            Ui.Run(Sub()
+                       Assert.NotEqual(DragDropEffects.None, Drop(panes(n), Picture(colours(n))))
+                       If n > 0 Then Assert.False(shows(panes(n), colours(n - 1)))
+                   End Sub)
+            Assert.True(Ui.WaitFor(Function() shows(panes(n), colours(n)), 5000))
+        Next
         Ui.Run(Sub()
                    front.FrontPageTxt1.Text = "music news"
                    front.ToolStripMenuItem1.PerformClick()

@@ -153,6 +153,36 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ''' <summary>J28, J12: "Access Collage with Text" shows the eight text links, each with a link picked from the lists the start read from the servers.</summary>
+    <Fact>
+    Public Sub AccessCollageWithTextShowsTheTextLinksWithServedPicks()
+        Program.Start()
+        Dim served = {"content.example/ULink/Body/FaceWorld.txt", "lists.example/body/FaceWorldWideWeb.txt", "lists.example/body/FaceWorldTexts.txt"}.SelectMany(Function(file) IO.File.ReadAllLines(ServerJobsTests.Served(file))).ToList()
+        ' The default instances belong to the UI thread: asked for there.
+        Dim f = Function() DordaRix.My.MyProject.Forms
+        Dim forms = Ui.Get(Function() New Form() {f().CreateText1, f().CreateText2, f().CreateText3, f().CreateText4, f().CreateText5, f().CreateText6, f().CreateText7, f().CreateText8})
+        Dim texts = Function() {f().CreateText1.Text1.Text, f().CreateText2.Text1.Text, f().CreateText3.Text1.Text, f().CreateText4.Text1.Text,
+                                f().CreateText5.Text1.Text, f().CreateText6.Text1.Text, f().CreateText7.Text1.Text, f().CreateText8.Text1.Text}
+        Ui.Run(Sub()
+                   Dim sender = DordaRix.My.MyProject.Forms.PlayerControl
+                   ' The start added the served texts and web lists to the sender's lists.
+                   Assert.Contains("sunsets", sender.SenderGroupBoxs.Items.Cast(Of String))
+                   Assert.Contains("web1.example.net", sender.SenderGroupBoxr.Items.Cast(Of String))
+                   Raise(sender.CallCollageText, "OnClick", EventArgs.Empty)
+                   Assert.All(forms, Sub(form) Assert.True(form.Visible))
+               End Sub)
+        ' Timer365 re-picks every 10 s; each pick goes to one of the eight.
+        Assert.True(Ui.WaitFor(Function()
+                                   Raise(DordaRix.My.MyProject.Forms.PlayerControl.Timer365, "OnTick", EventArgs.Empty)
+                                   Return texts().All(Function(text) served.Contains(text))
+                               End Function, 20000))
+        Ui.Run(Sub()
+                   For Each form In forms
+                       form.Hide()
+                   Next
+               End Sub)
+    End Sub
+
     ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
@@ -173,6 +203,16 @@ Public Class MainWindowTests
         Assert.Equal(2, opened.Length)
         Assert.Equal("http://news.dordarix.net", opened(0))
         Assert.Contains(opened(1), Searches("dordanews"))
+        ' "Refresh the Links" gives the category board and the juke box the served category captions.
+        Ui.Run(Sub()
+                   Dim m = Program.Main
+                   Raise(m.SiteRefreshCat, "OnClick", EventArgs.Empty)
+                   Assert.Equal("Music Mix", m.RadioButton1.Text)
+                   Assert.Equal("kids.example.net", m.RadioButton30.Text)
+                   Assert.Equal("Morning Light", m.RadioButton31.Text)
+                   Assert.Equal("Last Dance", m.RadioButton60.Text)
+                   Raise(m, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+               End Sub)
     End Sub
 
     ''' <summary>J15, behind its subscription check: a juke box button plays its own list's entry and starts the fade.</summary>

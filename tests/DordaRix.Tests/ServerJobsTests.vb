@@ -12,7 +12,7 @@ Public Class ServerJobsTests
     End Property
 
     ''' <summary>A file of the stand-in server's folder stubs/web.</summary>
-    Private Shared Function Served(relative As String) As String
+    Friend Shared Function Served(relative As String) As String
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         Do Until Directory.Exists(Path.Combine(dir.FullName, "stubs", "web"))
             dir = dir.Parent
