@@ -61,6 +61,30 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
+    ''' <summary>J30: Timer17 takes the served interval and, for a user on no subscription list, brings UserMessage or UserMessage2.</summary>
+    <Fact>
+    Public Sub TimedPopUpsTakeTheServedIntervalAndShowForANonSubscriber()
+        FrontPageTests.StartFront()
+        Dim shown = Function() DordaRix.My.MyProject.Forms.UserMessage.Visible Or DordaRix.My.MyProject.Forms.UserMessage2.Visible
+        Ui.Run(Sub()
+                   DordaRix.My.MyProject.Forms.UserMessage.Close()
+                   DordaRix.My.MyProject.Forms.UserMessage2.Close()
+                   DordaRix.My.MyProject.Forms.progressload.User.Text = ""
+                   Program.Main.WebPreviewDisplay.Visible = False
+                   Program.Main.Timer17.Interval = 500000
+               End Sub)
+        ' Each tick draws one of its routes at random; most of them bring a pop-up.
+        Assert.True(Ui.WaitFor(Function()
+                                   Ui.Raise(Program.Main.Timer17, "OnTick", EventArgs.Empty)
+                                   Return shown()
+                               End Function, 20000))
+        Assert.Equal(60000, Ui.Get(Function() Program.Main.Timer17.Interval))
+        Ui.Run(Sub()
+                   DordaRix.My.MyProject.Forms.UserMessage.Close()
+                   DordaRix.My.MyProject.Forms.UserMessage2.Close()
+               End Sub)
+    End Sub
+
     ''' <summary>J26: borders on from frmMain, hold to grow, drag to size, a picture dropped on a hidden border, auto colours.</summary>
     <Fact>
     Public Sub BorderFrame()
