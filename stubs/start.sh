@@ -11,9 +11,12 @@ fi
 dotnet build src -nologo -v q
 # The music and picture scans stop at the first of these folders that is missing.
 mkdir -p stubs/logs run "$HOME/Music" "$HOME/Pictures" "$HOME/Desktop"
+started=$(grep -c "listening on" stubs/logs/server.log 2>/dev/null || true)
 mono stubs/Server/bin/Server.exe > stubs/logs/server.out 2>&1 &
 server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
-for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/443) 2>/dev/null && break; sleep 0.2; done
+# The server logs "listening on" once both ports are open (a bare connection to wait for it
+# would be logged as a failed TLS handshake).
+for _ in $(seq 50); do n=$(grep -c "listening on" stubs/logs/server.log 2>/dev/null || true); [ "${n:-0}" -gt "${started:-0}" ] && break; sleep 0.2; done
 cd run
 PATH="$PWD/../stubs/bin:$PATH" xvfb-run -a -s "-screen 0 1400x900x24" mono ../src/bin/Debug/net48/DordaRix.exe
