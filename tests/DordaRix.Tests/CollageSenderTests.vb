@@ -57,7 +57,8 @@ Public Class CollageSenderTests
                    Forms.CreateText1.GoogleSearchToolStripMenuItem.PerformClick()
                    Forms.CreateText1.BingToolStripMenuItem.PerformClick()
                End Sub)
-        Assert.Equal(urls, Browser.Opened(2))
+        ' The two recorders run side by side, so they may write in either order.
+        Assert.Equal(urls.OrderBy(Function(u) u), Browser.Opened(2).OrderBy(Function(u) u))
     End Sub
 
     ''' <summary>J29: the readout's "16" opens CreateText16, whose countdown starts and counts down.</summary>

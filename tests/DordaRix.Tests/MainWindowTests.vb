@@ -97,8 +97,9 @@ Public Class MainWindowTests
         Next
         Dim opened = Browser.Opened(2)
         Assert.Equal(2, opened.Length)
-        Assert.Equal("http://dordarix.net", opened(0))
-        Assert.Contains(opened(1), Searches("dordarix"))
+        ' The recorders run side by side, so the two URLs may be written in either order.
+        Assert.Contains("http://dordarix.net", opened)
+        Assert.Contains(opened.Single(Function(u) u <> "http://dordarix.net"), Searches("dordarix"))
     End Sub
 
     ''' <summary>J11: the picture scan's random pick can reach every picture it found.</summary>
@@ -201,8 +202,9 @@ Public Class MainWindowTests
         Next
         Dim opened = Browser.Opened(2)
         Assert.Equal(2, opened.Length)
-        Assert.Equal("http://news.dordarix.net", opened(0))
-        Assert.Contains(opened(1), Searches("dordanews"))
+        ' The recorders run side by side, so the two URLs may be written in either order.
+        Assert.Contains("http://news.dordarix.net", opened)
+        Assert.Contains(opened.Single(Function(u) u <> "http://news.dordarix.net"), Searches("dordanews"))
         ' "Refresh the Links" gives the category board and the juke box the served category captions.
         Ui.Run(Sub()
                    Dim m = Program.Main
