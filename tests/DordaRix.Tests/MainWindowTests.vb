@@ -84,6 +84,15 @@ Public Class MainWindowTests
                 "http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" & text & "&ql=", "https://duckduckgo.com/?q=" & text & "&ia="}
     End Function
 
+    ''' <summary>Checks that the site was opened and the word searched with one of the four engines.</summary>
+    Private Shared Sub OpenedSiteAndSearch(site As String, word As String)
+        Dim opened = Browser.Opened(2)
+        Assert.Equal(2, opened.Length)
+        ' The recorders run side by side, so the two URLs may be written in either order.
+        Assert.Contains(site, opened)
+        Assert.Contains(opened.Single(Function(u) u <> site), Searches(word))
+    End Sub
+
     ''' <summary>J13: Enter in the address box opens a site address and searches any other text with one of the four engines.</summary>
     <Fact>
     Public Sub AddressBoxOpensASiteAndSearchesOtherText()
@@ -95,11 +104,7 @@ Public Class MainWindowTests
                        Raise(Program.Main.CurrentWebPageDisp, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                    End Sub)
         Next
-        Dim opened = Browser.Opened(2)
-        Assert.Equal(2, opened.Length)
-        ' The recorders run side by side, so the two URLs may be written in either order.
-        Assert.Contains("http://dordarix.net", opened)
-        Assert.Contains(opened.Single(Function(u) u <> "http://dordarix.net"), Searches("dordarix"))
+        OpenedSiteAndSearch("http://dordarix.net", "dordarix")
     End Sub
 
     ''' <summary>J11: the picture scan's random pick can reach every picture it found.</summary>
@@ -200,11 +205,7 @@ Public Class MainWindowTests
                        Raise(m.RadioButton2, "OnClick", EventArgs.Empty)
                    End Sub)
         Next
-        Dim opened = Browser.Opened(2)
-        Assert.Equal(2, opened.Length)
-        ' The recorders run side by side, so the two URLs may be written in either order.
-        Assert.Contains("http://news.dordarix.net", opened)
-        Assert.Contains(opened.Single(Function(u) u <> "http://news.dordarix.net"), Searches("dordanews"))
+        OpenedSiteAndSearch("http://news.dordarix.net", "dordanews")
         ' "Refresh the Links" gives the category board and the juke box the served category captions.
         Ui.Run(Sub()
                    Dim m = Program.Main
