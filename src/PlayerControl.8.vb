@@ -72,11 +72,12 @@ Partial Public Class PlayerControl
 
    
     ''' <summary>
-    ''' The eight text frames are stacked at x = 10, starting at y = 15 and 45 pixels apart.
+    ''' The eight text frames are shown and stacked at x = 10, starting at y = 15 and 45 pixels apart.
     ''' CreateText8 lands at 15 + 7 * 45 = 330.
     ''' </summary>
     Private Sub AddTransparency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetTextFrames.Click
         Try
+            CallCollageText_Click(sender, e)
             CreateText1.Location = New System.Drawing.Point(10, 15)
             CreateText2.Location = New System.Drawing.Point(10, 60)
             CreateText3.Location = New System.Drawing.Point(10, 105)

@@ -159,9 +159,9 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J28, J12: "Access Collage with Text" shows the eight text links, each with a link picked from the lists the start read from the servers.</summary>
+    ''' <summary>J28, J12: the sender's "Set Text Pop Out Frames in Line Up Mode" shows the eight text links lined up, each with a link picked from the lists the start read from the servers.</summary>
     <Fact>
-    Public Sub AccessCollageWithTextShowsTheTextLinksWithServedPicks()
+    Public Sub SetTextFramesShowsTheTextLinksLinedUpWithServedPicks()
         Program.Start()
         Dim served = {"content.example/ULink/Body/FaceWorld.txt", "lists.example/body/FaceWorldWideWeb.txt", "lists.example/body/FaceWorldTexts.txt"}.SelectMany(Function(file) IO.File.ReadAllLines(ServerJobsTests.Served(file))).ToList()
         ' The default instances belong to the UI thread: asked for there.
@@ -174,8 +174,9 @@ Public Class MainWindowTests
                    ' The start added the served texts and web lists to the sender's lists.
                    Assert.Contains("sunsets", sender.SenderGroupBoxs.Items.Cast(Of String))
                    Assert.Contains("web1.example.net", sender.SenderGroupBoxr.Items.Cast(Of String))
-                   Raise(sender.CallCollageText, "OnClick", EventArgs.Empty)
+                   Raise(sender.SetTextFrames, "OnClick", EventArgs.Empty)
                    Assert.All(forms, Sub(form) Assert.True(form.Visible))
+                   Assert.Equal({15, 60, 105, 150, 195, 240, 285, 330}.Select(Function(y) New Drawing.Point(10, y)), forms.Select(Function(form) form.Location))
                End Sub)
         ' Timer365 re-picks every 10 s; each pick goes to one of the eight.
         Assert.True(Ui.WaitFor(Function()
@@ -313,8 +314,7 @@ Public Class CloseTests
 End Class
 
 ''' <summary>
-''' J22's dialog menus, with the main window not shown: Mono's WebBrowser throws from Refresh when a
-''' modal dialog disables a form whose browser has a window, as the main window's have once shown.
+''' J22's dialog menus: the colour and font dialogs restyle the scrolling text.
 ''' </summary>
 Public Class AppearanceDialogTests
     <Fact>
