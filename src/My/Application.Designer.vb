@@ -15,6 +15,14 @@ Namespace My
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
+        ''' <summary>Compatible (GDI+) text rendering, which the start's Main hands to the forms: with GDI's, this Mono
+        ''' sizes the text links' bordered AutoSize labels too short and draws no text.</summary>
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.DordaRix.CreatePic5
