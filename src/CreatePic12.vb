@@ -124,7 +124,8 @@ Public Class CreatePic12
                 CreatePic5.EscapeRoutine()
             End If
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub CreatePic12_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
