@@ -3,6 +3,7 @@ Partial Public Class CreatePic5
 
     Sub ComputerMusicSearch()
 
+        Dim previousState = WindowState
         Try
             ' Fades both windows from 90% to 10% in ten-point steps: nine frames of 100 ms, about
             ' 0.9 s.
@@ -48,6 +49,10 @@ Partial Public Class CreatePic5
             If CreateText13.Panel1.Visible = True Then CreateText13.Focus()
 
         Catch ex As Exception
+            Opacity = 1
+            CreatePic12.Opacity = 1
+            WindowState = previousState
+            Throw
         End Try
     End Sub
 
