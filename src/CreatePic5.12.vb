@@ -26,8 +26,8 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                ' Peek returns -1 once the reader has no more characters, which ends the loop.
-                While sr.Peek >= 0
+                ' EndOfStream waits for more data and is True only once the stream has ended.
+                While Not sr.EndOfStream
                     ' Trim strips leading and trailing whitespace, so a line of only spaces or
                     ' tabs becomes "" and counts as blank below.
                     Dim line As String = sr.ReadLine.Trim
