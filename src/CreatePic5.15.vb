@@ -183,9 +183,8 @@ Partial Public Class CreatePic5
             ' Any object that is not a Byte() array fails this cast, and nothing is written.
             Dim data As Byte() = CType(file, Byte())
 
-            ' The third argument appends, so an existing file grows instead of being replaced.
-            ' Saving the same resource twice writes its bytes twice.
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            ' The third argument is False, so an existing file is replaced instead of grown.
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch ex As Exception
         End Try
     End Sub
@@ -300,8 +299,9 @@ Partial Public Class CreatePic5
             End Try
 
             ' Each folder is created only when missing, so repeated startups keep existing
-            ' contents. An exception here, such as denied access to C:\, skips the rest of
-            ' startup, including the fade-in. The form then stays minimized at opacity 0.
+            ' contents. An exception here, such as denied access to C:\, skips the remaining
+            ' folders only, and startup continues with the fade-in.
+            Try
             If My.Computer.FileSystem.DirectoryExists("C:\CmMusic") Then
             Else
                 My.Computer.FileSystem.CreateDirectory("C:\CmMusic")
@@ -401,6 +401,8 @@ Partial Public Class CreatePic5
                     My.Computer.FileSystem.CreateDirectory("F:\CmMusic\ClicSelections10")
                 End If
             End If
+            Catch ex As Exception
+            End Try
             ' Blocks the UI thread for half a second before the window is maximized.
             System.Threading.Thread.Sleep(500)
             Me.WindowState = FormWindowState.Maximized
