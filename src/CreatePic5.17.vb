@@ -129,7 +129,7 @@ Partial Public Class CreatePic5
                 Process.Start("http://" & CurrentWebPageDisp.Text)
             End If
         Catch ex As Exception
-            Process.Start("http://" & CurrentWebPageDisp.Text)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -151,7 +151,8 @@ Partial Public Class CreatePic5
                     RBTextTop.Checked = True
                     RBTextSearch.Checked = True
                     doIt()
-                Catch
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
         Catch ex As Exception
