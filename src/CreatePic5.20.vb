@@ -22,7 +22,7 @@ Partial Public Class CreatePic5
             Timer247.Interval = 30000
             Dim Indexa As Integer
             Dim ar As New System.Random()
-            Indexa = ar.Next(1, 30)
+            Indexa = ar.Next(1, 31)
             If Indexa = 1 Then
                 CurrentWebPageDisp.Text = CreateText1.Text1.Text
                 RollingText1.Text = CreateText1.Text1.Text
@@ -70,6 +70,8 @@ Partial Public Class CreatePic5
                                     reader = New StreamReader(Bodyres.GetResponseStream())
                                     Dim body As String
                                     body = reader.ReadToEnd()
+                                    reader.Close()
+                                    Bodyres.Close()
                                     If body.ToString = "" Then
                                     Else
                                         CurrentWebPageDisp.Text = body.ToString
