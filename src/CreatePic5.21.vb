@@ -159,7 +159,7 @@ Partial Public Class CreatePic5
                             UserMessage2.Show()
                         End If
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message)
                     End Try
                 Catch ex1 As Exception
 
@@ -377,21 +377,26 @@ Partial Public Class CreatePic5
                 End Try
             End If
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.P Then
+                Dim DC As Integer
+                Dim m_GraphicsDC As IntPtr
+                Dim hwndDesk As IntPtr
+                Dim g As Graphics = Nothing
+                Dim fromDesk As Boolean = False
                 Try
-                    Dim DC As Integer
-                    Dim m_GraphicsDC As IntPtr
-                    Dim hwndDesk As IntPtr
                     Do
                         Application.DoEvents()
                     Loop While Date.Now <> Now
-                    Dim g As Graphics = Graphics.FromImage(bitBuffer)
-                    picPreview.CreateGraphics().Clear(Color.FromKnownColor(KnownColor.Control))
+                    g = Graphics.FromImage(bitBuffer)
+                    Using gp As Graphics = picPreview.CreateGraphics()
+                        gp.Clear(Color.FromKnownColor(KnownColor.Control))
+                    End Using
                     If rbWindow.Checked Then
                         DC = GetDC(hwnd)
                         m_GraphicsDC = g.GetHdc
                         BitBlt(m_GraphicsDC.ToInt32, 0, 1363, sWidth, sHeight, DC, 0, 50, SRCCOPY)
                     ElseIf rbDesktop.Checked Then
                         DC = GetDC(hwndDesk)
+                        fromDesk = True
                         m_GraphicsDC = g.GetHdc
                         BitBlt(m_GraphicsDC.ToInt32, 0, 0, sWidth, sHeight, DC, 0, 0, SRCCOPY)
                         timerShot.Enabled = False
@@ -402,9 +407,17 @@ Partial Public Class CreatePic5
                             Clipboard.SetDataObject(bitBuffer)
                         End If
                     End If
-                    ReleaseDC(hwnd, DC)
-                    g.ReleaseHdc(m_GraphicsDC)
                 Catch
+                Finally
+                    If m_GraphicsDC <> IntPtr.Zero Then g.ReleaseHdc(m_GraphicsDC)
+                    If g IsNot Nothing Then g.Dispose()
+                    If DC <> 0 Then
+                        If fromDesk Then
+                            ReleaseDC(hwndDesk, DC)
+                        Else
+                            ReleaseDC(hwnd, DC)
+                        End If
+                    End If
                 End Try
             End If
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.J Then
