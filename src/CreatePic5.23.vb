@@ -106,7 +106,9 @@ Partial Public Class CreatePic5
 
                 cropHeight = e.Y - cropY
 
-                CreatePictureBox1.CreateGraphics().DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                Using g As Graphics = CreatePictureBox1.CreateGraphics()
+                    g.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                End Using
 
 
             End If
