@@ -21,7 +21,7 @@ Partial Public Class CreatePic5
 
                 Dim effect As Integer
                 Dim radom As New Random
-                effect = radom.Next(1, 12)
+                effect = radom.Next(1, 13)
 
                 If effect = 1 Then
                     Try
