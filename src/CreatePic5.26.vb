@@ -381,8 +381,9 @@ Partial Public Class CreatePic5
         Try
             Dim UserCurrentSelectionT15T As Integer
             ' This tick reads duration and position from cmplayer2 but then drives cmplayer4 and
-            ' ChordsDJList4. A throw while reading cmplayer2 ends the tick.
-            Dim CurrentSelectionTotalT15T As Integer = cmplayer2.currentMedia.duration
+            ' ChordsDJList4. With no media on cmplayer2 the duration stays 0 and the tick goes on.
+            Dim CurrentSelectionTotalT15T As Integer
+            If cmplayer2.currentMedia IsNot Nothing Then CurrentSelectionTotalT15T = cmplayer2.currentMedia.duration
             UserCurrentSelectionT15T = cmplayer2.Ctlcontrols.currentPosition
             Try
                 Dim Seltimer15T As Integer = ChordsDJList4.SelectedIndex
@@ -415,8 +416,9 @@ Partial Public Class CreatePic5
             Dim UserCurrentSelectionT14T As Integer
 
             ' This tick reads duration and position from cmplayer2 but then drives cmplayer3 and
-            ' ChordsDJList3. A throw while reading cmplayer2 ends the tick.
-            Dim CurrentSelectionTotalT14T As Integer = cmplayer2.currentMedia.duration
+            ' ChordsDJList3. With no media on cmplayer2 the duration stays 0 and the tick goes on.
+            Dim CurrentSelectionTotalT14T As Integer
+            If cmplayer2.currentMedia IsNot Nothing Then CurrentSelectionTotalT14T = cmplayer2.currentMedia.duration
             UserCurrentSelectionT14T = cmplayer2.Ctlcontrols.currentPosition
             Try
                 Dim Seltimer14T As Integer = ChordsDJList3.SelectedIndex
