@@ -138,10 +138,13 @@ Partial Public Class CreatePic5
                 OpenFileDialog2.Reset()
             Else
                 '-
-                BorderPictureBox4.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox3.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox2.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox1.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
+                Dim oldImages() As Image = {BorderPictureBox4.BackgroundImage, BorderPictureBox3.BackgroundImage, BorderPictureBox2.BackgroundImage, BorderPictureBox1.BackgroundImage}
+                Dim newImage As Image = LoadBorderImage(OpenFileDialog2.FileName)
+                BorderPictureBox4.BackgroundImage = newImage
+                BorderPictureBox3.BackgroundImage = newImage
+                BorderPictureBox2.BackgroundImage = newImage
+                BorderPictureBox1.BackgroundImage = newImage
+                DisposeBorderImages(oldImages)
                 '-
                 BorderPictureBox4.Visible = True
                 BorderPictureBox3.Visible = True
@@ -217,6 +220,7 @@ Partial Public Class CreatePic5
     End Sub
 
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
+        Try
         If rbTB.Checked = True Then
             AnimateWindow(SpareTableLayout.Handle.ToInt32, CType(txtSpeed.Text, Integer), 4 Or winHide Or winCenter Or winActivate Or winSlide Or winBlend)
         ElseIf rbBT.Checked = True Then
@@ -229,18 +233,20 @@ Partial Public Class CreatePic5
             AnimateWindow(SpareTableLayout.Handle.ToInt32, CType(txtSpeed.Text, Integer), 1 Or winHide Or winCenter Or winActivate Or winSlide Or winBlend)
         End If
         ReRun()
+        Catch ex As Exception : End Try
     End Sub
 
     Private Sub Timer18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer18.Tick
         Try
             Dim myResult As Integer
             Dim myRnd As New Random
-            myResult = myRnd.Next(1, 6)
+            myResult = myRnd.Next(1, 7)
             If myResult = 1 Then
                 TabControl1.SelectedIndex = 0
             ElseIf myResult = 2 Then
                 TabControl1.SelectedIndex = 1
             ElseIf myResult = 3 Then
+                TabControl1.SelectedIndex = 2
             ElseIf myResult = 4 Then
                 TabControl1.SelectedIndex = 3
             ElseIf myResult = 5 Then
@@ -356,10 +362,13 @@ Partial Public Class CreatePic5
                 OpenFileDialog2.Reset()
             Else
                 '-
-                BorderPictureBox4.Image = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox3.Image = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox2.Image = Image.FromFile(OpenFileDialog2.FileName)
-                BorderPictureBox1.Image = Image.FromFile(OpenFileDialog2.FileName)
+                Dim oldImages() As Image = {BorderPictureBox4.Image, BorderPictureBox3.Image, BorderPictureBox2.Image, BorderPictureBox1.Image}
+                Dim newImage As Image = LoadBorderImage(OpenFileDialog2.FileName)
+                BorderPictureBox4.Image = newImage
+                BorderPictureBox3.Image = newImage
+                BorderPictureBox2.Image = newImage
+                BorderPictureBox1.Image = newImage
+                DisposeBorderImages(oldImages)
                 '-
                 BorderPictureBox4.Visible = True
                 BorderPictureBox3.Visible = True
@@ -525,6 +534,20 @@ Partial Public Class CreatePic5
             Timer13.Enabled = False
             '-
         Catch ex As Exception : End Try
+    End Sub
+
+    Private Function LoadBorderImage(ByVal fileName As String) As Image
+        Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(fileName)))
+    End Function
+
+    Private Sub DisposeBorderImages(ByVal images() As Image)
+        For i As Integer = 0 To images.Length - 1
+            ' A box's error and initial images stand in again after a failed or pending drop.
+            Dim standIns() As Image = {BorderPictureBox1.ErrorImage, BorderPictureBox2.ErrorImage, BorderPictureBox3.ErrorImage, BorderPictureBox4.ErrorImage, BorderPictureBox1.InitialImage, BorderPictureBox2.InitialImage, BorderPictureBox3.InitialImage, BorderPictureBox4.InitialImage}
+            If images(i) IsNot Nothing AndAlso Array.IndexOf(images, images(i)) = i AndAlso Array.IndexOf(standIns, images(i)) < 0 Then
+                images(i).Dispose()
+            End If
+        Next
     End Sub
 
 End Class
