@@ -438,6 +438,7 @@ Partial Public Class CreatePic5
             If e.Button = System.Windows.Forms.MouseButtons.Left Then 'To Draw If The Mouse is down Strart the draw procces
                 cropX = e.X
                 cropY = e.Y
+                If cropPen IsNot Nothing Then cropPen.Dispose()
                 cropPen = New Pen(cropPenColor, cropPenSize)
                 cropPen.DashStyle = cropDashStyle
                 Me.Cursor = Cursors.Cross
