@@ -50,18 +50,18 @@ Partial Public Class CreatePic5
     ''' </summary>
     Private Sub btnCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCrop.Click
 
+        Dim g As System.Drawing.Graphics = Nothing ' the graphics class aka new drawing surface.
         Try
 
             Dim dc As Integer     ' Handle (or pointer) to the device context.
             Dim dp As IntPtr     ' Points to the bitmap buffer we are grabbing from the screen.
-            Dim g As System.Drawing.Graphics  ' the graphics class aka new drawing surface.
 
             Dim t1 As DateTime
             Dim HWND_DESKTOP As IntPtr
-            t1.AddSeconds(1)
+            t1 = DateTime.Now.AddSeconds(1)
             Do
                 Application.DoEvents()
-            Loop While DateTime.Now <> Now
+            Loop While DateTime.Now < t1
 
             ' g draws into bitBuffer itself, so the BitBlt through its device context writes
             ' straight into the bitmap that is later put on the clipboard.
@@ -70,7 +70,9 @@ Partial Public Class CreatePic5
 
             ' CreateGraphics gives a temporary surface, so this clears what is shown now. The next
             ' paint of picPreview redraws over it.
-            picPreview.CreateGraphics.Clear(Color.FromKnownColor(KnownColor.Control))
+            Using gPreview As System.Drawing.Graphics = picPreview.CreateGraphics()
+                gPreview.Clear(Color.FromKnownColor(KnownColor.Control))
+            End Using
 
             If rbWindow.Checked Then
 
@@ -135,13 +137,16 @@ Partial Public Class CreatePic5
             End If
 
             'get rid of the screen context. (need to release the context handle.)
-            ReleaseDC(hwnd, dc)
+            If rbDesktop.Checked Then ReleaseDC(HWND_DESKTOP, dc) Else ReleaseDC(hwnd, dc)
             ' Every GetHdc must be paired with ReleaseHdc. While the device context is held,
             ' drawing through g throws.
             g.ReleaseHdc(dp)
 
 
-        Catch : End Try
+        Catch
+        Finally
+            If g IsNot Nothing Then g.Dispose()
+        End Try
     End Sub
     ''' <summary>
     ''' Timer tick that tracks the pointer. It stores the window under it in hwnd for window-mode
