@@ -259,6 +259,8 @@ Partial Public Class CreatePic5
 
     Private Sub Timer33_Tick(sender As Object, e As EventArgs) Handles Timer33.Tick
         Try
+            ' The fade-in waits until the fade-out has ended.
+            If Timer25.Enabled Then Exit Sub
             Timer33.Interval = 1
             TrackBar1.Value += Timer33.Interval
             If TrackBar1.Value = 100 Then
@@ -272,7 +274,7 @@ Partial Public Class CreatePic5
     Private Sub Timer25_Tick(sender As Object, e As EventArgs) Handles Timer25.Tick
         Try
             Timer25.Interval = 1
-            TrackBar1.Value -= Timer25.Interval
+            If TrackBar1.Value > 0 Then TrackBar1.Value -= Timer25.Interval
             If TrackBar1.Value = 0 Then
                 Timer25.Stop()
             End If
@@ -289,7 +291,6 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox1.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
 
         End Try
