@@ -17,8 +17,8 @@ Partial Public Class CreatePic5
     Private Sub RadioButton37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton37.Click
         Try
             Timer25.Enabled = True
-            ' Timer8 stays off while the sources change and is turned back on only after both
-            ' players have their new URL.
+            ' Timer8 stays off while the sources change and is turned back on after both
+            ' players have their new URL, or when setting either URL fails.
             Timer8.Enabled = False
             ' Blocks the UI thread for 200 ms, so nothing repaints or responds during the pause.
             Thread.Sleep(200)
@@ -30,8 +30,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox7.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -47,8 +47,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox8.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -64,8 +64,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox9.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -81,8 +81,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox10.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -98,8 +98,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox11.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -115,8 +115,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox12.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -132,8 +132,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox13.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -149,8 +149,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox14.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -166,8 +166,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox15.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -183,8 +183,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox16.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -200,8 +200,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox17.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -217,8 +217,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox18.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -234,8 +234,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox19.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -251,8 +251,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox20.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -268,8 +268,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox21.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -285,8 +285,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox22.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -302,8 +302,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox23.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -319,8 +319,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox24.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -336,8 +336,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox25.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -353,8 +353,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox26.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -370,8 +370,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox27.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -387,8 +387,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox28.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -404,8 +404,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox29.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -421,8 +421,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox30.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
+            Timer8.Enabled = True
         End Try
     End Sub
 
