@@ -85,7 +85,7 @@ Partial Public Class CreatePic5
     End Sub
 
     ''' <summary>
-    ''' Each tick picks one case from 1 to 12, because the upper bound of Random.Next is exclusive.
+    ''' Each tick picks one case from 1 to 13, because the upper bound of Random.Next is exclusive.
     ''' Cases 1, 4, 6 and 8 recolour all four panels. Cases 2, 3, 5, 7, 9, 10 and 11 recolour a
     ''' single panel. Panel1 and Panel2 are each picked about three times as often as Panel3.
     ''' </summary>
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
 
             Dim j2 As New Random()
 
-            ABC2 = j2.Next(1, 13)
+            ABC2 = j2.Next(1, 14)
 
 
             ' Each case ends the tick with Exit Sub, so at most one case runs per tick.
