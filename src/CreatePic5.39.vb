@@ -160,6 +160,7 @@ p12:
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -322,6 +323,7 @@ p12:
             UserMessage2.ExtWebTimingMsg2.Text = "Add Music or Video Selections to your Music Folder." + Chr(13) + "Añadir Selecciones de Música o Videos a su carpeta de Música."
             UserMessage2.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
