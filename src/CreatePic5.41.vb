@@ -305,7 +305,11 @@ Partial Public Class CreatePic5
                     WebDigest.Checked = False
 
                 Catch ex As Exception
-                    Process.Start("http://" + RollingText2.Text)
+                    Try
+                        Process.Start("http://" + RollingText2.Text)
+                    Catch ex2 As Exception
+                        MsgBox(ex2.Message)
+                    End Try
 
                 End Try
 
