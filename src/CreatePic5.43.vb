@@ -42,7 +42,7 @@ Partial Public Class CreatePic5
                     GamePictureBox1.Visible = False
                     r = New Random()
                     x = GamePictureBox2.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
