@@ -190,10 +190,12 @@ Partial Public Class CreatePic5
                 End If
 
             Catch ex As Exception
-
+                Me.Opacity = 1
+                MsgBox(ex.Message)
             End Try
         Catch ex As Exception
-
+            Me.Opacity = 1
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -358,7 +360,9 @@ Partial Public Class CreatePic5
                 CreateText13.Focus()
             End If
         Catch ex As Exception
-
+            If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
+            Me.Opacity = 1
+            MsgBox(ex.Message)
         End Try
     End Sub
 
