@@ -67,7 +67,7 @@ Partial Public Class CreatePic5
             ElseIf e.Y >= CreatePictureBox4.Height - 3 Then
                 CreatePictureBox4.Cursor = Cursors.HSplit
                 RollingPicturePanel.Cursor = Cursors.HSplit
-            Else
+            ElseIf e.X < RollingPicturePanel.Width - 3 Then
                 CreatePictureBox4.Cursor = Me.Cursor
                 RollingPicturePanel.Cursor = Me.Cursor
             End If
@@ -97,7 +97,7 @@ Partial Public Class CreatePic5
                 RollingText7.Height = e.Y
             ElseIf e.Y >= RollingText7.Height - 3 Then
                 RollingText7.Cursor = Cursors.HSplit
-            Else
+            ElseIf e.X < RollingText7.Width - 3 Then
                 RollingText7.Cursor = Me.Cursor
             End If
         Catch ex As Exception
@@ -365,7 +365,7 @@ Partial Public Class CreatePic5
 
     Private Sub CurrentPictureLocationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrentPictureLocationToolStripMenuItem.Click
         Try
-            If ListBox32.Items.Count >= 0 Then
+            If ListBox32.SelectedItem IsNot Nothing Then
                 DordaRix.UserMessage.ExtWebTimingMsg.Text = "Now Displaying: " + ListBox32.SelectedItem.ToString
                 DordaRix.UserMessage.Show()
             End If
@@ -391,7 +391,7 @@ Partial Public Class CreatePic5
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
         Try
-            If ListBox33.Items.Count >= 0 Then
+            If ListBox33.SelectedItem IsNot Nothing Then
                 DordaRix.UserMessage.ExtWebTimingMsg.Text = "Now Displaying: " + ListBox33.SelectedItem.ToString
                 DordaRix.UserMessage.Show()
             End If
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
 
     Private Sub ToolStripMenuItem14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         Try
-            If ListBox34.Items.Count >= 0 Then
+            If ListBox34.SelectedItem IsNot Nothing Then
                 DordaRix.UserMessage.ExtWebTimingMsg.Text = "Now Displaying: " + ListBox34.SelectedItem.ToString
                 DordaRix.UserMessage.Show()
             End If
