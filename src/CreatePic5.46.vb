@@ -474,7 +474,9 @@ Partial Public Class CreatePic5
             If OpenFileDialog3.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 OpenFileDialog3.Reset()
             Else
+                Dim oldImage As Image = MainMenuLayout.BackgroundImage
                 MainMenuLayout.BackgroundImage = Image.FromFile(OpenFileDialog3.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         Catch ex As Exception
 
