@@ -35,7 +35,7 @@ Partial Public Class CreatePic5
                     Dim XnewRate As Integer
                     Dim YnewRate As Integer
                     XnewRate = GamePictureBox3.Location.X
-                    RandomNumber = RandomClass.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    RandomNumber = RandomClass.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If RandomNumber <= 55 Or RandomNumber >= 800 Then
                         RandomNumber = 65
                     End If
