@@ -36,6 +36,7 @@ Partial Public Class CreatePic5
                     ' The body is read only to test whether it is empty; its content is not used
                     ' in any other way.
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     ' ReadToEnd returns an empty string, never Nothing, for an empty body, so
                     ' ToString cannot throw here. Only a truly empty body counts as empty: a body
                     ' holding just spaces or a line break does not equal "" and goes on to the
@@ -55,27 +56,31 @@ Partial Public Class CreatePic5
                         ' the text file is empty.
                         Exit Sub
                     End If
-                    ' When GamePictureBox1 is hidden, this chain loads nothing and every slot
-                    ' keeps whatever image it showed before.
+                    ' The first visible slot, in order, gets the picture. When every slot is
+                    ' hidden, nothing is loaded and each slot keeps whatever image it showed before.
                     If GamePictureBox1.Visible = True Then
                         ' The MemoryStream is not disposed here because a Bitmap built from a
                         ' stream keeps reading from it for as long as the image lives. Closing it
                         ' early would break later drawing. Bytes that are not a valid image make
                         ' the Bitmap constructor throw, and the Catch below handles that.
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                        Dim oldImage As Image = GamePictureBox1.Image
+                        Using wc As New WebClient()
+                            GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(wc.DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        End Using
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
                     End If
                 Catch ex As Exception
