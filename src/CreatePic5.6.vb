@@ -242,10 +242,10 @@ Partial Public Class CreatePic5
                 'RollingText1
                 Try
                     Dim ranEffectwinPos5 = 0
-                    ' On .NET Framework a parameterless Random is seeded from the tick count. This
-                    ' instance is made right after rndFx, so it usually draws the same first value
-                    ' as the outer pick.
-                    Dim rndFx2 = New Random()
+                    ' On .NET Framework a parameterless Random is seeded from the tick count. The
+                    ' outer generator is reused here, so this draw continues its sequence instead
+                    ' of repeating the outer pick.
+                    Dim rndFx2 = rndFx
                     ranEffectwinPos5 = rndFx2.Next(1, 8)
 
                     If ranEffectwinPos5 = 1 Then
@@ -281,7 +281,7 @@ Partial Public Class CreatePic5
                 'RollingText7
                 Try
                     Dim ranEffectwinPos5 = 0
-                    Dim rndFx7 = New Random()
+                    Dim rndFx7 = rndFx
                     ' Same second draw as branch 1, with the labels in a different order.
                     ranEffectwinPos5 = rndFx7.Next(1, 8)
 
@@ -312,7 +312,7 @@ Partial Public Class CreatePic5
                 'RollingText2
                 Try
                     Dim ranEffectwinPos5 = 0
-                    Dim rndFx5 = New Random()
+                    Dim rndFx5 = rndFx
                     ' Same second draw again, with yet another label order.
                     ranEffectwinPos5 = rndFx5.Next(1, 8)
 
