@@ -13,6 +13,9 @@ Partial Public Class CreatePic5
     <DllImport("kernel32.dll", EntryPoint:="SetProcessWorkingSetSize", CharSet:=System.Runtime.InteropServices.CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> Public Shared Function SetProcessWorkingSetSize(ByVal process As IntPtr, ByVal minimumWorkingSetSize As Integer, ByVal maximumWorkingSetSize As Integer) As Integer
     End Function
 
+    <DllImport("kernel32.dll", EntryPoint:="SetProcessWorkingSetSize", ExactSpelling:=True, SetLastError:=True)> Private Shared Function SetProcessWorkingSetSizePtr(ByVal process As IntPtr, ByVal minimumWorkingSetSize As IntPtr, ByVal maximumWorkingSetSize As IntPtr) As Integer
+    End Function
+
     Public Sub EndOfPlaying()
         Try
 
@@ -311,7 +314,7 @@ Partial Public Class CreatePic5
 
             If (Environment.OSVersion.Platform = PlatformID.Win32NT) Then
 
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess().Handle, -1, -1)
+                SetProcessWorkingSetSizePtr(System.Diagnostics.Process.GetCurrentProcess().Handle, New IntPtr(-1), New IntPtr(-1))
             End If
         Catch
         End Try
