@@ -32,14 +32,15 @@ Partial Public Class CreatePic5
                 Next
 
                 Dim filesty As String
-                ' This folder must exist. Unlike the E: and F: folders, it is searched without a
-                ' DirectoryExists test. If it is missing, GetFiles throws and the outer Catch ends
-                ' the method, so the E: and F: folders, the counts, the players and the buttons
-                ' are all skipped.
+                ' Like the E: and F: folders, this folder is searched only when it exists, so a
+                ' missing folder leaves the E: and F: folders, the counts, the players and the
+                ' buttons to run.
                 filesty = "C:\CmMusic"
-                For Each foundFilemusicss As String In My.Computer.FileSystem.GetFiles(filesty, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(foundFilemusicss)
-                Next
+                If My.Computer.FileSystem.DirectoryExists(filesty) Then
+                    For Each foundFilemusicss As String In My.Computer.FileSystem.GetFiles(filesty, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+                        ChordsDJList1.Items.Add(foundFilemusicss)
+                    Next
+                End If
                 Dim filessy5 As String
                 ' DirectoryExists on a drive root is false when the letter is absent or has no
                 ' media mounted, so the whole E: block is skipped instead of throwing.
@@ -56,9 +57,9 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*.wav*"))
                         ' This pattern matches "mpeg1" anywhere in the name, with no dot required.
-                        ' A file ending in .mpeg1 also matches the *.mpeg* pattern three lines
-                        ' down and is added once for each match.
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*mpeg1*"))
+                        ' Names that also match the *.mpeg* pattern three lines down are left to
+                        ' that pattern, so each file is added once.
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessy5, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy5, "*.mpeg*"))
@@ -71,7 +72,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessy, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessy, "*.mpeg*"))
@@ -83,7 +84,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys, "*.mpeg*"))
@@ -95,7 +96,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys2, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys2, "*.mpeg*"))
@@ -107,7 +108,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys21, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys21, "*.mpeg*"))
@@ -119,7 +120,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys6, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys6, "*.mpeg*"))
@@ -131,7 +132,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys8, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys8, "*.mpeg*"))
@@ -143,7 +144,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys4, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys4, "*.mpeg*"))
@@ -155,7 +156,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys3, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys3, "*.mpeg*"))
@@ -167,7 +168,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filessys10, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filessys10, "*.mpeg*"))
@@ -183,7 +184,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy, "*.mpeg*"))
@@ -195,7 +196,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy2, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy2, "*.mpeg*"))
@@ -206,7 +207,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy3, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy3, "*.mpeg*"))
@@ -217,7 +218,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy4, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy4, "*.mpeg*"))
@@ -228,7 +229,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy5, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy5, "*.mpeg*"))
@@ -239,7 +240,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy6, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy6, "*.mpeg*"))
@@ -250,7 +251,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy7, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy7, "*.mpeg*"))
@@ -261,7 +262,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy8, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy8, "*.mpeg*"))
@@ -272,7 +273,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy9, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy9, "*.mpeg*"))
@@ -283,7 +284,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(filesy10, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(filesy10, "*.mpeg*"))
@@ -369,7 +370,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy10001, maxitemsHere As Integer
                     iiy10001 = ChordsDJList2.SelectedIndex
-                    Dim randomber2 As New Random
+                    Dim randomber2 As Random = randomber
                     Try
                         maxitemsHere = CInt(ChordsDJList2.Items.Count)
                         randomnum.Text = randomber2.Next(1, maxitemsHere + 1)
@@ -385,7 +386,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy1000, maxitemsHereHereh As Integer
                     iiy1000 = ChordsDJList3.SelectedIndex
-                    Dim randomber3 As New Random
+                    Dim randomber3 As Random = randomber
                     Try
                         maxitemsHereHereh = CInt(ChordsDJList3.Items.Count)
                         randomnum.Text = randomber3.Next(1, maxitemsHereHereh + 1)
@@ -398,7 +399,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy100, maxitemsHereHerer As Integer
                     iiy100 = ChordsDJList4.SelectedIndex
-                    Dim randomber4 As New Random
+                    Dim randomber4 As Random = randomber
                     Try
                         maxitemsHereHerer = CInt(ChordsDJList4.Items.Count)
                         randomnum.Text = randomber4.Next(1, maxitemsHereHerer + 1)
@@ -433,13 +434,14 @@ Partial Public Class CreatePic5
                 Next
                 Dim files As String
                 files = "C:\CmMusic"
-                ' The same rule as the XP branch applies: C:\CmMusic is searched without an
-                ' existence test, so if it is missing, the outer Catch ends the method before E:,
-                ' F: or any player is reached.
-                For Each foundFilemusicss As String In My.Computer.FileSystem.GetFiles(files, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
-                "*mpeg1*", "*.m4a*", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(foundFilemusicss)
-                Next
+                ' The same rule as the XP branch applies: C:\CmMusic is searched only when it
+                ' exists, so if it is missing, E:, F: and the players are still reached.
+                If My.Computer.FileSystem.DirectoryExists(files) Then
+                    For Each foundFilemusicss As String In My.Computer.FileSystem.GetFiles(files, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
+                    "*mpeg1*", "*.m4a*", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+                        ChordsDJList1.Items.Add(foundFilemusicss)
+                    Next
+                End If
 
                 Dim fikles As String
                 ' The E: and F: blocks here match the XP branch except for the two extra patterns
@@ -456,7 +458,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles, "*.mpeg*"))
@@ -473,7 +475,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles2, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles2, "*.mpeg*"))
@@ -488,7 +490,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles4, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles4, "*.mpeg*"))
@@ -503,7 +505,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles5, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles5, "*.mpeg*"))
@@ -518,7 +520,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles6, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles6, "*.mpeg*"))
@@ -533,7 +535,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles7, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles7, "*.mpeg*"))
@@ -548,7 +550,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles8, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles8, "*.mpeg*"))
@@ -563,7 +565,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles9, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles9, "*.mpeg*"))
@@ -578,7 +580,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles10, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles10, "*.mpeg*"))
@@ -593,7 +595,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(fikles11, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(fikles11, "*.mpeg*"))
@@ -611,7 +613,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file0, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file0, "*.mpeg*"))
@@ -626,7 +628,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file2, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file2, "*.mpeg*"))
@@ -641,7 +643,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file4, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file4, "*.mpeg*"))
@@ -656,7 +658,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file5, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file5, "*.mpeg*"))
@@ -671,7 +673,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file6, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file6, "*.mpeg*"))
@@ -686,7 +688,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file9, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file9, "*.mpeg*"))
@@ -701,7 +703,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file7, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file7, "*.mpeg*"))
@@ -716,7 +718,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file8, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file8, "*.mpeg*"))
@@ -731,7 +733,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file1, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file1, "*.mpeg*"))
@@ -746,7 +748,7 @@ Partial Public Class CreatePic5
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.mp3*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.wma*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*mpeg1*"))
+                        ChordsDJList1.Items.AddRange(WithoutDotMpeg(Directory.GetFiles(file3, "*mpeg1*")))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.mpg*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.avi*"))
                         ChordsDJList1.Items.AddRange(Directory.GetFiles(file3, "*.mpeg*"))
@@ -815,7 +817,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy10001, maxitemsHere As Integer
                     iiy10001 = ChordsDJList2.SelectedIndex
-                    Dim randomber2 As New Random
+                    Dim randomber2 As Random = randomber
                     Try
                         maxitemsHere = CInt(ChordsDJList2.Items.Count)
                         randomnum.Text = randomber2.Next(1, maxitemsHere + 1)
@@ -829,7 +831,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy1000, maxitemsHereHereh As Integer
                     iiy1000 = ChordsDJList3.SelectedIndex
-                    Dim randomber3 As New Random
+                    Dim randomber3 As Random = randomber
                     Try
                         maxitemsHereHereh = CInt(ChordsDJList3.Items.Count)
                         randomnum.Text = randomber3.Next(1, maxitemsHereHereh + 1)
@@ -843,7 +845,7 @@ Partial Public Class CreatePic5
 
                     Dim iiy100, maxitemsHereHerer As Integer
                     iiy100 = ChordsDJList4.SelectedIndex
-                    Dim randomber4 As New Random
+                    Dim randomber4 As Random = randomber
                     Try
                         maxitemsHereHerer = CInt(ChordsDJList4.Items.Count)
                         randomnum.Text = randomber4.Next(1, maxitemsHereHerer + 1)
@@ -893,40 +895,38 @@ Partial Public Class CreatePic5
             ListBox28.Items.AddRange(ChordsDJList1.Items)
             ListBox29.Items.AddRange(ChordsDJList1.Items)
             ListBox30.Items.AddRange(ChordsDJList1.Items)
-            ' ListBox n is set to index n - 1, so the lists need at least 30 entries. For example,
-            ' with 12 entries on a first call, ListBox13's assignment of index 12 throws. The
-            ' outer Catch then ends the method: ListBox1 to ListBox12 keep their selections, and
-            ' no button text or focus step runs.
+            ' ListBox n is set to index n - 1 when it holds at least n entries. A list with fewer
+            ' keeps its current selection, and the button text and focus steps below still run.
             ListBox1.SelectedIndex = "0"
-            ListBox2.SelectedIndex = "1"
-            ListBox3.SelectedIndex = "2"
-            ListBox4.SelectedIndex = "3"
-            ListBox5.SelectedIndex = "4"
-            ListBox6.SelectedIndex = "5"
-            ListBox7.SelectedIndex = "6"
-            ListBox8.SelectedIndex = "7"
-            ListBox9.SelectedIndex = "8"
-            ListBox10.SelectedIndex = "9"
-            ListBox11.SelectedIndex = "10"
-            ListBox12.SelectedIndex = "11"
-            ListBox13.SelectedIndex = "12"
-            ListBox14.SelectedIndex = "13"
-            ListBox15.SelectedIndex = "14"
-            ListBox16.SelectedIndex = "15"
-            ListBox17.SelectedIndex = "16"
-            ListBox18.SelectedIndex = "17"
-            ListBox19.SelectedIndex = "18"
-            ListBox20.SelectedIndex = "19"
-            ListBox21.SelectedIndex = "20"
-            ListBox22.SelectedIndex = "21"
-            ListBox23.SelectedIndex = "22"
-            ListBox24.SelectedIndex = "23"
-            ListBox25.SelectedIndex = "24"
-            ListBox26.SelectedIndex = "25"
-            ListBox27.SelectedIndex = "26"
-            ListBox28.SelectedIndex = "27"
-            ListBox29.SelectedIndex = "28"
-            ListBox30.SelectedIndex = "29"
+            If ListBox2.Items.Count > 1 Then ListBox2.SelectedIndex = "1"
+            If ListBox3.Items.Count > 2 Then ListBox3.SelectedIndex = "2"
+            If ListBox4.Items.Count > 3 Then ListBox4.SelectedIndex = "3"
+            If ListBox5.Items.Count > 4 Then ListBox5.SelectedIndex = "4"
+            If ListBox6.Items.Count > 5 Then ListBox6.SelectedIndex = "5"
+            If ListBox7.Items.Count > 6 Then ListBox7.SelectedIndex = "6"
+            If ListBox8.Items.Count > 7 Then ListBox8.SelectedIndex = "7"
+            If ListBox9.Items.Count > 8 Then ListBox9.SelectedIndex = "8"
+            If ListBox10.Items.Count > 9 Then ListBox10.SelectedIndex = "9"
+            If ListBox11.Items.Count > 10 Then ListBox11.SelectedIndex = "10"
+            If ListBox12.Items.Count > 11 Then ListBox12.SelectedIndex = "11"
+            If ListBox13.Items.Count > 12 Then ListBox13.SelectedIndex = "12"
+            If ListBox14.Items.Count > 13 Then ListBox14.SelectedIndex = "13"
+            If ListBox15.Items.Count > 14 Then ListBox15.SelectedIndex = "14"
+            If ListBox16.Items.Count > 15 Then ListBox16.SelectedIndex = "15"
+            If ListBox17.Items.Count > 16 Then ListBox17.SelectedIndex = "16"
+            If ListBox18.Items.Count > 17 Then ListBox18.SelectedIndex = "17"
+            If ListBox19.Items.Count > 18 Then ListBox19.SelectedIndex = "18"
+            If ListBox20.Items.Count > 19 Then ListBox20.SelectedIndex = "19"
+            If ListBox21.Items.Count > 20 Then ListBox21.SelectedIndex = "20"
+            If ListBox22.Items.Count > 21 Then ListBox22.SelectedIndex = "21"
+            If ListBox23.Items.Count > 22 Then ListBox23.SelectedIndex = "22"
+            If ListBox24.Items.Count > 23 Then ListBox24.SelectedIndex = "23"
+            If ListBox25.Items.Count > 24 Then ListBox25.SelectedIndex = "24"
+            If ListBox26.Items.Count > 25 Then ListBox26.SelectedIndex = "25"
+            If ListBox27.Items.Count > 26 Then ListBox27.SelectedIndex = "26"
+            If ListBox28.Items.Count > 27 Then ListBox28.SelectedIndex = "27"
+            If ListBox29.Items.Count > 28 Then ListBox29.SelectedIndex = "28"
+            If ListBox30.Items.Count > 29 Then ListBox30.SelectedIndex = "29"
             ' Each button shows the full path string as found, not just the file name. Because the
             ' lists keep search order, the thirty buttons show the first thirty files found, which
             ' come from My Music first whenever it holds that many.
@@ -974,5 +974,9 @@ Partial Public Class CreatePic5
         Catch ex As Exception
         End Try
     End Sub
+
+    Private Function WithoutDotMpeg(ByVal paths As String()) As String()
+        Return Array.FindAll(paths, Function(p) Path.GetFileName(p).IndexOf(".mpeg", StringComparison.OrdinalIgnoreCase) < 0)
+    End Function
 
 End Class
