@@ -9,9 +9,9 @@ Public Class CreateText12
         Try
 
             Dim bytes() As Byte = DirectCast(file, Byte())
-            ' True appends to an existing file instead of replacing it. A non-Byte-array argument
+            ' False replaces an existing file instead of appending to it. A non-Byte-array argument
             ' throws here, so nothing is written.
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, False)
 
         Catch
         End Try
