@@ -61,13 +61,14 @@ Public Class CreateText14
         Try
             Select Case Asc(e.KeyChar)
                 Case 13
-                    ' The box is made read-only before anything else, and only the Timer3 tick
-                    ' makes it editable again.
+                    ' The box is made read-only before anything else. The Timer3 tick makes it
+                    ' editable again, or it is released at once when nothing is sent.
                     UserTexting.ReadOnly = True
                     Try
                         If UserTexting.Text = "" Then
                             MsgBox("Add a Link, Text Message or Picture." & Chr(13) _
                                    & "Añadir un Enlace, Mensaje de Texto o Fotografía.")
+                            UserTexting.ReadOnly = False
                             Exit Sub
                         End If
 
@@ -82,10 +83,9 @@ Public Class CreateText14
 
                         mail.From = New MailAddress("sender@mail.example")
                         mail.To.Add("sender@mail.example")
-                        mail.Subject = "Link Sent by: "
-                        ' This path appends the user name straight after the text in the body,
-                        ' while the post button puts it in the subject.
-                        mail.Body = UserTexting.Text + progressload.User.Text
+                        mail.Subject = "Link Sent by: " + progressload.User.Text
+                        ' Like the post button, this path puts the user name in the subject.
+                        mail.Body = UserTexting.Text
                         If txtfile.Text = "" Then
                         Else
                             ' The attachment is read from the chosen path, so a missing or locked
@@ -95,7 +95,11 @@ Public Class CreateText14
                         ' Send blocks until the server answers. Any exception skips to the catch,
                         ' so the progress bar, thank-you text and 30 second block start only after
                         ' a successful send.
-                        SmtpServer.Send(mail)
+                        Try
+                            SmtpServer.Send(mail)
+                        Finally
+                            mail.Dispose()
+                        End Try
                         Timer1.Start()
                         ' Executes promo text stuff like start thanking user puts up on screen.
                         CreatePic5.RollingText.Text = "Thanks!, your Post: " _
@@ -103,6 +107,7 @@ Public Class CreateText14
                         CreatePic5.RollingText2.Text = UserTexting.Text
                         Timer3.Enabled = True
                     Catch ex As Exception
+                        UserTexting.ReadOnly = False
                         MsgBox("Server is Busy!," _
                                & " Please ty again later")
                     End Try
@@ -131,6 +136,7 @@ Public Class CreateText14
                 If UserTexting.Text = "" Then
                     MsgBox("Add a Link, Text Message or Picture." & Chr(13) _
                            & "Añadir un Enlace, Mensaje de Texto o Fotografía.")
+                    UserTexting.ReadOnly = False
                     Exit Sub
                 End If
 
@@ -159,6 +165,7 @@ Public Class CreateText14
                 CreatePic5.RollingText2.Text = UserTexting.Text
                 Timer3.Enabled = True
             Catch
+                UserTexting.ReadOnly = False
                 MsgBox("DordaRix Server is Busy!, Please ty again later")
             End Try
         Catch
