@@ -2,7 +2,7 @@ Partial Public Class CreateText2
     Public Overloads Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim DATA() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, DATA, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, DATA, False)
         Catch
         End Try
     End Sub
