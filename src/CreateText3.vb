@@ -2,8 +2,9 @@ Partial Public Class CreateText3
     Public Overloads Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim DATA() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, DATA, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, DATA, False)
         Catch
+            Throw
         End Try
     End Sub
 
