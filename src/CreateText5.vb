@@ -6,14 +6,15 @@ Option Infer Off
 Public Class CreateText5
     Public mPrevPos As Drawing.Point
     ''' <summary>
-    ''' Appends to an existing file. A non-Byte() object fails the cast, and every error is
-    ''' discarded.
+    ''' Replaces any existing file. A non-Byte() object fails the cast, and every error is
+    ''' passed on to the caller.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim tr() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, tr, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, tr, False)
         Catch
+            Throw
         End Try
     End Sub
 
