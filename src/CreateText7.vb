@@ -6,14 +6,15 @@ Option Infer Off
 Public Class CreateText7
     Public mPrevPos As Drawing.Point
     ''' <summary>
-    ''' Appends instead of overwriting. An object that is not a Byte() fails the cast, and every
-    ''' error is discarded.
+    ''' Overwrites any existing file. An object that is not a Byte() fails the cast, and every
+    ''' error is passed on to the caller.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim tr() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, tr, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, tr, False)
         Catch
+            Throw
         End Try
     End Sub
 
