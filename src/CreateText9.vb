@@ -13,7 +13,7 @@ Public Class CreateText9
         Try
             Dim byteArray() As Byte = DirectCast(file, Byte())
             My.Computer.FileSystem.WriteAllBytes(filepath, byteArray, True)
-        Catch
+        Catch ex As InvalidCastException
         End Try
     End Sub
     Private Sub CreateText1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
