@@ -41,9 +41,9 @@ Partial Public Class FrontPage
             ' Implicit conversion from Object. Anything but a Byte() throws here and falls into
             ' the empty Catch.
             Dim fileByte() As Byte = file
-            ' Append is True, so an existing file is extended, not replaced. Saving the same
-            ' 10-byte resource twice leaves a 20-byte file.
-            My.Computer.FileSystem.WriteAllBytes(filepath, fileByte, True)
+            ' Append is False, so an existing file is replaced, not extended. Saving the same
+            ' 10-byte resource twice leaves a 10-byte file.
+            My.Computer.FileSystem.WriteAllBytes(filepath, fileByte, False)
         Catch
         End Try
     End Sub
