@@ -25,6 +25,8 @@ Partial Public Class FrontPage
 
             CreatePic5.WebPreviewDisplay.Visible = True
             Dim myCreatePicOpacity2 As Double = 0 / 100
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
             ' The Double sum drifts just below exact tenths, so the last pass runs at about
             ' 1.0999. That makes twelve passes of 100 ms, about 1.2 s.
             While myCreatePicOpacity2 <= 1.1
@@ -188,6 +190,8 @@ Partial Public Class FrontPage
 
             CreatePic5.WebPreviewDisplay.Visible = True
             Dim myCreatePicOpacity2 As Double = 0 / 100
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
             While myCreatePicOpacity2 <= 1.1
                 CreatePic5.Opacity = myCreatePicOpacity2
                 CreatePic5.Refresh()
@@ -247,6 +251,8 @@ Partial Public Class FrontPage
 
             CreatePic5.WebPreviewDisplay.Visible = True
             Dim myCreatePicOpacity2 As Double = 0 / 100
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
             While myCreatePicOpacity2 <= 1.1
                 CreatePic5.Opacity = myCreatePicOpacity2
                 CreatePic5.Refresh()
@@ -324,6 +330,8 @@ Partial Public Class FrontPage
 
             CreatePic5.WebPreviewDisplay.Visible = True
             Dim myCreatePicOpacity2 As Double = 0 / 100
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
             While myCreatePicOpacity2 <= 1.1
                 CreatePic5.Opacity = myCreatePicOpacity2
                 CreatePic5.Refresh()
@@ -354,6 +362,8 @@ Partial Public Class FrontPage
 
             CreatePic5.WebPreviewDisplay.Visible = True
             Dim myCreatePicOpacity2 As Double = 0 / 100
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
             While myCreatePicOpacity2 <= 1.1
                 CreatePic5.Opacity = myCreatePicOpacity2
                 CreatePic5.Refresh()
