@@ -57,23 +57,37 @@ Partial Public Class FrontPage
                                 ' HTTP error status such as 404, HttpWebRequest throws a
                                 ' WebException instead of returning.
                                 Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                ' GDI+ keeps reading a bitmap's source stream for as long as the
-                                ' bitmap lives. The response is never closed, so this image stays
-                                ' readable while it is shown.
-                                img = New System.Drawing.Bitmap(responseStream)
-                                ' The left box gets its new picture before the right one is even
-                                ' requested. If the right download or decode fails, the left shows
-                                ' the new full-size picture while the right keeps the old one, and
-                                ' the message isn't fetched.
-                                FrontLeftPic.Image = img
+                                Try
+                                    Dim responseStream As System.IO.Stream = response.GetResponseStream()
+                                    ' GDI+ keeps reading a bitmap's source stream for as long as the
+                                    ' bitmap lives, so the decoded picture is copied into one that
+                                    ' owns its pixels and the response is then closed.
+                                    Using decoded As New System.Drawing.Bitmap(responseStream)
+                                        img = New System.Drawing.Bitmap(decoded)
+                                    End Using
+                                Finally
+                                    response.Close()
+                                End Try
+                                ' The left box gets its new picture only after the right one is
+                                ' decoded too. If the right download or decode fails, both boxes
+                                ' keep their old pictures and the message isn't fetched.
                                 Dim request2 As System.Net.WebRequest
                                 ' The right cover is number 2 × case, here 2 × 1 = 2.
                                 request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover2.jpg")
                                 Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                Try
+                                    Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                    Using decoded2 As New System.Drawing.Bitmap(responseStream2)
+                                        img2 = New System.Drawing.Bitmap(decoded2)
+                                    End Using
+                                Finally
+                                    response2.Close()
+                                End Try
+
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
 
                                 ' Must come before the copy that follows, which reads
                                 ' FrontRightPic.Image. Moving it below would resize the previous
@@ -98,9 +112,14 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
 
                                 ' Replaces the full-size downloads with the resized copies. The
-                                ' boxes end up holding the copies, not the images first assigned.
+                                ' boxes end up holding the copies, not the images first assigned,
+                                ' and the full-size and previous pictures are released.
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
 
                                 ' The message is fetched only after both pictures succeeded. If
                                 ' this request fails, its own Catch keeps the old text while the
@@ -109,11 +128,14 @@ Partial Public Class FrontPage
                                     ' The message number is the case number, here 1, in every
                                     ' case.
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg1.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    ' Decoded as UTF-8 unless the file starts with a byte order
-                                    ' mark for another encoding.
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String
+                                    Using resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
+                                        ' Decoded as UTF-8 unless the file starts with a byte order
+                                        ' mark for another encoding.
+                                        Using reader As New System.IO.StreamReader(resp.GetResponseStream())
+                                            mottd = reader.ReadToEnd()
+                                        End Using
+                                    End Using
                                     ' Option Compare Text is on for this file, so this is a text
                                     ' comparison. Only a reply with no characters at all takes the
                                     ' fallback. A reply of only spaces is shown as it is.
