@@ -20,6 +20,7 @@ Public Class LinkSender
                 Else
                     Dim SMTP As New SmtpClient
                     Dim MAIL As New MailMessage
+                    Try
                     SMTP.Credentials = New System.Net.NetworkCredential("sender@mail.example", "SMTP_PASSWORD_PLACEHOLDER")
                     SMTP.Port = 587
                     SMTP.Host = "smtp.gmail.com"
@@ -40,6 +41,10 @@ Public Class LinkSender
                     ' Reached only when Send returns without an exception, because SmtpClient.Send
                     ' blocks until done.
                     Timer1.Start()
+                    Finally
+                        MAIL.Dispose()
+                        SMTP.Dispose()
+                    End Try
                 End If
             Catch ex As Exception
                 MsgBox("Server is Busy!, Please ty again later")
