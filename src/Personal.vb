@@ -3,6 +3,7 @@ Imports System.Threading
 Public Class Personal
     Public mPrevPos As New Point
     Dim _mouseDown As Boolean = False ' to track the mouse movement
+    Dim _dragged As Boolean = False ' set once the picture box has moved the form since the press
     Dim alx As Integer
     Dim clx As Integer
     Dim alxH As Integer
@@ -67,6 +68,19 @@ Public Class Personal
 
     Private Sub Personal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' The fade-in runs in Shown, once the window is visible.
+            Me.Opacity = 0
+
+            Me.AllowTransparency = True
+            CreatePictureBox1.AllowDrop = True
+            Me.Size = New Size(488, 182)
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Personal_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' Fades in over about 1.2 s before the countdown starts, blocking the UI thread
             ' meanwhile.
             For f As Double = 0 To 1.1 Step 0.1
@@ -75,9 +89,6 @@ Public Class Personal
                 Threading.Thread.Sleep(100)
             Next
 
-            Me.AllowTransparency = True
-            CreatePictureBox1.AllowDrop = True
-            Me.Size = New Size(488, 182)
             ' Timer3 starts only after the fade-in has finished.
             Timer3.Start()
 
@@ -106,6 +117,8 @@ Public Class Personal
 
     Private Sub CreatePictureBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreatePictureBox1.MouseDoubleClick
         Try
+            ' The first click of the pair has already opened the page unless it was a drag.
+            If Not _dragged Then Exit Sub
             System.Diagnostics.Process.Start("http://www.selvedor.example")
         Catch ex As Exception
         End Try
@@ -116,6 +129,7 @@ Public Class Personal
             Dim change As Size = New Size(e.X - Me.mPrevPos.X, e.Y - Me.mPrevPos.Y)
 
             If e.Button = Windows.Forms.MouseButtons.Left Then
+                If change <> Size.Empty Then _dragged = True
                 Me.Location += change
                 Me.mPrevPos = e.Location - change
             Else
@@ -145,8 +159,16 @@ Public Class Personal
     End Sub
 
 
+    Private Sub CreatePictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreatePictureBox1.MouseDown
+        Try
+            If e.Clicks = 1 Then _dragged = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub CreatePictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles CreatePictureBox1.Click
         Try
+            If _dragged Then Exit Sub
             System.Diagnostics.Process.Start("http://www.selvedor.example")
         Catch ex As Exception
         End Try
