@@ -114,10 +114,10 @@ Partial Public Class PlayerControl
             ' throws InvalidCastException, which the empty Catch below swallows, so nothing is
             ' written.
             Dim data As Byte() = DirectCast(file, Byte())
-            ' The True argument appends to an existing file instead of replacing it, so calling
-            ' this twice with the same path leaves both byte runs in the file. A missing file is
+            ' The False argument replaces an existing file instead of appending to it, so calling
+            ' this twice with the same path leaves only the latest bytes in the file. A missing file is
             ' created.
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
 
