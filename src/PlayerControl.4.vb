@@ -372,7 +372,7 @@ Partial Public Class PlayerControl
     Private Sub TranspOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TranspOff.Click
         Try
             Me.AllowTransparency = False
-            Me.TransparencyKey = Color.White
+            Me.TransparencyKey = Color.Empty
         Catch ex As Exception
             Dim er As Exception = ex
         End Try
