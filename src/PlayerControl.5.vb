@@ -40,8 +40,9 @@ Partial Public Class PlayerControl
                 SenderGroupBoxH.Items.Add(foundFile2)
                 SenderGroupBoxi.Items.Add(foundFile2)
             Next
-            ' This fixed folder must exist. If it is absent, the music and desktop results are
-            ' already listed, but the counts and selections below are not updated.
+            ' This fixed folder is searched only when it exists. If it is absent, the music and
+            ' desktop results are kept and the counts and selections below are still updated.
+            If My.Computer.FileSystem.DirectoryExists(Directory_Path) Then
             For Each foundFileplc As String In My.Computer.FileSystem.GetFiles _
             (Directory_Path, FileIO.SearchOption.SearchAllSubDirectories,
             "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -56,28 +57,29 @@ Partial Public Class PlayerControl
                 SenderGroupBoxH.Items.Add(foundFileplc)
                 SenderGroupBoxi.Items.Add(foundFileplc)
             Next
+            End If
 
-            ' "-1" and "0" are converted to Integer here. Setting index 0 on an empty list throws,
-            ' which skips all the later count updates.
-            If SenderListBox.SelectedIndex = "-1" Then SenderListBox.SelectedIndex = "0"
+            ' "-1" and "0" are converted to Integer here. Index 0 is set only on a list that has
+            ' items, so every count update still runs.
+            If SenderListBox.SelectedIndex = "-1" AndAlso SenderListBox.Items.Count > 0 Then SenderListBox.SelectedIndex = "0"
             PiclistboxLbQty1.Text = SenderListBox.Items.Count
-            If SenderGroupBoxA.SelectedIndex = "-1" Then SenderGroupBoxA.SelectedIndex = "0"
+            If SenderGroupBoxA.SelectedIndex = "-1" AndAlso SenderGroupBoxA.Items.Count > 0 Then SenderGroupBoxA.SelectedIndex = "0"
             PiclistboxLbQtyA.Text = SenderGroupBoxA.Items.Count
-            If SenderGroupBoxb.SelectedIndex = "-1" Then SenderGroupBoxb.SelectedIndex = "0"
+            If SenderGroupBoxb.SelectedIndex = "-1" AndAlso SenderGroupBoxb.Items.Count > 0 Then SenderGroupBoxb.SelectedIndex = "0"
             PiclistboxLbQtyb.Text = SenderGroupBoxb.Items.Count
-            If SenderGroupBoxc.SelectedIndex = "-1" Then SenderGroupBoxc.SelectedIndex = "0"
+            If SenderGroupBoxc.SelectedIndex = "-1" AndAlso SenderGroupBoxc.Items.Count > 0 Then SenderGroupBoxc.SelectedIndex = "0"
             PiclistboxLbQtyc.Text = SenderGroupBoxc.Items.Count
-            If SenderGroupBoxd.SelectedIndex = "-1" Then SenderGroupBoxd.SelectedIndex = "0"
+            If SenderGroupBoxd.SelectedIndex = "-1" AndAlso SenderGroupBoxd.Items.Count > 0 Then SenderGroupBoxd.SelectedIndex = "0"
             PiclistboxLbQtyd.Text = SenderGroupBoxd.Items.Count
-            If SenderGroupBoxE.SelectedIndex = "-1" Then SenderGroupBoxE.SelectedIndex = "0"
+            If SenderGroupBoxE.SelectedIndex = "-1" AndAlso SenderGroupBoxE.Items.Count > 0 Then SenderGroupBoxE.SelectedIndex = "0"
             PiclistboxLbQtye.Text = SenderGroupBoxE.Items.Count
-            If SenderGroupBoxF.SelectedIndex = "-1" Then SenderGroupBoxF.SelectedIndex = "0"
+            If SenderGroupBoxF.SelectedIndex = "-1" AndAlso SenderGroupBoxF.Items.Count > 0 Then SenderGroupBoxF.SelectedIndex = "0"
             PiclistboxLbQtyf.Text = SenderGroupBoxF.Items.Count
-            If SenderGroupBoxG.SelectedIndex = "-1" Then SenderGroupBoxG.SelectedIndex = "0"
+            If SenderGroupBoxG.SelectedIndex = "-1" AndAlso SenderGroupBoxG.Items.Count > 0 Then SenderGroupBoxG.SelectedIndex = "0"
             PiclistboxLbQtyg.Text = SenderGroupBoxG.Items.Count
-            If SenderGroupBoxH.SelectedIndex = "-1" Then SenderGroupBoxH.SelectedIndex = "0"
+            If SenderGroupBoxH.SelectedIndex = "-1" AndAlso SenderGroupBoxH.Items.Count > 0 Then SenderGroupBoxH.SelectedIndex = "0"
             PiclistboxLbQtyh.Text = SenderGroupBoxH.Items.Count
-            If SenderGroupBoxi.SelectedIndex = "-1" Then SenderGroupBoxi.SelectedIndex = "0"
+            If SenderGroupBoxi.SelectedIndex = "-1" AndAlso SenderGroupBoxi.Items.Count > 0 Then SenderGroupBoxi.SelectedIndex = "0"
             PiclistboxLbQtyi.Text = SenderGroupBoxi.Items.Count
         Catch ex As Exception
 
