@@ -201,8 +201,8 @@ Partial Public Class PlayerControl
             Dim num6 As Integer
             Dim rnd6 As New Random
             num6 = rnd6.Next(0, (Label11.Text))
-            If (num6 + 1 > CInt(Label11.Text)) Then
-                ListBox6.SelectedIndex = (num6 + 2)
+            If (num6 + 1 >= CInt(Label11.Text)) Then
+                ListBox6.SelectedIndex = (num6)
             Else
                 ListBox6.SelectedIndex = (num6 + 1)
             End If
@@ -211,8 +211,8 @@ Partial Public Class PlayerControl
             Dim num7 As Integer
             Dim rnd7 As New Random
             num7 = rnd7.Next(0, (Label12.Text))
-            If (num7 + 2 > CInt(Label12.Text)) Then
-                ListBox7.SelectedIndex = (num7 + 3)
+            If (num7 + 2 >= CInt(Label12.Text)) Then
+                ListBox7.SelectedIndex = (num7)
             Else
                 ListBox7.SelectedIndex = (num7 + 2)
             End If
@@ -261,8 +261,8 @@ Partial Public Class PlayerControl
             Dim num12 As Integer
             Dim rnd12 As New Random
             num12 = rnd12.Next(0, (Label17.Text))
-            If (num12 + 7 > CInt(Label17.Text)) Then
-                ListBox12.SelectedIndex = (num12 - 5)
+            If (num12 + 7 >= CInt(Label17.Text)) Then
+                ListBox12.SelectedIndex = (num12)
             Else
                 ListBox12.SelectedIndex = (num12 + 7)
             End If
@@ -271,8 +271,8 @@ Partial Public Class PlayerControl
             Dim num13 As Integer
             Dim rnd13 As New Random
             num13 = rnd13.Next(0, (Label18.Text))
-            If (num13 + 8 > CInt(Label18.Text)) Then
-                ListBox13.SelectedIndex = (num13 - 3)
+            If (num13 + 8 >= CInt(Label18.Text)) Then
+                ListBox13.SelectedIndex = (num13)
             Else
                 ListBox13.SelectedIndex = (num13 + 8)
             End If
@@ -291,8 +291,8 @@ Partial Public Class PlayerControl
             Dim num15 As Integer
             Dim rnd15 As New Random
             num15 = rnd15.Next(0, (Label20.Text))
-            If (num15 + 10 > CInt(Label20.Text)) Then
-                ListBox15.SelectedIndex = (num15 + 3)
+            If (num15 + 10 >= CInt(Label20.Text)) Then
+                ListBox15.SelectedIndex = (num15)
             Else
                 ListBox15.SelectedIndex = (num15 + 10)
             End If
