@@ -42,8 +42,8 @@ Partial Public Class PlayerControl
         End Try
     End Sub
     ''' <summary>
-    ''' This is the same routine as Timer1_Tick, for list b, with the drawn index shifted by the
-    ''' constant below. With 5 items the draw is 0 to 4, giving indexes 1 to 5. Any index outside 0
+    ''' This is the same routine as Timer1_Tick, for list b. With 5 items the draw is 0 to 4,
+    ''' giving indexes 0 to 4. Any index outside 0
     ''' to Count-1 throws into the empty Catch and leaves the selection as it was.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -55,7 +55,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtyb.Text)
-                SenderGroupBoxb.SelectedIndex = MyInt + 1
+                SenderGroupBoxb.SelectedIndex = MyInt
             Else
             End If
 
@@ -73,7 +73,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtyc.Text)
-                SenderGroupBoxc.SelectedIndex = MyInt + 2
+                SenderGroupBoxc.SelectedIndex = MyInt
 
 
             Else
@@ -92,7 +92,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtyd.Text)
-                SenderGroupBoxd.SelectedIndex = MyInt + 4
+                SenderGroupBoxd.SelectedIndex = MyInt
 
             Else
             End If
@@ -110,7 +110,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtye.Text)
-                SenderGroupBoxE.SelectedIndex = MyInt - 4
+                SenderGroupBoxE.SelectedIndex = MyInt
 
             Else
             End If
@@ -129,7 +129,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtyf.Text)
-                SenderGroupBoxF.SelectedIndex = MyInt - 2
+                SenderGroupBoxF.SelectedIndex = MyInt
 
             Else
             End If
@@ -150,7 +150,7 @@ Partial Public Class PlayerControl
                 Dim MyInt As Integer
                 Dim MyGen As New System.Random()
                 MyInt = MyGen.Next(0, PiclistboxLbQtyg.Text)
-                SenderGroupBoxG.SelectedIndex = MyInt + 10
+                SenderGroupBoxG.SelectedIndex = MyInt
 
             Else
             End If
@@ -214,10 +214,10 @@ Partial Public Class PlayerControl
 
 
             ' On .NET Framework a parameterless Random is seeded from the tick count. Instances
-            ' created in the same instant produce the same sequence, so a equals b, c equals d and
-            ' f equals g here.
+            ' created in the same instant produce the same sequence, so MyGen2 takes its seed from
+            ' MyGen.
             Dim MyGen As New System.Random()
-            Dim MyGen2 As New System.Random()
+            Dim MyGen2 As New System.Random(MyGen.Next())
             Dim MyGen3 As New System.Random()
             Dim MyGen4 As New System.Random()
             Dim MyGen5 As New System.Random()
@@ -296,7 +296,8 @@ Partial Public Class PlayerControl
             SW.Close()
             SW.Dispose()
             MsgBox("Saved" & vbCr & "Guardado", MsgBoxStyle.Information, "Clic")
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Clic")
         End Try
     End Sub
     Private Sub saveTxtList_Click(sender As System.Object, e As System.EventArgs) Handles saveTxtList.Click
@@ -513,20 +514,19 @@ Partial Public Class PlayerControl
                 End If
 
 
-                ' When nothing is selected, every list is set to its first item. If any list is
-                ' empty, that assignment throws into the inner Catch. The remaining assignments,
-                ' the count label, the theprocessor check and the message are then all skipped.
+                ' When nothing is selected, every non-empty list is set to its first item. Empty
+                ' lists are left without a selection.
                 If SenderListBox.SelectedIndex = "-1" Then
-                    SenderListBox.SelectedIndex = "0"
-                    SenderGroupBoxA.SelectedIndex = "0"
-                    SenderGroupBoxb.SelectedIndex = "0"
-                    SenderGroupBoxc.SelectedIndex = "0"
-                    SenderGroupBoxd.SelectedIndex = "0"
-                    SenderGroupBoxE.SelectedIndex = "0"
-                    SenderGroupBoxF.SelectedIndex = "0"
-                    SenderGroupBoxG.SelectedIndex = "0"
-                    SenderGroupBoxH.SelectedIndex = "0"
-                    SenderGroupBoxi.SelectedIndex = "0"
+                    If SenderListBox.Items.Count > 0 Then SenderListBox.SelectedIndex = "0"
+                    If SenderGroupBoxA.Items.Count > 0 Then SenderGroupBoxA.SelectedIndex = "0"
+                    If SenderGroupBoxb.Items.Count > 0 Then SenderGroupBoxb.SelectedIndex = "0"
+                    If SenderGroupBoxc.Items.Count > 0 Then SenderGroupBoxc.SelectedIndex = "0"
+                    If SenderGroupBoxd.Items.Count > 0 Then SenderGroupBoxd.SelectedIndex = "0"
+                    If SenderGroupBoxE.Items.Count > 0 Then SenderGroupBoxE.SelectedIndex = "0"
+                    If SenderGroupBoxF.Items.Count > 0 Then SenderGroupBoxF.SelectedIndex = "0"
+                    If SenderGroupBoxG.Items.Count > 0 Then SenderGroupBoxG.SelectedIndex = "0"
+                    If SenderGroupBoxH.Items.Count > 0 Then SenderGroupBoxH.SelectedIndex = "0"
+                    If SenderGroupBoxi.Items.Count > 0 Then SenderGroupBoxi.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty1.Text = SenderListBox.Items.Count
                 theprocessor.CheckState = System.Windows.Forms.CheckState.Checked
