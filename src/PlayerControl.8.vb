@@ -40,6 +40,8 @@ Partial Public Class PlayerControl
                 SelectCVideoPlayer.CheckState = CheckState.Unchecked
                 SelectMainPlayer.CheckState = CheckState.Unchecked
                 MonitorMainPlayer.CheckState = CheckState.Unchecked
+                ' Put theprocessor back to Checked in case one of those re-entries cleared it.
+                theprocessor.CheckState = CheckState.Checked
             Else
                 theprocessor.CheckState = CheckState.Unchecked
                 ' Checking SelectPlayer1 runs its handler, which sets theprocessor to Unchecked
