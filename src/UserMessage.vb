@@ -262,7 +262,11 @@ Public Class UserMessage
             Exit Sub
             End If
         Catch ex As Exception
-            Process.Start("http://" & ExtWebTimingMsg.Text)
+            Try
+                Process.Start("http://" & ExtWebTimingMsg.Text)
+            Catch
+
+            End Try
 
         End Try
     End Sub
