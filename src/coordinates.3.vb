@@ -138,8 +138,8 @@ Partial Public Class coordinates
             Label11.Text = CreatePic5.Location.X
             Label12.Text = CreatePic5.Location.Y
 
-            Label15.Text = CreateText16.Location.X
-            Label16.Text = CreateText16.Location.Y
+            Label15.Text = CreatePic5.Location.X
+            Label16.Text = CreatePic5.Location.Y
 
             Label19.Text = CreatePic5.Location.X
             Label20.Text = CreatePic5.Location.Y
