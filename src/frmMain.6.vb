@@ -23,7 +23,7 @@ Partial Public Class frmMain
                     PlayerControl.TransferGroupBox3.Items.Clear()
                     Try
                         Dim sFile = OpenFileDialog30.FileName
-                        Dim input As New StreamReader(sFile)
+                        Using input As New StreamReader(sFile)
                         Dim line As String
                         line = input.ReadLine
                         ' ReadLine returns Nothing at end of file. Lines are trimmed and blank
@@ -36,6 +36,7 @@ Partial Public Class frmMain
                             End If 'end line length check
                             line = input.ReadLine
                         End While
+                        End Using
                         ' The timer switch happens only after the whole file has been read. If
                         ' opening or reading fails, the exception is swallowed, the timers keep
                         ' their old state and the list holds only the lines read so far.
@@ -67,7 +68,7 @@ Partial Public Class frmMain
                     PlayerControl.TransferGroupBox2.Items.Clear()
                     Try
                         Dim sFile = OpenFileDialog20.FileName
-                        Dim input As New StreamReader(sFile)
+                        Using input As New StreamReader(sFile)
                         Dim line As String
                         line = input.ReadLine
                         While Not (line Is Nothing)
@@ -77,6 +78,7 @@ Partial Public Class frmMain
                             End If 'end line length check
                             line = input.ReadLine
                         End While
+                        End Using
                         ' Same order as the bottom loader: stop the old timer, then start the one
                         ' that shows the new top links.
                         CreatePic5.Timer247.Enabled = False
@@ -106,7 +108,7 @@ Partial Public Class frmMain
                     PlayerControl.TransferGroupBox.Items.Clear()
                     Try
                         Dim sFile = OpenFileDialog10.FileName
-                        Dim input As New StreamReader(sFile)
+                        Using input As New StreamReader(sFile)
                         Dim line As String
                         line = input.ReadLine
                         While Not (line Is Nothing)
@@ -116,10 +118,11 @@ Partial Public Class frmMain
                             End If 'end line length check
                             line = input.ReadLine
                         End While
+                        End Using
                         CreatePic5.Timer247.Enabled = False
                         CreatePic5.Timer257.Enabled = False
-                        ' Each sender list is emptied first, so after a load it holds only the
-                        ' links from this file.
+                        ' Each sender list and ListBox6 to ListBox15 are emptied first, so after a load
+                        ' they hold only the links from this file.
                         PlayerControl.SenderGroupBoxA.Items.Clear()
                         PlayerControl.SenderGroupBoxb.Items.Clear()
                         PlayerControl.SenderGroupBoxc.Items.Clear()
@@ -139,6 +142,16 @@ Partial Public Class frmMain
                         PlayerControl.SenderGroupBoxq.Items.Clear()
                         PlayerControl.SenderGroupBoxr.Items.Clear()
                         PlayerControl.SenderGroupBoxs.Items.Clear()
+                        PlayerControl.ListBox6.Items.Clear()
+                        PlayerControl.ListBox7.Items.Clear()
+                        PlayerControl.ListBox8.Items.Clear()
+                        PlayerControl.ListBox9.Items.Clear()
+                        PlayerControl.ListBox10.Items.Clear()
+                        PlayerControl.ListBox11.Items.Clear()
+                        PlayerControl.ListBox12.Items.Clear()
+                        PlayerControl.ListBox13.Items.Clear()
+                        PlayerControl.ListBox14.Items.Clear()
+                        PlayerControl.ListBox15.Items.Clear()
                         ' Every sender list gets the same items as TransferGroupBox, in file
                         ' order. TransferGroupBox must be filled before these copies run.
                         PlayerControl.SenderGroupBoxA.Items.AddRange(PlayerControl.TransferGroupBox.Items)
@@ -331,7 +344,6 @@ Partial Public Class frmMain
             Else
                 CreatePic5.ChordsDJList3.Items.Clear()
                 For Each s As String In OpenFileDialog1.FileNames
-                    PlayerControl.ChordsDJWeb.Items.Add(s)
                     CreatePic5.ChordsDJList3.Items.Add(s)
                 Next
                 If (CreatePic5.ChordsDJList3.SelectedIndex = "-1") Then
