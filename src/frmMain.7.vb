@@ -432,10 +432,10 @@ Partial Public Class frmMain
             Dim SearchResults1 As String
 
             SearchResults1 = f_info.ReadToEnd
-            ' Splits on carriage return only. With CRLF line endings, each line after the first
-            ' keeps a leading line feed in the stored item, and Trim is applied only to the blank
-            ' check.
-            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13)})
+            f_info.Close()
+            ' Splits on carriage return and line feed. With CRLF line endings, the empty entry
+            ' between the two characters is dropped with the blank lines below.
+            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13), Chr(10)})
             ' Items are appended to any already in the list, so loading a second file adds to the
             ' first, and the count below covers both.
             PlayerControl.TransferGroupBox.Items.AddRange(strings)
@@ -483,9 +483,10 @@ Partial Public Class frmMain
             Dim SearchResults1 As String
 
             SearchResults1 = f_info.ReadToEnd
-            ' Same loading rules as OpenFileDialog10: carriage-return split, results appended, and
+            f_info.Close()
+            ' Same loading rules as OpenFileDialog10: line-break split, results appended, and
             ' whitespace-only lines dropped.
-            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13)})
+            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13), Chr(10)})
             PlayerControl.TransferGroupBox2.Items.AddRange(strings)
 
             'remove blank lines
@@ -516,9 +517,10 @@ Partial Public Class frmMain
             Dim SearchResults1 As String
 
             SearchResults1 = f_info.ReadToEnd
-            ' Same loading rules as OpenFileDialog10: carriage-return split, results appended, and
+            f_info.Close()
+            ' Same loading rules as OpenFileDialog10: line-break split, results appended, and
             ' whitespace-only lines dropped.
-            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13)})
+            Dim strings() As String = SearchResults1.Split(New Char() {Chr(13), Chr(10)})
             PlayerControl.TransferGroupBox3.Items.AddRange(strings)
 
             'remove blank lines
