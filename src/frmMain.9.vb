@@ -238,7 +238,7 @@ Partial Public Class frmMain
 
                 Try
 
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
 
 
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
