@@ -226,13 +226,14 @@ Partial Public Class CreatePic5
                         End If
                     End If
                     uMix.Checked = False
-                Catch
+                Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             End If
             'Next WebAddress
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.N Then
                 Try
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And ChordsDJList1.Items.Count <= 0 Then
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                             Dim iWeb As Integer
                             iWeb = PlayerControl.ChordsDJWeb.SelectedIndex
