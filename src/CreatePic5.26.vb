@@ -49,9 +49,9 @@ Partial Public Class CreatePic5
         Try
             Dim UserCurrentSelectionT12T As Integer
 
-            ' If reading cmplayer2's current media throws, the outer Catch ends the tick and no
-            ' new track is chosen.
-            Dim CurrentSelectionTotalT12T As Integer = cmplayer2.currentMedia.duration
+            ' With no media on cmplayer2 the duration stays 0 and the tick goes on.
+            Dim CurrentSelectionTotalT12T As Integer
+            If cmplayer2.currentMedia IsNot Nothing Then CurrentSelectionTotalT12T = cmplayer2.currentMedia.duration
             UserCurrentSelectionT12T = cmplayer2.Ctlcontrols.currentPosition
             Try
                 Dim Seltimer12T As Integer = ChordsDJList2.SelectedIndex
