@@ -33,7 +33,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -53,7 +57,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -73,7 +81,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -93,7 +105,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -113,7 +129,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -133,7 +153,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -153,7 +177,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -173,7 +201,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -193,7 +225,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -213,7 +249,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -233,7 +273,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -253,7 +297,11 @@ Partial Public Class CreatePic5
                 doIt()
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            Catch ex2 As Exception
+                MsgBox(ex2.Message)
+            End Try
         End Try
     End Sub
 
