@@ -340,7 +340,7 @@ Partial Public Class CreatePic5
             Timer33.Enabled = True
             Timer8.Enabled = True
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -353,9 +353,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox2.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -368,9 +367,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox3.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -501,9 +499,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox4.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -516,9 +513,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox5.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
@@ -531,9 +527,8 @@ Partial Public Class CreatePic5
             CreatePic12.cmplayer12.URL = ListBox6.SelectedItem
             Timer33.Enabled = True
             Timer8.Enabled = True
-            Timer33.Dispose()
         Catch ex As Exception
-
+            Timer8.Enabled = True
         End Try
     End Sub
 
