@@ -249,8 +249,11 @@ Partial Public Class frmMain
         End Try
     End Sub
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Opacity = 0
+    End Sub
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
-            ' Fade-in runs on the UI thread. Each step sleeps 100 ms and Refresh repaints the
+            ' Fade-in runs on the UI thread, once the window is visible. Each step sleeps 100 ms and Refresh repaints the
             ' window in between, so the form is blocked for about a second.
             For X = 0 To 1.1 Step 0.1
                 Me.Opacity = X
