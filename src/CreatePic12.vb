@@ -130,13 +130,7 @@ Public Class CreatePic12
     End Sub
     Private Sub CreatePic12_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim i As Double = 0
-            Do
-                Me.Opacity = i
-                Me.Refresh()
-                Threading.Thread.Sleep(100)
-                i = i + 0.1
-            Loop Until (i > 1.1)
+            Me.Opacity = 0
 
             BorderPictureBox1.AllowDrop = True
             BorderPictureBox2.AllowDrop = True
@@ -150,6 +144,22 @@ Public Class CreatePic12
             cmplayer12.Dock = DockStyle.Fill
             Me.WindowState = FormWindowState.Minimized
 
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub CreatePic12_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            Dim i As Double = 0
+            Do
+                Me.Opacity = i
+                Me.Refresh()
+                Threading.Thread.Sleep(100)
+                i = i + 0.1
+            Loop Until (i > 1.1)
 
         Catch ex As Exception
 

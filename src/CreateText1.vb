@@ -24,6 +24,13 @@ Public Class CreateText1
     End Sub
     Private Sub CreateText1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Me.Opacity = 0
+        Catch
+
+        End Try
+    End Sub
+    Private Sub CreateText1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             For Opacy = 0.0 To 1.1 Step 0.1
                 Me.Opacity = Opacy
                 Me.Refresh()

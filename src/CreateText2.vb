@@ -29,6 +29,13 @@ Partial Public Class CreateText2
 
     Private Sub CreateText2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Me.Opacity = 0
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CreateText2_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
 
             Dim dblOpacity As Double
             Dim dblCounter As Double

@@ -32,6 +32,12 @@ Public Class CreateText4
 
     Private Sub CreateText4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Opacity = 0
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText4_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' The bound of 1.1 lets the drifting 0.1 sums still reach full opacity.
             For index As Double = 0 To 1.1 Step 0.1
                 Opacity = index

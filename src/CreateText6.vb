@@ -20,6 +20,12 @@ Public Class CreateText6
 
     Private Sub CreateText6_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Opacity = 0
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText6_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' The bound of 1.1 lets accumulated 0.1 steps still reach full opacity.
             For index As Double = 0 To 1.1 Step 0.1
                 Opacity = index

@@ -33,6 +33,12 @@ Public Class CreateText7
 
     Private Sub CreateText7_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Opacity = 0
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText7_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' The limit of 1.1 absorbs drift in repeated 0.1 steps, so full opacity is reached.
             For index As Double = 0 To 1.1 Step 0.1
                 Opacity = index

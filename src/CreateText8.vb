@@ -29,6 +29,13 @@ Public Class CreateText8
     End Sub
     Private Sub CreateText8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Me.Opacity = 0
+        Catch
+
+        End Try
+    End Sub
+    Private Sub CreateText8_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             Dim op As Double
             ' The Double step drifts, so the last pass may pass 1.0, which Opacity clamps. Refresh
             ' is needed because Sleep blocks painting.

@@ -101,15 +101,21 @@ Public Class LinkSender
     Private Sub LinkSender_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.AllowTransparency = True
-            ' Opacity rises in tenths, at least 11 steps of 100 ms, so the load holds the UI
+            Me.Opacity = 0
+            Me.Size = New Size(364, 203)
+        Catch
+        End Try
+    End Sub
+
+    Private Sub LinkSender_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            ' Opacity rises in tenths, at least 11 steps of 100 ms, so the fade-in holds the UI
             ' thread for over a second.
             For i As Double = 0 To 1.1 Step 0.1
                 Me.Opacity = i
                 Me.Refresh()
                 System.Threading.Thread.Sleep(100)
             Next
-            ' The resize happens only after the fade-in finishes.
-            Me.Size = New Size(364, 203)
         Catch
         End Try
     End Sub

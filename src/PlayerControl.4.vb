@@ -277,22 +277,13 @@ Partial Public Class PlayerControl
 
     ''' <summary>
     ''' Black becomes the transparency key, so areas painted black are see-through. The form then
-    ''' fades in and takes its full size.
+    ''' takes its full size; it fades in once shown.
     ''' </summary>
     Private Sub PlayerControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.AllowTransparency = True
             Me.TransparencyKey = Color.Black
-            Dim i As Double
-            ' Steps of 0.1 with a 100 ms pause each give about a one-second fade-in, with the UI
-            ' thread blocked throughout.
-            For i = 0 To 1.1 Step 0.1
-                Me.Opacity = i
-                Me.Refresh()
-                Threading.Thread.Sleep(100)
-            Next
-            ' This is inside the Try, so if the fade throws, the form keeps its designer size. The
-            ' layout below still runs.
+            Me.Opacity = 0
             Me.Size = New Size(874, 657)
         Catch
         End Try
@@ -309,6 +300,20 @@ Partial Public Class PlayerControl
         Me.GroupBoxg.Visible = False
         Me.GroupBoxh.Visible = False
         CreatePic5.WebCatView1()
+    End Sub
+
+    Private Sub PlayerControl_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            Dim i As Double
+            ' Steps of 0.1 with a 100 ms pause each give about a one-second fade-in, with the UI
+            ' thread blocked throughout.
+            For i = 0 To 1.1 Step 0.1
+                Me.Opacity = i
+                Me.Refresh()
+                Threading.Thread.Sleep(100)
+            Next
+        Catch
+        End Try
     End Sub
     ''' <summary>
     ''' Raises the slider by 1 per tick until it equals exactly 100. The interval value also serves
