@@ -49,7 +49,8 @@ Public Class CreatePic12
 
                             End If
                         End If
-                    Catch
+                    Catch ex As Exception
+                        MsgBox(ex.Message)
                     End Try
                 End If
             End If
