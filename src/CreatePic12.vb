@@ -56,7 +56,7 @@ Public Class CreatePic12
             End If
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.N Then
                 Try
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
 
                             Dim uran As Integer = PlayerControl.ChordsDJWeb.SelectedIndex
