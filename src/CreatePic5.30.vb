@@ -92,8 +92,8 @@ Partial Public Class CreatePic5
                 Exit Sub
             End If
         Catch ex As Exception
-            ' If starting with the prefix throws, the raw text is passed on as it stands.
-            System.Diagnostics.Process.Start(CurrentWebPageDisp.Text)
+            ' If starting with the prefix throws, the error is shown in a message.
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -519,7 +519,8 @@ Partial Public Class CreatePic5
                 TopTextMenuStrip1.Show(MousePosition)
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub TableLayoutPanel2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TableLayoutPanel2.MouseDoubleClick
