@@ -398,7 +398,11 @@ Partial Public Class CreatePic5
                 Catch ex As Exception
                     ' If navigation throws, a fixed page opens in the system default browser
                     ' instead of WebBrowser2.
-                    System.Diagnostics.Process.Start("http://www.photoshow.example")
+                    Try
+                        System.Diagnostics.Process.Start("http://www.photoshow.example")
+                    Catch ex2 As Exception
+                        MsgBox(ex2.Message)
+                    End Try
                 End Try
             End If
         Catch ex As Exception
