@@ -337,7 +337,7 @@ Partial Public Class CreatePic5
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

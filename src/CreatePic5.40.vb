@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Timer27_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer27.Tick 'Kick out non ulink customers after a given time
