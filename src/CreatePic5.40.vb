@@ -499,7 +499,7 @@ Partial Public Class CreatePic5
 
             ElseIf e.Y >= (MainMenuLayout.Height - 3) Then
                 MainMenuLayout.Cursor = Cursors.HSplit 'Set the mouse type
-            Else
+            ElseIf e.X < (MainMenuLayout.Width - 3) Then
                 MainMenuLayout.Cursor = Me.Cursor 'Reset the mouse type
             End If
 
