@@ -411,7 +411,7 @@ Partial Public Class CreatePic5
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
         Try
-            If TransitionList.Items.Count >= 0 Then
+            If CreatePictureBox1.ImageLocation IsNot Nothing Then
                 DordaRix.UserMessage.ExtWebTimingMsg.Text = "Now Displaying: " + CreatePictureBox1.ImageLocation.ToString
                 DordaRix.UserMessage.Show()
             End If
