@@ -627,7 +627,9 @@ Partial Public Class frmMain
                     ' Image.FromFile keeps the file open until the image is disposed. A file that
                     ' cannot be read throws here, and the empty Catch then leaves the timer and
                     ' docking unchanged.
+                    Dim oldImage As Image = CreateText13.BorderPictureBox4.BackgroundImage
                     CreateText13.BorderPictureBox4.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     CreateText13.BorderPictureBox4.Visible = True
 
                     Me.Timer26.Enabled = False
@@ -671,10 +673,14 @@ Partial Public Class frmMain
 
             ' The file is loaded four times, so each frame gets its own Image. If the file cannot
             ' be read, the first load throws, no frame changes and Timer26 keeps running.
+            Dim oldImages() As Image = {CreateText13.BorderPictureBox4.BackgroundImage, CreateText13.BorderPictureBox3.BackgroundImage, CreateText13.BorderPictureBox2.BackgroundImage, CreateText13.BorderPictureBox1.BackgroundImage}
             CreateText13.BorderPictureBox4.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
             CreateText13.BorderPictureBox3.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
             CreateText13.BorderPictureBox2.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
             CreateText13.BorderPictureBox1.BackgroundImage = Image.FromFile(OpenFileDialog2.FileName)
+            For Each oldImage As Image In oldImages
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+            Next
             CreateText13.BorderPictureBox4.Visible = True
             CreateText13.BorderPictureBox3.Visible = True
             CreateText13.BorderPictureBox2.Visible = True
