@@ -254,8 +254,8 @@ Partial Public Class frmMain
             CreateText13.AllowTransparency = False
 
 
-            ' Moving the key off black lets black areas of CreateText13 draw again.
-            CreateText13.TransparencyKey = Color.AntiqueWhite
+            ' Clearing the key keeps layering off, so black areas of CreateText13 draw again.
+            CreateText13.TransparencyKey = Color.Empty
 
 
         Catch ex As Exception
