@@ -372,7 +372,7 @@ Partial Public Class CreatePic5
 
     Private Sub NextSelectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextSelectionToolStripMenuItem.Click
         Try
-            If PlayerControl.ChordsDJWeb.Items.Count > 1 And ChordsDJList1.Items.Count <= 0 Then
+            If PlayerControl.ChordsDJWeb.Items.Count > 0 And ChordsDJList1.Items.Count <= 0 Then
                 If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                     Dim CurrentDJSelectedIndexW1withTheSameSong As Integer = PlayerControl.ChordsDJWeb.SelectedIndex
                     Dim generatorYki As New Random()

@@ -50,13 +50,13 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' ChordsDJWeb is the source only when it has more than one item and ChordsDJList1 is empty.
+    ''' ChordsDJWeb is the source only when it has at least one item and ChordsDJList1 is empty.
     ''' Otherwise ChordsDJList1 feeds both cmplayer1 and cmplayer12.
     ''' </summary>
     Private Sub NextSelection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextSelection.Click
         Try
             ' And evaluates both counts, whatever the first result is.
-            If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+            If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
                 If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                     Dim selectedindex As Integer
                     selectedindex = PlayerControl.ChordsDJWeb.SelectedIndex
@@ -83,8 +83,8 @@ Partial Public Class frmMain
                     CreatePic5.SceneNextSelection()
                 End If
             Else
-                ' This branch runs when ChordsDJList1 has items or the web list has at most one
-                ' item. Only with more than one local item is a random one chosen.
+                ' This branch runs when ChordsDJList1 has items or the web list is empty. Only
+                ' with more than one local item is a random one chosen.
                 If CreatePic5.ChordsDJList1.Items.Count > 1 Then
                     Try
                         Dim rnd As New Random()
