@@ -342,7 +342,7 @@ Partial Public Class frmMain
     Private Sub Timer9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick
         Try
             Dim rnd2 As New Random()
-            Dim rnd3 As New Random()
+            Dim rnd3 As New Random(rnd2.Next())
             Dim pointa As Point
             ' pointa.X and pointc.Y each fall in 0..399. sizea.Width falls in 50..799 and
             ' sizeb.Height in 50..399, so a location can reach (799, 399).
@@ -354,7 +354,7 @@ Partial Public Class frmMain
             Dim sizeb As Size
             sizeb.Height = rnd3.Next(50, 400)
 
-            Dim rnd4 As New Random()
+            Dim rnd4 As New Random(rnd2.Next())
             ' This draws 1..15. cmplayer2, cmplayer3 and cmplayer4 each get four values and
             ' cmplayer1 gets three.
             Dim i4 As Integer = rnd4.Next(1, 16)
