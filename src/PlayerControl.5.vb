@@ -8,8 +8,9 @@ Partial Public Class PlayerControl
         Dim Directory_Path As String = "C:\CmMusic"
         Try
 
-            ' Every file found is added to all ten lists, so their counts stay equal. A missing
-            ' folder throws, which skips the rest of the search and leaves the counts unchanged.
+            ' Every file found is added to all ten lists, so their counts stay equal. The desktop
+            ' and fixed folders are searched only when they exist. A missing music folder throws,
+            ' which skips the rest of the search and leaves the counts unchanged.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (My.Computer.FileSystem.SpecialDirectories.MyMusic, _
             FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -25,6 +26,7 @@ Partial Public Class PlayerControl
                 SenderGroupBoxi.Items.Add(foundFile)
             Next
 
+            If IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop)) Then
             For Each foundFile2 As String In My.Computer.FileSystem.GetFiles _
             (My.Computer.FileSystem.SpecialDirectories.Desktop, _
             FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -40,6 +42,7 @@ Partial Public Class PlayerControl
                 SenderGroupBoxH.Items.Add(foundFile2)
                 SenderGroupBoxi.Items.Add(foundFile2)
             Next
+            End If
             ' This fixed folder is searched only when it exists. If it is absent, the music and
             ' desktop results are kept and the counts and selections below are still updated.
             If My.Computer.FileSystem.DirectoryExists(Directory_Path) Then
@@ -252,7 +255,7 @@ Partial Public Class PlayerControl
                 OpenFileDialog1.Reset()
                 Exit Sub
             End If
-            If SenderListBox.SelectedIndex = "-1" Then SenderListBox.SelectedIndex = "0"
+            If SenderListBox.SelectedIndex = "-1" AndAlso SenderListBox.Items.Count > 0 Then SenderListBox.SelectedIndex = "0"
             PiclistboxLbQty1.Text = SenderListBox.Items.Count
         Catch ex As Exception
 
