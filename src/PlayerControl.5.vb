@@ -237,12 +237,12 @@ Partial Public Class PlayerControl
                 SaveTo.WriteLine(SenderListBox.Items(I))
             Next
             ' Close already releases the file, and Dispose after it has no further effect. If a
-            ' write throws, the file stays open and no message is shown.
+            ' write throws, the file stays open and the error is shown in a message.
             SaveTo.Close()
             SaveTo.Dispose()
             MsgBox("Saved - Guardado", vbOKOnly)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Clic")
         End Try
     End Sub
 
