@@ -221,8 +221,8 @@ Partial Public Class PlayerControl
             Dim num8 As Integer
             Dim rnd8 As New Random
             num8 = rnd8.Next(0, (Label13.Text))
-            If (num8 + 3 > CInt(Label13.Text)) Then
-                ListBox8.SelectedIndex = (num8 + 4)
+            If (num8 + 3 >= CInt(Label13.Text)) Then
+                ListBox8.SelectedIndex = (num8)
             Else
                 ListBox8.SelectedIndex = (num8 + 3)
             End If
@@ -231,8 +231,8 @@ Partial Public Class PlayerControl
             Dim num9 As Integer
             Dim rnd9 As New Random
             num9 = rnd9.Next(0, (Label14.Text))
-            If (num9 + 4 > CInt(Label14.Text)) Then
-                ListBox9.SelectedIndex = (num9 + 5)
+            If (num9 + 4 >= CInt(Label14.Text)) Then
+                ListBox9.SelectedIndex = (num9)
             Else
                 ListBox9.SelectedIndex = (num9 + 4)
             End If
@@ -241,8 +241,8 @@ Partial Public Class PlayerControl
             Dim num10 As Integer
             Dim rnd10 As New Random
             num10 = rnd10.Next(0, (Label15.Text))
-            If (num10 + 5 > CInt(Label15.Text)) Then
-                ListBox10.SelectedIndex = (num10 + 6)
+            If (num10 + 5 >= CInt(Label15.Text)) Then
+                ListBox10.SelectedIndex = (num10)
             Else
                 ListBox10.SelectedIndex = (num10 + 5)
             End If
@@ -251,8 +251,8 @@ Partial Public Class PlayerControl
             Dim num11 As Integer
             Dim rnd11 As New Random
             num11 = rnd11.Next(0, (Label16.Text))
-            If (num11 + 6 > CInt(Label16.Text)) Then
-                ListBox11.SelectedIndex = (num11 + 7)
+            If (num11 + 6 >= CInt(Label16.Text)) Then
+                ListBox11.SelectedIndex = (num11)
             Else
                 ListBox11.SelectedIndex = (num11 + 6)
             End If
@@ -281,8 +281,8 @@ Partial Public Class PlayerControl
             Dim num14 As Integer
             Dim rnd14 As New Random
             num14 = rnd14.Next(0, (Label19.Text))
-            If (num14 + 9 > CInt(Label19.Text)) Then
-                ListBox14.SelectedIndex = (num14 - 1)
+            If (num14 + 9 >= CInt(Label19.Text)) Then
+                ListBox14.SelectedIndex = (num14)
             Else
                 ListBox14.SelectedIndex = (num14 + 9)
             End If
