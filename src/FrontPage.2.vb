@@ -34,17 +34,18 @@ Partial Public Class FrontPage
 
     ''' <summary>
     ''' Writes resource data held as an Object out to filepath. Any failure, such as a bad path, a
-    ''' locked file or data that is not a byte array, is swallowed with no result returned.
+    ''' locked file or data that is not a byte array, is passed on to the caller.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
-            ' Implicit conversion from Object. Anything but a Byte() throws here and falls into
-            ' the empty Catch.
+            ' Implicit conversion from Object. Anything but a Byte() throws here and is passed on
+            ' to the caller.
             Dim fileByte() As Byte = file
             ' Append is False, so an existing file is replaced, not extended. Saving the same
             ' 10-byte resource twice leaves a 10-byte file.
             My.Computer.FileSystem.WriteAllBytes(filepath, fileByte, False)
         Catch
+            Throw
         End Try
     End Sub
 
