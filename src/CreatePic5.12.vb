@@ -40,7 +40,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderListBox.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             ' Nothing tells the caller that this list failed to load.
@@ -67,7 +67,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -77,7 +77,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxA.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -101,7 +101,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -111,7 +111,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxb.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -135,7 +135,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -145,7 +145,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxc.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -169,7 +169,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -179,7 +179,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxd.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -203,7 +203,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -213,7 +213,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxE.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -237,7 +237,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -247,7 +247,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxF.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -271,7 +271,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -281,7 +281,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxG.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -305,7 +305,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -315,7 +315,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxH.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -339,7 +339,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -349,7 +349,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxi.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -373,7 +373,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -383,7 +383,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxj.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -407,7 +407,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -417,7 +417,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxk.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -441,7 +441,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -451,7 +451,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxl.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -475,7 +475,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -485,7 +485,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxm.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -509,7 +509,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -519,7 +519,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxn.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -543,7 +543,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -553,7 +553,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxo.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -577,7 +577,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -587,7 +587,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxp.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing
@@ -611,7 +611,7 @@ Partial Public Class CreatePic5
             stream As IO.Stream = response.GetResponseStream(),
             sr As IO.StreamReader = New IO.StreamReader(stream)
 
-                While sr.Peek >= 0
+                While Not sr.EndOfStream
                     Dim line As String = sr.ReadLine.Trim
 
                     If skipBlankLines = True Then
@@ -621,7 +621,7 @@ Partial Public Class CreatePic5
                     Else
                         PlayerControl.SenderGroupBoxq.Items.Add(line)
                     End If
-                End While 'sr.Peek >= 0             
+                End While
             End Using
         Catch ex As Exception
             TextList = Nothing

@@ -35,9 +35,9 @@ Partial Public Class CreatePic5
 
                     Using reader As New StreamReader(stream)
 
-                        ' Peek returns -1 at end of stream, so this reads every line, including a
-                        ' last line with no line break.
-                        Do While reader.Peek >= 0
+                        ' EndOfStream waits for more data and is True only once the stream has
+                        ' ended, so this reads every line, including a last line with no line break.
+                        Do While Not reader.EndOfStream
 
                             ' Lines are trimmed before the blank test, so a line of spaces counts
                             ' as blank. Without skipBlankLines it is kept as an empty entry.
@@ -118,7 +118,7 @@ Partial Public Class CreatePic5
 
                     Using reader As New StreamReader(stream)
 
-                        Do While reader.Peek >= 0
+                        Do While Not reader.EndOfStream
 
                             Dim s As String = reader.ReadLine.Trim
 
@@ -171,7 +171,7 @@ Partial Public Class CreatePic5
 
                     Using reader As New StreamReader(stream)
 
-                        Do While reader.Peek >= 0
+                        Do While Not reader.EndOfStream
 
                             Dim s As String = reader.ReadLine.Trim
 

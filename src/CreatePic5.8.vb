@@ -29,14 +29,14 @@ Partial Public Class CreatePic5
         Dim UrlList As New List(Of String)
 
         Try
-            ' The response is read line by line until Peek reports end of stream, and the text
+            ' The response is read line by line until EndOfStream reports the end, and the text
             ' goes straight into PlayerControl.SenderListBox rather than into UrlList.
             Dim request As System.Net.WebRequest = System.Net.WebRequest.Create("https://content.example/ULink/Body/FaceWorld.txt")
             Using response As System.Net.HttpWebResponse =
                 CType(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Trim runs before the blank check, so a line of only spaces counts as
                             ' blank when skipBlankLines is True.
                             Dim line As String = reader.ReadLine().Trim()
