@@ -109,6 +109,8 @@ Partial Public Class CreatePic5
                                             reader = New StreamReader(Bodyres.GetResponseStream())
                                             Dim body As String
                                             body = reader.ReadToEnd()
+                                            reader.Close()
+                                            Bodyres.Close()
                                             If body.ToString = "" Then
                                             Else
                                                 CurrentWebPageDisp.Text = body.ToString
@@ -147,6 +149,8 @@ Partial Public Class CreatePic5
                                     reader = New StreamReader(Bodyres.GetResponseStream())
                                     Dim body As String
                                     body = reader.ReadToEnd()
+                                    reader.Close()
+                                    Bodyres.Close()
                                     If body.ToString = "" Then
                                     Else
                                         CurrentWebPageDisp.Text = body.ToString
@@ -250,6 +254,8 @@ Partial Public Class CreatePic5
                                     reader = New StreamReader(Bodyres.GetResponseStream())
                                     Dim body As String
                                     body = reader.ReadToEnd()
+                                    reader.Close()
+                                    Bodyres.Close()
                                     If body.ToString = "" Then
                                     Else
                                         CurrentWebPageDisp.Text = body.ToString
@@ -285,6 +291,8 @@ Partial Public Class CreatePic5
                                     reader = New StreamReader(Bodyres.GetResponseStream())
                                     Dim body As String
                                     body = reader.ReadToEnd()
+                                    reader.Close()
+                                    Bodyres.Close()
                                     If body.ToString = "" Then
                                     Else
                                         CurrentWebPageDisp.Text = body.ToString
@@ -320,6 +328,8 @@ Partial Public Class CreatePic5
                                     reader = New StreamReader(Bodyres.GetResponseStream())
                                     Dim body As String
                                     body = reader.ReadToEnd()
+                                    reader.Close()
+                                    Bodyres.Close()
                                     If body.ToString = "" Then
                                     Else
                                         CurrentWebPageDisp.Text = body.ToString
@@ -370,6 +380,8 @@ Partial Public Class CreatePic5
                     readerVer = New StreamReader(resVer.GetResponseStream())
                     Dim bodyVer As String
                     bodyVer = readerVer.ReadToEnd()
+                    readerVer.Close()
+                    resVer.Close()
                     Dim VersionUFile As String
                     VersionUFile = "8.0.0.2"
                     If bodyVer.Contains(VersionUFile) Then
