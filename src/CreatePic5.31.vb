@@ -18,7 +18,7 @@ Partial Public Class CreatePic5
             End If
 
             Dim randomizer As New Random()
-            rInt = randomizer.Next(1, 30)
+            rInt = randomizer.Next(1, 31)
 
             If rInt = 1 Then
                 Dim permitClient As New Net.WebClient

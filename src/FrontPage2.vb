@@ -5,7 +5,7 @@ Partial Public Class FrontPage
     Inherits Form
 
     ''' <summary>
-    ''' Runs on each tick of Timer6 while the form is shown. It picks one of 59 promotions, then
+    ''' Runs on each tick of Timer6 while the form is shown. It picks one of 60 promotions, then
     ''' fills the scrolling text and, for the first 30 of them, both cover pictures. Every failure
     ''' is caught and dropped, so a tick never shows an error. A failed tick just leaves the old
     ''' content on screen until the next one.
@@ -30,11 +30,11 @@ Partial Public Class FrontPage
                 ' an hour apart, so successive seeds differ.
                 Dim rnd As New Random()
 
-                'Generate a random number from 1 to 59
-                rndNumber = rnd.Next(1, 60)
+                'Generate a random number from 1 to 60
+                rndNumber = rnd.Next(1, 61)
                 ' Values 1 to 30 replace both cover pictures and the message. Values 31 upward
                 ' replace only the message and leave the pictures as they were. Each value has a 1
-                ' in 59 chance, so about 30 of every 59 ticks change the pictures.
+                ' in 60 chance, so about 30 of every 60 ticks change the pictures.
                 Select Case rndNumber
                     Case 1
                         ' Any exception in this case, from a download, an image decode or a
