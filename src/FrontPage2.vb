@@ -174,19 +174,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover3.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover4.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover3.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover4.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -198,6 +192,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg2.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -225,26 +223,20 @@ Partial Public Class FrontPage
 
                         Catch
                         End Try
-                    ' Covers 5 and 6 with message 3. A failed right cover leaves the new left one
+                    ' Covers 5 and 6 with message 3. A failed right cover leaves both old pictures
                     ' shown and the message unchanged.
                     Case 3
                         Try
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover5.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover6.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover5.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover6.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -254,6 +246,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg3.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -287,19 +283,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover7.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover8.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover7.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover8.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -309,6 +299,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg4.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -342,19 +336,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover9.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover10.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover9.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover10.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -364,6 +352,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg5.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -395,19 +387,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover11.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover12.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover11.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover12.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -417,6 +403,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg6.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -449,19 +439,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover13.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover14.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover13.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover14.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -471,6 +455,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg7.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -503,19 +491,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover15.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover16.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover15.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover16.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -525,6 +507,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg8.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -558,19 +544,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover17.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover18.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover17.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover18.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -580,6 +560,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg9.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -612,19 +596,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover19.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover20.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover19.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover20.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -634,6 +612,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg10.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -666,19 +648,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover21.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover22.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover21.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover22.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -688,6 +664,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg11.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -721,19 +701,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover23.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover24.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover23.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover24.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -743,6 +717,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg12.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -775,19 +753,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover25.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover26.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover25.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover26.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -797,6 +769,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg13.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -829,19 +805,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover27.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover28.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover27.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover28.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -851,6 +821,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg14.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -883,19 +857,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover29.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover30.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover29.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover30.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -905,6 +873,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg15.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -937,19 +909,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover31.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover32.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover31.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover32.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -959,6 +925,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg16.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -991,19 +961,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover33.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover34.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover33.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover34.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1013,6 +977,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg17.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1045,19 +1013,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover35.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover36.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover35.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover36.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1067,6 +1029,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg18.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1099,19 +1065,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover37.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover38.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover37.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover38.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1121,6 +1081,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg19.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1153,19 +1117,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover39.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover40.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover39.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover40.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1175,6 +1133,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg20.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1207,19 +1169,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover41.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover42.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover41.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover42.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1229,6 +1185,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg21.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1261,19 +1221,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover43.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover44.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover43.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover44.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1283,6 +1237,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg22.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1315,19 +1273,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover45.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover46.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover45.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover46.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1337,6 +1289,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg23.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1369,19 +1325,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover47.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover48.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover47.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover48.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1391,6 +1341,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg24.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1423,19 +1377,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover49.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover50.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover49.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover50.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1445,6 +1393,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg25.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1477,19 +1429,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover51.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover52.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover51.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover52.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1499,6 +1445,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg26.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1531,19 +1481,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover53.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover54.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover53.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover54.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1553,6 +1497,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg27.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1585,19 +1533,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover55.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover56.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover55.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover56.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1607,6 +1549,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg28.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1639,19 +1585,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover57.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover58.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover57.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover58.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1661,6 +1601,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg29.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -1694,19 +1638,13 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover59.jpg")
-                                Dim response As WebResponse = request.GetResponse()
-                                Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                img = New System.Drawing.Bitmap(responseStream)
-                                FrontLeftPic.Image = img
-                                Dim request2 As System.Net.WebRequest
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover60.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover59.jpg")
                                 Dim img2 As System.Drawing.Image
-                                img2 = New System.Drawing.Bitmap(responseStream2)
+                                img2 = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover60.jpg")
 
+                                Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
+                                Dim oldRight As System.Drawing.Image = FrontRightPic.Image
+                                FrontLeftPic.Image = img
                                 FrontRightPic.Image = img2
                                 Dim NewSize As New Drawing.Size(320, 240)
 
@@ -1716,6 +1654,10 @@ Partial Public Class FrontPage
                                 Bitmap5.SetResolution(320, 240)
                                 FrontRightPic.Image = Bitmap4
                                 FrontLeftPic.Image = Bitmap5
+                                img.Dispose()
+                                img2.Dispose()
+                                If oldLeft IsNot Nothing Then oldLeft.Dispose()
+                                If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
                                     Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg30.txt"), HttpWebRequest)
                                     Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
@@ -2624,4 +2566,11 @@ Partial Public Class FrontPage
 
         End Try
     End Sub
+    Private Function FetchCover(ByVal url As String) As System.Drawing.Image
+        Using response As WebResponse = WebRequest.Create(url).GetResponse()
+            Using decoded As New System.Drawing.Bitmap(response.GetResponseStream())
+                Return New System.Drawing.Bitmap(decoded)
+            End Using
+        End Using
+    End Function
 End Class
