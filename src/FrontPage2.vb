@@ -197,10 +197,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg2.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg2.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -251,10 +248,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg3.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg3.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -304,10 +298,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg4.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg4.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -357,10 +348,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg5.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg5.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
                                         Exit Sub
@@ -408,10 +396,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg6.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg6.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -460,10 +445,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg7.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg7.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -512,10 +494,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg8.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg8.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -565,10 +544,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg9.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg9.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -617,10 +593,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg10.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg10.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -669,10 +642,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg11.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg11.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -722,10 +692,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg12.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg12.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -774,10 +741,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg13.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg13.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -826,10 +790,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg14.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg14.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -878,10 +839,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg15.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg15.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -930,10 +888,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg16.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg16.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -982,10 +937,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg17.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg17.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1034,10 +986,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg18.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg18.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1086,10 +1035,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg19.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg19.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1138,10 +1084,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg20.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg20.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1190,10 +1133,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg21.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg21.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1242,10 +1182,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg22.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg22.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1294,10 +1231,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg23.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg23.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1346,10 +1280,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg24.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg24.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1398,10 +1329,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg25.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg25.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1450,10 +1378,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg26.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg26.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1502,10 +1427,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg27.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg27.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1554,10 +1476,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg28.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg28.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1606,10 +1525,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg29.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg29.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1659,10 +1575,7 @@ Partial Public Class FrontPage
                                 If oldLeft IsNot Nothing Then oldLeft.Dispose()
                                 If oldRight IsNot Nothing AndAlso oldRight IsNot oldLeft Then oldRight.Dispose()
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg30.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg30.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1690,14 +1603,10 @@ Partial Public Class FrontPage
                         Try
 
                             If My.Computer.Network.IsAvailable Then
-                                ' DirectCast works because WebRequest.Create returns an
-                                ' HttpWebRequest for an https address. Any cast or request failure
-                                ' is dropped by this Try and the old text stays.
+                                ' Any request failure is dropped by this Try and the old text
+                                ' stays.
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg31.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg31.txt")
                                     ' Only a reply with no characters takes the fallback. A reply
                                     ' of only spaces is shown as it is.
                                     If mottd.ToString = "" Then
@@ -1725,10 +1634,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg32.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg32.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1754,10 +1660,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg33.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg33.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1783,10 +1686,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg34.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg34.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1812,10 +1712,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg35.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg35.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1841,10 +1738,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg36.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg36.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1870,10 +1764,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg37.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg37.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1899,10 +1790,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg38.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg38.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1928,10 +1816,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg39.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg39.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1957,10 +1842,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg40.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg40.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -1986,10 +1868,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg41.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg41.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2015,10 +1894,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg42.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg42.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2044,10 +1920,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg43.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg43.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2073,10 +1946,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg44.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg44.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2102,10 +1972,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg45.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg45.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2131,10 +1998,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg46.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg46.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2160,10 +2024,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg47.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg47.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2189,10 +2050,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg48.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg48.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2218,10 +2076,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg49.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg49.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2247,10 +2102,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg50.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg50.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2276,10 +2128,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg51.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg51.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2305,10 +2154,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg52.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg52.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2334,10 +2180,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg53.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg53.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2363,10 +2206,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg54.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg54.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2392,10 +2232,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg55.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg55.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2421,10 +2258,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg56.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg56.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2450,10 +2284,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg57.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg57.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2479,10 +2310,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg58.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg58.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2508,10 +2336,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg59.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg59.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2536,10 +2361,7 @@ Partial Public Class FrontPage
 
                             If My.Computer.Network.IsAvailable Then
                                 Try
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg60.txt"), HttpWebRequest)
-                                    Dim resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                    Dim reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                    Dim mottd As String = reader.ReadToEnd()
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg60.txt")
                                     If mottd.ToString = "" Then
                                         RollingText.Text = Space(10) + "u C l i c"
 
@@ -2570,6 +2392,13 @@ Partial Public Class FrontPage
         Using response As WebResponse = WebRequest.Create(url).GetResponse()
             Using decoded As New System.Drawing.Bitmap(response.GetResponseStream())
                 Return New System.Drawing.Bitmap(decoded)
+            End Using
+        End Using
+    End Function
+    Private Function FetchText(ByVal url As String) As String
+        Using response As WebResponse = WebRequest.Create(url).GetResponse()
+            Using reader As New System.IO.StreamReader(response.GetResponseStream())
+                Return reader.ReadToEnd()
             End Using
         End Using
     End Function
