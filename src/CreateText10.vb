@@ -44,17 +44,24 @@ Public Class CreateText10
     End Sub
     Private Sub CreateText2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            For Opacy = 0.0 To 1.1 Step 0.1
-                Me.Opacity = Opacy
-                Me.Refresh()
-                Threading.Thread.Sleep(100)
-            Next
+            Me.Opacity = 0
             Try
                 FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 AllowTransparency = True
 
             Catch
             End Try
+        Catch
+
+        End Try
+    End Sub
+    Private Sub CreateText10_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            For Opacy = 0.0 To 1.1 Step 0.1
+                Me.Opacity = Opacy
+                Me.Refresh()
+                Threading.Thread.Sleep(100)
+            Next
         Catch
 
         End Try

@@ -49,6 +49,20 @@ Public Class CreateText11
 
     Private Sub CreateText3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Me.Opacity = 0
+
+            Try
+                Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                Me.AllowTransparency = True
+            Catch
+            End Try
+
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CreateText11_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' Adding 0.1 ten times gives 0.9999999999999999, so the bound is 1.1. The last step
             ' gives full opacity, since Opacity caps values above 1.
             For I As Double = 0 To 1.1 Step 0.1
@@ -56,12 +70,6 @@ Public Class CreateText11
                 Me.Refresh()
                 Threading.Thread.Sleep(100)
             Next
-
-            Try
-                Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                Me.AllowTransparency = True
-            Catch
-            End Try
 
         Catch
         End Try

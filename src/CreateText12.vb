@@ -48,6 +48,20 @@ Public Class CreateText12
 
     Private Sub CreateText4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Me.Opacity = 0
+
+            Try
+                Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                Me.AllowTransparency = True
+            Catch
+            End Try
+
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CreateText12_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' Adding 0.1 ten times gives 0.9999999999999999, so the bound is 1.1. The last step
             ' gives full opacity, since Opacity caps values above 1.
             For I As Double = 0 To 1.1 Step 0.1
@@ -55,12 +69,6 @@ Public Class CreateText12
                 Me.Refresh()
                 Threading.Thread.Sleep(100)
             Next
-
-            Try
-                Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                Me.AllowTransparency = True
-            Catch
-            End Try
 
         Catch
         End Try

@@ -47,11 +47,7 @@ Public Class CreateText13
 
     Private Sub CreateText5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            For H = 0.0 To 1.1 Step 0.1
-                Me.Opacity = H
-                Me.Refresh()
-                Threading.Thread.Sleep(25)
-            Next
+            Me.Opacity = 0
             Me.AllowTransparency = True
             Me.TransparencyKey = Color.Black
             CreatePictureBox1.AllowDrop = True
@@ -64,13 +60,26 @@ Public Class CreateText13
             Panel2.AllowDrop = True
             Panel3.AllowDrop = True
             Panel4.AllowDrop = True
-            Me.Opacity = 100
 
             My.Settings.BorderSize1 = Panel1.Size
             My.Settings.BorderSize2 = Panel2.Size
             My.Settings.BorderSize3 = Panel3.Size
             My.Settings.BorderSize4 = Panel4.Size
             My.Settings.Save()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub CreateText13_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            For H = 0.0 To 1.1 Step 0.1
+                Me.Opacity = H
+                Me.Refresh()
+                Threading.Thread.Sleep(25)
+            Next
+            Me.Opacity = 100
 
         Catch ex As Exception
 

@@ -24,6 +24,16 @@ Public Class CreateText14
     End Sub
 
     Private Sub CreateText6_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        Try
+            Opacity = 0
+            Try
+                AllowTransparency = True
+            Catch
+            End Try
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText14_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' Form opening animation.
         Try
             ' Opacity above 1 is clamped, so the last step leaves the form fully opaque. The loop
@@ -33,10 +43,6 @@ Public Class CreateText14
                 Refresh()
                 Threading.Thread.Sleep(100)
             Next i
-            Try
-                AllowTransparency = True
-            Catch
-            End Try
         Catch
         End Try
     End Sub

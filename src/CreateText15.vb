@@ -26,6 +26,16 @@ Public Class CreateText15
     End Sub
     Private Sub CreateText7_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Me.Opacity = 0
+            Try
+                Me.AllowTransparency = True
+            Catch
+            End Try
+        Catch
+        End Try
+    End Sub
+    Private Sub CreateText15_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             ' The loop runs about 12 steps of 100 ms on the UI thread. Refresh paints each opacity
             ' before Sleep blocks.
             For i = 0 To 1.1 Step 0.1
@@ -33,10 +43,6 @@ Public Class CreateText15
                 Me.Refresh()
                 Threading.Thread.Sleep(100)
             Next
-            Try
-                Me.AllowTransparency = True
-            Catch
-            End Try
         Catch
         End Try
     End Sub

@@ -31,6 +31,21 @@ Partial Public Class CreateText16
     Private Sub CreateText16_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
 
+            Me.Opacity = 0
+
+            Try
+                Me.FormBorderStyle = FormBorderStyle.None ' hides the form border
+                Me.AllowTransparency = True ' set to true to see transparent background 
+            Catch
+            End Try
+
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CreateText16_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+
             Dim dblOpacity As Double
             Dim dblCounter As Double
             ' Steps above 1.0 are clamped to fully opaque. Each step blocks the UI thread for 100
@@ -45,12 +60,6 @@ Partial Public Class CreateText16
             Next dblCounter
             ' The countdown starts as the frame opens; Timer3 and Timer4 then hand over to each other.
             Timer3.Enabled = True
-
-            Try
-                Me.FormBorderStyle = FormBorderStyle.None ' hides the form border
-                Me.AllowTransparency = True ' set to true to see transparent background 
-            Catch
-            End Try
 
         Catch
         End Try

@@ -52,14 +52,7 @@ Public Class CreateText9
     End Sub
     Private Sub CreateText1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            Dim op As Double
-            ' The Double step may pass 1.0, which Opacity clamps. Refresh repaints while Sleep
-            ' blocks the message loop.
-            For op = 0 To 1.1 Step 0.1
-                Me.Opacity = op
-                Me.Refresh()
-                System.Threading.Thread.Sleep(100)
-            Next
+            Me.Opacity = 0
             Try
                 Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 ' With TransparencyKey set to the GhostWhite background, only the label text stays
@@ -68,6 +61,20 @@ Public Class CreateText9
                 Return
             Catch
             End Try
+        Catch
+
+        End Try
+    End Sub
+    Private Sub CreateText9_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+            Dim op As Double
+            ' The Double step may pass 1.0, which Opacity clamps. Refresh repaints while Sleep
+            ' blocks the message loop.
+            For op = 0 To 1.1 Step 0.1
+                Me.Opacity = op
+                Me.Refresh()
+                System.Threading.Thread.Sleep(100)
+            Next
         Catch
 
         End Try

@@ -17,20 +17,10 @@ Partial Public Class FrontPage
             FrontLeftPic.AllowDrop = True
             FrontRightPic.AllowDrop = True
 
-            Dim Balance As Double = 0
+            Me.Opacity = 0
 
-            ' The form fades in from 0 in steps of 0.1, 100 ms apart, which takes roughly 1.2 s.
-            ' The last step can pass 1.0, and Form.Opacity clamps that to fully opaque. Sleep
-            ' blocks the message loop, so Refresh is what repaints each step.
-            Do While Balance <= 1.1
-                Me.Opacity = Balance
-                Me.Refresh()
-                Threading.Thread.Sleep(100)
-                Balance = Balance + 0.1
-            Loop
-
-            ' The panels' background images are cleared after the fade, so only their colours
-            ' show.
+            ' The panels' background images are cleared before the form is shown, so only their
+            ' colours show.
             Panel1.BackgroundImage = Nothing
             Panel2.BackgroundImage = Nothing
             Panel3.BackgroundImage = Nothing
@@ -414,6 +404,26 @@ Partial Public Class FrontPage
                 End If
 
             End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub FrontPage_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
+
+            Dim Balance As Double = 0
+
+            ' The form fades in from 0 in steps of 0.1, 100 ms apart, which takes roughly 1.2 s.
+            ' The last step can pass 1.0, and Form.Opacity clamps that to fully opaque. Sleep
+            ' blocks the message loop, so Refresh is what repaints each step.
+            Do While Balance <= 1.1
+                Me.Opacity = Balance
+                Me.Refresh()
+                Threading.Thread.Sleep(100)
+                Balance = Balance + 0.1
+            Loop
 
         Catch ex As Exception
 

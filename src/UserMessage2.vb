@@ -9,13 +9,7 @@ Public Class UserMessage2
         Try
 
             AllowTransparency = True
-            ' Fades in over about 11 steps of 75 ms, blocking the UI thread for roughly 0.8 s; any
-            ' Opacity past 1.0 is clamped to fully opaque.
-            For msgsize As Double = 0 To 1.1 Step 0.1
-                Me.Opacity = msgsize
-                Me.Refresh()
-                System.Threading.Thread.Sleep(75)
-            Next
+            Me.Opacity = 0
             Me.Size = New Size(400, 400)
             Me.CreatePictureBox1.Visible = True
             ' Without Include checked, the designer's picture and caption stay.
@@ -23,6 +17,19 @@ Public Class UserMessage2
                 Me.CreatePictureBox1.ImageLocation = CreateText15.PictureAdd.Text
                 Me.ExtWebTimingMsg2.Text = CreateText15.CommentAdd.Text
             End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub UserMessage2_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
+        Try
+            ' Fades in over about 11 steps of 75 ms, blocking the UI thread for roughly 0.8 s; any
+            ' Opacity past 1.0 is clamped to fully opaque.
+            For msgsize As Double = 0 To 1.1 Step 0.1
+                Me.Opacity = msgsize
+                Me.Refresh()
+                System.Threading.Thread.Sleep(75)
+            Next
             Me.Timer2.Enabled = True
         Catch ex As Exception
         End Try

@@ -312,6 +312,14 @@ Partial Public Class coordinates
             ' Every pixel painted exactly black becomes see-through and passes clicks to the
             ' window behind. Black cannot be used for backgrounds or text on this form.
             Me.TransparencyKey = Color.Black
+            Me.Opacity = 0
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub coordinates_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Try
             Dim iOpc As Double
             iOpc = 0
             ' Opacity steps through 0, 0.1, 0.2 and so on. The floating-point sum lands just under

@@ -11,16 +11,23 @@ Public Class progressload
         Try
             AllowTransparency = True
             TransparencyKey = Color.Black
+            Me.Opacity = 0
+            Size = New System.Drawing.Size(715, 83)
+            My.Settings.SignStatus = ""
+            My.Settings.Save()
+            User.Focus()
+        Catch
+        End Try
+    End Sub
+
+    Private Sub progressload_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
+        Try
             Dim i As Double
             For i = 0 To 1.1 Step 0.1
                 Me.Opacity = i
                 Me.Refresh()
                 Threading.Thread.Sleep(100)
             Next
-            Size = New System.Drawing.Size(715, 83)
-            My.Settings.SignStatus = ""
-            My.Settings.Save()
-            User.Focus()
         Catch
         End Try
     End Sub
