@@ -6,7 +6,7 @@ Public Class CreateText10
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim filebytes As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, filebytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, filebytes, False)
         Catch
         End Try
     End Sub

@@ -29,7 +29,7 @@ Public Class CreateText13
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim Data As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, Data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, Data, False)
         Catch ex As Exception
         End Try
     End Sub

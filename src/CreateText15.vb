@@ -3,10 +3,10 @@ Option Compare Text
 Public Class CreateText15
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
-            ' The argument must be a Byte array. The bytes are appended to the file, and any
+            ' The argument must be a Byte array. The bytes replace the file's content, and any
             ' failure is ignored.
             Dim data() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
     End Sub

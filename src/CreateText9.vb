@@ -7,12 +7,12 @@ Public Class CreateText9
     Public mPrevPos As New Point()
     ''' <summary>
     ''' Anything other than a Byte array fails the cast and is silently ignored; an existing file is
-    ''' appended to, not replaced.
+    ''' replaced, not appended to.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim byteArray() As Byte = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, byteArray, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, byteArray, False)
         Catch ex As InvalidCastException
         End Try
     End Sub
