@@ -1280,7 +1280,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel3.Height - 3 Then
                         Panel3.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel3.Width - 3 Then
                         Panel3.Cursor = Me.Cursor
                     End If
                 End If
@@ -1318,7 +1318,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel3.Height - 3 Then
                         Panel3.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel3.Width - 3 Then
                         Panel3.Cursor = Me.Cursor
                     End If
                 End If
@@ -1356,7 +1356,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel1.Height - 1 Then
                         Panel1.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel1.Width - 1 Then
                         Panel1.Cursor = Me.Cursor
                     End If
                 End If
@@ -1409,7 +1409,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel4.Height - 1 Then
                         Panel4.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel4.Width - 1 Then
                         Panel4.Cursor = Me.Cursor
                     End If
                 End If
@@ -1470,7 +1470,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel2.Height - 3 Then
                         Panel2.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel2.Width - 3 Then
                         Panel2.Cursor = Me.Cursor
                     End If
                 End If
@@ -1517,7 +1517,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel1.Height - 1 Then
                         Panel1.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel1.Width - 1 Then
                         Panel1.Cursor = Me.Cursor
                     End If
                 End If
@@ -1571,7 +1571,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel4.Height - 1 Then
                         Panel4.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel4.Width - 1 Then
                         Panel4.Cursor = Me.Cursor
                     End If
                 End If
@@ -1631,7 +1631,7 @@ Public Class CreateText13
                 Else
                     If e.Y >= Panel2.Height - 1 Then
                         Panel2.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf e.X < Panel2.Width - 1 Then
                         Panel2.Cursor = Me.Cursor
                     End If
                 End If
