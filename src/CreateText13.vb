@@ -1133,10 +1133,15 @@ Public Class CreateText13
             If OpenFileDialog2.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 OpenFileDialog2.Reset()
             Else
-                Me.BorderPictureBox4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
-                Me.BorderPictureBox3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
-                Me.BorderPictureBox2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
-                Me.BorderPictureBox1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
+                Dim oldImages() As Image = {Me.BorderPictureBox4.BackgroundImage, Me.BorderPictureBox3.BackgroundImage, Me.BorderPictureBox2.BackgroundImage, Me.BorderPictureBox1.BackgroundImage}
+                Dim newImage As Image = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
+                Me.BorderPictureBox4.BackgroundImage = newImage
+                Me.BorderPictureBox3.BackgroundImage = newImage
+                Me.BorderPictureBox2.BackgroundImage = newImage
+                Me.BorderPictureBox1.BackgroundImage = newImage
+                For Each oldImage As Image In oldImages.Distinct()
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                Next
 
                 Me.BorderPictureBox4.Visible = True
                 Me.BorderPictureBox3.Visible = True
