@@ -221,7 +221,7 @@ Public Class CreateText13
         Try
             Dim Aleatory As Integer
             Dim RandomClass26 As New Random
-            Aleatory = RandomClass26.Next(1, 13)
+            Aleatory = RandomClass26.Next(1, 14)
             If Aleatory = 1 Then
                 Panel1.BackColor = CreatePic5.GetRandomColor
                 Panel2.BackColor = CreatePic5.GetRandomColor
