@@ -746,7 +746,7 @@ Public Class CreateText13
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.N Then
 
                 Try
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                             Dim Montoaddres As Integer = PlayerControl.ChordsDJWeb.SelectedIndex
                             Dim rndjuke2 As New Random

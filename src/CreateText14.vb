@@ -271,9 +271,9 @@ Public Class CreateText14
             If My.Computer.Keyboard.CtrlKeyDown AndAlso e.KeyCode = Keys.N Then
 
                 Try
-                    ' The web list is used only when it has more than one entry and the local list
+                    ' The web list is used only when it has at least one entry and the local list
                     ' is empty. Otherwise the local list below is used.
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                             Dim tmpIndex As Integer = PlayerControl.ChordsDJWeb.SelectedIndex
 

@@ -294,7 +294,7 @@ Public Class progressload
 
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.N Then
                 Try
-                    If PlayerControl.ChordsDJWeb.Items.Count > 1 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
+                    If PlayerControl.ChordsDJWeb.Items.Count > 0 And CreatePic5.ChordsDJList1.Items.Count <= 0 Then
                         Dim value2 As Integer
                         If PlayerControl.ChordsDJWeb.Items.Count > 1 Then
                             value2 = PlayerControl.ChordsDJWeb.SelectedIndex
