@@ -163,7 +163,11 @@ Public Class CreateText14
                 Else
                     mail.Attachments.Add(New Attachment(txtfile.Text))
                 End If
-                SmtpServer.Send(mail)
+                Try
+                    SmtpServer.Send(mail)
+                Finally
+                    mail.Dispose()
+                End Try
                 Timer1.Start()
                 ' Executes promo text that starts to explain user file will be processed.
                 CreatePic5.RollingText.Text = "Thanks!, your Post: " _
