@@ -592,6 +592,8 @@ Partial Public Class FrontPage
             End While
             Me.Visible = False
             CreatePic5.WebPreviewDisplay.Visible = True
+            CreatePic5.Opacity = 0
+            CreatePic5.Visible = True
 
             Dim Balance As Double = 0
 
