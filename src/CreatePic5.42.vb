@@ -49,6 +49,7 @@ Partial Public Class CreatePic5
                     ' empty string and is treated as empty.
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     ' ReadToEnd returns an empty string, never Nothing, when the body has no
                     ' characters, so no null check is needed. A marker that exists but is empty
@@ -129,6 +130,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -185,6 +187,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -235,6 +238,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -285,6 +289,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -335,6 +340,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -385,6 +391,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -435,6 +442,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -485,6 +493,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
@@ -535,6 +544,7 @@ Partial Public Class CreatePic5
                     wrGETURL1.GetResponse()
                     Dim objStream1 As New IO.StreamReader(myHttpWebResponse1.GetResponseStream)
                     Dim Total1 As String = objStream1.ReadToEnd 'get all text
+                    myHttpWebResponse1.Close()
 
                     If Total1.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic

@@ -103,6 +103,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -148,6 +149,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -193,6 +195,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -238,6 +241,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -283,6 +287,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -328,6 +333,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -373,6 +379,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -419,6 +426,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
@@ -465,6 +473,7 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim reader As New StreamReader(response.GetResponseStream)
                     Dim check = reader.ReadToEnd
+                    response.Close()
                     If check.ToString = "" Then
                         GamePictureBox1.Image = My.Resources.MrClic
                         GamePictureBox2.Image = My.Resources.MrClic
