@@ -85,24 +85,24 @@ Partial Public Class CreatePic5
                             ' can make later drawing fail.
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
                         End If
 
@@ -146,24 +146,24 @@ Partial Public Class CreatePic5
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
 
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
                         End If
 
@@ -202,19 +202,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
                         End If
 
@@ -253,19 +253,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
                         End If
 
@@ -304,19 +304,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
                         End If
 
@@ -355,19 +355,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
                         End If
 
@@ -406,19 +406,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
                         End If
 
@@ -457,19 +457,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
                         End If
 
@@ -508,19 +508,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
                         End If
 
@@ -559,19 +559,19 @@ Partial Public Class CreatePic5
 
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
                         End If
                     End If

@@ -117,19 +117,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
                     End If
                 Catch ex As Exception
@@ -163,19 +163,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
                     End If
                 Catch ex As Exception
@@ -209,19 +209,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
                     End If
                 Catch ex As Exception
@@ -255,19 +255,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
                     End If
                 Catch ex As Exception
@@ -301,19 +301,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
                     End If
                 Catch ex As Exception
@@ -347,19 +347,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
                     End If
                 Catch ex As Exception
@@ -393,19 +393,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
                     End If
                 Catch ex As Exception
@@ -440,19 +440,19 @@ Partial Public Class CreatePic5
                     End If
                     If GamePictureBox1.Visible = True Then
                         GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox2.Visible = True Then
                         GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox3.Visible = True Then
                         GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox4.Visible = True Then
                         GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox5.Visible = True Then
                         GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox6.Visible = True Then
                         GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox7.Visible = True Then
                         GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
-                    ElseIf GamePictureBox1.Visible = True Then
+                    ElseIf GamePictureBox8.Visible = True Then
                         GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
                     End If
                 Catch ex As Exception
@@ -488,19 +488,19 @@ Partial Public Class CreatePic5
                         ' result is the same: nothing is downloaded when the text file is empty.
                         If GamePictureBox1.Visible = True Then
                             GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox2.Visible = True Then
                             GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox3.Visible = True Then
                             GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox4.Visible = True Then
                             GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox5.Visible = True Then
                             GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox6.Visible = True Then
                             GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox7.Visible = True Then
                             GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
-                        ElseIf GamePictureBox1.Visible = True Then
+                        ElseIf GamePictureBox8.Visible = True Then
                             GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
                         End If
                     End If
