@@ -83,27 +83,27 @@ Partial Public Class CreatePic5
                             ' never closed. GDI+ may read from a Bitmap's source stream for as
                             ' long as the Bitmap lives, so closing it while the image is on screen
                             ' can make later drawing fail.
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
 
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
                         End If
 
                     End If
@@ -144,27 +144,27 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic2.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic2.png")
 
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic2.png")
                         End If
 
                     End If
@@ -201,21 +201,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic3.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic3.png")
                         End If
 
                     End If
@@ -252,21 +252,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic4.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic4.png")
                         End If
 
                     End If
@@ -303,21 +303,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
                         End If
 
                     End If
@@ -354,21 +354,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic6.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic6.png")
                         End If
 
                     End If
@@ -405,21 +405,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic7.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic7.png")
                         End If
 
                     End If
@@ -456,21 +456,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic8.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic8.png")
                         End If
 
                     End If
@@ -507,21 +507,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
                         End If
 
                     End If
@@ -558,21 +558,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New System.Drawing.Bitmap(New IO.MemoryStream(New System.Net.WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
                         End If
                     End If
                 Catch ex As Exception

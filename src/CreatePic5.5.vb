@@ -63,25 +63,21 @@ Partial Public Class CreatePic5
                         ' stream keeps reading from it for as long as the image lives. Closing it
                         ' early would break later drawing. Bytes that are not a valid image make
                         ' the Bitmap constructor throw, and the Catch below handles that.
-                        Dim oldImage As Image = GamePictureBox1.Image
-                        Using wc As New WebClient()
-                            GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(wc.DownloadData("https://content.example/gamepics/GamePic1.png")))
-                        End Using
-                        If oldImage IsNot Nothing Then oldImage.Dispose()
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
                     End If
                 Catch ex As Exception
                     ' Any failure in the request, the read or the image decoding ends up here. All
@@ -116,21 +112,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic2.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic2.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic2.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -162,21 +158,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic3.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic3.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic3.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -208,21 +204,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic4.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic4.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic4.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -254,21 +250,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -300,21 +296,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic6.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic6.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic6.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -346,21 +342,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic7.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic7.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic7.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -392,21 +388,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic8.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic8.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic8.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -439,21 +435,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic1.png")))
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -487,21 +483,21 @@ Partial Public Class CreatePic5
                         ' Here the download sits in an Else instead of following an Exit Sub. The
                         ' result is the same: nothing is downloaded when the text file is empty.
                         If GamePictureBox1.Visible = True Then
-                            GamePictureBox1.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            GamePictureBox2.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            GamePictureBox3.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            GamePictureBox4.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            GamePictureBox5.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            GamePictureBox6.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            GamePictureBox7.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            GamePictureBox8.Image = New Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://content.example/gamepics/GamePic5.png")))
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
                         End If
                     End If
                 Catch ex As Exception
@@ -517,6 +513,14 @@ Partial Public Class CreatePic5
             End If
         Catch
         End Try
+    End Sub
+
+    Private Sub SetGamePic(box As PictureBox, url As String)
+        Dim oldImage As Image = box.Image
+        Using wc As New WebClient()
+            box.Image = New Bitmap(New IO.MemoryStream(wc.DownloadData(url)))
+        End Using
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
 End Class
