@@ -18,11 +18,11 @@ Partial Public Class CreatePic5
             ' parameterless constructor seeds it from the system clock, so the sequence of picked
             ' pictures is not repeatable between runs.
             Dim Generator As System.Random = New System.Random()
-            ' Random.Next treats its upper bound as exclusive, so Next(1, 10) returns 1 through 9.
-            ' Each of those nine values comes up on about one tick in nine, roughly 11 percent.
+            ' Random.Next treats its upper bound as exclusive, so Next(1, 11) returns 1 through 10.
+            ' Each of those ten values comes up on about one tick in ten, roughly 10 percent.
             ' Branches are matched on this exact integer, so any change to the arguments changes
             ' which branches can be chosen and how often.
-            Number = Generator.Next(1, 10)
+            Number = Generator.Next(1, 11)
 
             ' All branches repeat the same steps and differ only in the file names they request.
             ' The marker address for a branch is GamePicN.txt, where N is the drawn number. A

@@ -7,7 +7,7 @@ Partial Public Class CreatePic5
     Inherits Form
 
     ''' <summary>
-    ''' Picks a number from 1 to 9 and asks the server for the text file that belongs to it. An
+    ''' Picks a number from 1 to 10 and asks the server for the text file that belongs to it. An
     ''' empty file or any failure puts the built-in mascot image in all eight slots. Otherwise the
     ''' matching PNG is downloaded into a slot. This must run on the thread that owns the form,
     ''' because it sets Image on the form's controls directly.
@@ -17,10 +17,10 @@ Partial Public Class CreatePic5
         ' inside one of the Catch blocks, so callers never see an exception from this method.
         Try
             Dim r As New Random
-            ' Random.Next excludes its upper bound, so i is a number from 1 to 9. Each call makes
+            ' Random.Next excludes its upper bound, so i is a number from 1 to 10. Each call makes
             ' a new Random seeded from the system clock, so two calls made close together in time
             ' can draw the same number.
-            Dim i = r.Next(1, 10)
+            Dim i = r.Next(1, 11)
             If i = 1 Then
                 Try
                     ' Each run makes two requests in order. This text file decides whether a
