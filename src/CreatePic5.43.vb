@@ -183,7 +183,7 @@ Partial Public Class CreatePic5
                     GamePictureBox3.Visible = False
                     r = New Random()
                     x = GamePictureBox4.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
@@ -213,7 +213,7 @@ Partial Public Class CreatePic5
                     GamePictureBox4.Visible = False
                     r = New Random()
                     x = GamePictureBox5.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
@@ -243,7 +243,7 @@ Partial Public Class CreatePic5
                     GamePictureBox5.Visible = False
                     r = New Random()
                     x = GamePictureBox6.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
@@ -273,7 +273,7 @@ Partial Public Class CreatePic5
                     GamePictureBox6.Visible = False
                     r = New Random()
                     x = GamePictureBox7.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
@@ -304,7 +304,7 @@ Partial Public Class CreatePic5
                     GamePictureBox7.Visible = False
                     r = New Random()
                     x = GamePictureBox8.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
@@ -342,7 +342,7 @@ Partial Public Class CreatePic5
                     End Try
                     r = New Random()
                     x = GamePictureBox1.Location.X
-                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.X)
+                    Pheight = r.Next(Screen.PrimaryScreen.WorkingArea.Height)
                     If Pheight <= 55 Or Pheight >= 800 Then
                         Pheight = 65
                     End If
