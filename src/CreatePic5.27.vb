@@ -91,12 +91,14 @@ Partial Public Class CreatePic5
                     Next
 
                     Dim Directory = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                            Directory,
-                            Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
-                            "*.avi", "*.mpeg", "*.mpeg1", "*.asf", "*.wmv")
-                        Me.ChordsDJList1.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(Directory) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                                Directory,
+                                Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
+                                "*.avi", "*.mpeg", "*.mpeg1", "*.asf", "*.wmv")
+                            Me.ChordsDJList1.Items.Add(foundFile)
+                        Next
+                    End If
 
                     If Me.ChordsDJList1.SelectedIndex = "-1" Then
                         Me.ChordsDJList1.SelectedIndex = "0"
@@ -199,12 +201,14 @@ Partial Public Class CreatePic5
                     Next
 
                     Dim Directory = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                            Directory,
-                            Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
-                            "*.mp4", "*.avi", "*.mpeg", "*.mpeg1", "*.asf", "*.wmv")
-                        Me.ChordsDJList1.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(Directory) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                                Directory,
+                                Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories,
+                                "*.mp4", "*.avi", "*.mpeg", "*.mpeg1", "*.asf", "*.wmv")
+                            Me.ChordsDJList1.Items.Add(foundFile)
+                        Next
+                    End If
 
                     If Me.ChordsDJList1.SelectedIndex = "-1" Then
                         Me.ChordsDJList1.SelectedIndex = "0"

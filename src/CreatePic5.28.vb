@@ -55,9 +55,11 @@ Partial Public Class CreatePic5
                                 ChordsDJList1.Items.Add(foundFile4)
                             Next
                             Dim theFolder2 As String = "C:\CmMusic"
-                            For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(theFolder2, FileIO.SearchOption.SearchAllSubDirectories, "*.wav")
-                                ChordsDJList1.Items.Add(foundFile2)
-                            Next
+                            If My.Computer.FileSystem.DirectoryExists(theFolder2) Then
+                                For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(theFolder2, FileIO.SearchOption.SearchAllSubDirectories, "*.wav")
+                                    ChordsDJList1.Items.Add(foundFile2)
+                                Next
+                            End If
                             If ChordsDJList1.SelectedIndex = "-1" Then
                                 ChordsDJList1.SelectedIndex = "0"
                             End If
@@ -212,9 +214,11 @@ Partial Public Class CreatePic5
                                 ChordsDJList1.Items.Add(foundFile4)
                             Next
                             Dim theFolder2 As String = "C:\CmMusic"
-                            For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(theFolder2, FileIO.SearchOption.SearchAllSubDirectories, "*.wma")
-                                ChordsDJList1.Items.Add(foundFile2)
-                            Next
+                            If My.Computer.FileSystem.DirectoryExists(theFolder2) Then
+                                For Each foundFile2 As String In My.Computer.FileSystem.GetFiles(theFolder2, FileIO.SearchOption.SearchAllSubDirectories, "*.wma")
+                                    ChordsDJList1.Items.Add(foundFile2)
+                                Next
+                            End If
                             If ChordsDJList1.SelectedIndex = "-1" Then
                                 ChordsDJList1.SelectedIndex = "0"
                             End If

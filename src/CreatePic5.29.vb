@@ -78,10 +78,12 @@ Partial Public Class CreatePic5
                         Next
                         Dim pathx3 As String
                         pathx3 = "C:\CmMusic"
-                        For Each foundFile1 As String In My.Computer.FileSystem.GetFiles( _
-                            pathx3, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3")
-                            ChordsDJList1.Items.Add(foundFile1)
-                        Next
+                        If My.Computer.FileSystem.DirectoryExists(pathx3) Then
+                            For Each foundFile1 As String In My.Computer.FileSystem.GetFiles( _
+                                pathx3, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3")
+                                ChordsDJList1.Items.Add(foundFile1)
+                            Next
+                        End If
                         If ChordsDJList1.SelectedIndex = "-1" Then
                             ChordsDJList1.SelectedIndex = "0"
                         End If

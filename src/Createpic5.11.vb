@@ -31,12 +31,14 @@ Partial Public Class CreatePic5
                 For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     ChordsDJList1.Items.Add(foundFile3)
                 Next
-                ' C:\CmMusic is not checked for existence. If it is missing, GetFiles throws and
-                ' the outer Catch ends the method before any E, F, count or timer step runs.
+                ' C:\CmMusic is searched only when it exists, so a missing folder leaves the E, F,
+                ' count and timer steps to run.
                 Dim PathName3 As String = "C:\CmMusic"
-                For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(PathName3, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(foundFile3)
-                Next
+                If My.Computer.FileSystem.DirectoryExists(PathName3) Then
+                    For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(PathName3, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+                        ChordsDJList1.Items.Add(foundFile3)
+                    Next
+                End If
                 ' The drive root is tested first, so a missing drive E returns False here instead
                 ' of throwing, and its selection folders are skipped.
                 If My.Computer.FileSystem.DirectoryExists("E:\") = True Then
@@ -402,12 +404,13 @@ Partial Public Class CreatePic5
             For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*mpeg1*", "*.m4a*", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                 ChordsDJList1.Items.Add(foundFile3)
             Next
-            ' As in the XP pass, a missing C:\CmMusic throws and ends the method through the outer
-            ' Catch.
+            ' As in the XP pass, a missing C:\CmMusic is skipped and the steps below still run.
             Dim PathName As String = "C:\CmMusic"
-            For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(PathName, FileIO.SearchOption.SearchAllSubDirectories, "*mpeg1*", "*.m4a*", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                ChordsDJList1.Items.Add(foundFile3)
-            Next
+            If My.Computer.FileSystem.DirectoryExists(PathName) Then
+                For Each foundFile3 As String In My.Computer.FileSystem.GetFiles(PathName, FileIO.SearchOption.SearchAllSubDirectories, "*mpeg1*", "*.m4a*", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+                    ChordsDJList1.Items.Add(foundFile3)
+                Next
+            End If
 
             ' A missing drive E is skipped without an exception.
             If My.Computer.FileSystem.DirectoryExists("E:\") = True Then
