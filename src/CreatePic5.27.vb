@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
                         Me.Timer8.Enabled = True
 
                         Dim defultsOp2 As Integer = Me.ChordsDJList2.SelectedIndex
-                        Dim picRandom2 As Random = New Random()
+                        Dim picRandom2 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList2.Items.Count))
                             Me.randomnum.Text = picRandom2.Next(1, rand + 1)
@@ -150,7 +150,7 @@ Partial Public Class CreatePic5
                         Me.Timer12.Enabled = True
 
                         Dim defultsOp3 As Integer = Me.ChordsDJList3.SelectedIndex
-                        Dim picRandom3 As Random = New Random()
+                        Dim picRandom3 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList3.Items.Count))
                             Me.randomnum.Text = picRandom3.Next(1, rand + 1)
@@ -163,7 +163,7 @@ Partial Public Class CreatePic5
                         Me.Timer14.Enabled = True
 
                         Dim defultsOp4 As Integer = Me.ChordsDJList4.SelectedIndex
-                        Dim picRandom4 As Random = New Random()
+                        Dim picRandom4 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList4.Items.Count))
                             Me.randomnum.Text = picRandom4.Next(1, rand + 1)
@@ -247,7 +247,7 @@ Partial Public Class CreatePic5
                         Me.Timer8.Enabled = True
 
                         Dim defultsOp2 As Integer = Me.ChordsDJList2.SelectedIndex
-                        Dim picRandom2 As Random = New Random()
+                        Dim picRandom2 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList2.Items.Count))
                             Me.randomnum.Text = picRandom2.Next(1, rand + 1)
@@ -259,7 +259,7 @@ Partial Public Class CreatePic5
                         Me.Timer12.Enabled = True
 
                         Dim defultsOp3 As Integer = Me.ChordsDJList3.SelectedIndex
-                        Dim picRandom3 As Random = New Random()
+                        Dim picRandom3 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList3.Items.Count))
                             Me.randomnum.Text = picRandom3.Next(1, rand + 1)
@@ -272,7 +272,7 @@ Partial Public Class CreatePic5
                         Me.Timer14.Enabled = True
 
                         Dim defultsOp4 As Integer = Me.ChordsDJList4.SelectedIndex
-                        Dim picRandom4 As Random = New Random()
+                        Dim picRandom4 As Random = picRandom
                         Try
                             Dim rand As Integer = CInt(CStr(Me.ChordsDJList4.Items.Count))
                             Me.randomnum.Text = picRandom4.Next(1, rand + 1)

@@ -98,7 +98,7 @@ Partial Public Class CreatePic5
                                 Timer8.Enabled = True
 
                                 Dim nowIndex10 As Integer = ChordsDJList2.SelectedIndex
-                                Dim r10 As New Random
+                                Dim r10 As Random = r9
                                 Try
                                     Dim AN4 As Integer = CInt((ChordsDJList2.Items.Count))
                                     randomnum.Text = r10.Next(1, AN4 + 1)
@@ -110,7 +110,7 @@ Partial Public Class CreatePic5
                                 Timer12.Enabled = True
 
                                 Dim nowIndex11 As Integer = ChordsDJList3.SelectedIndex
-                                Dim r11 As New Random
+                                Dim r11 As Random = r9
                                 Try
                                     Dim AN5 As Integer = CInt((ChordsDJList3.Items.Count))
                                     randomnum.Text = r11.Next(1, AN5 + 1)
@@ -122,7 +122,7 @@ Partial Public Class CreatePic5
                                 Timer14.Enabled = True
 
                                 Dim nowIndex12 As Integer = ChordsDJList4.SelectedIndex
-                                Dim r12 As New Random
+                                Dim r12 As Random = r9
                                 Try
                                     Dim AN6 As Integer = CInt((ChordsDJList4.Items.Count))
                                     randomnum.Text = r12.Next(1, AN6 + 1)
@@ -257,7 +257,7 @@ Partial Public Class CreatePic5
                                 Timer8.Enabled = True
 
                                 Dim nowIndex10 As Integer = ChordsDJList2.SelectedIndex
-                                Dim r10 As New Random
+                                Dim r10 As Random = r9
                                 Try
                                     Dim AN4 As Integer = CInt((ChordsDJList2.Items.Count))
                                     randomnum.Text = r10.Next(1, AN4 + 1)
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
                                 Timer12.Enabled = True
 
                                 Dim nowIndex11 As Integer = ChordsDJList3.SelectedIndex
-                                Dim r11 As New Random
+                                Dim r11 As Random = r9
                                 Try
                                     Dim AN5 As Integer = CInt((ChordsDJList3.Items.Count))
                                     randomnum.Text = r11.Next(1, AN5 + 1)
@@ -281,7 +281,7 @@ Partial Public Class CreatePic5
                                 Timer14.Enabled = True
 
                                 Dim nowIndex12 As Integer = ChordsDJList4.SelectedIndex
-                                Dim r12 As New Random
+                                Dim r12 As Random = r9
                                 Try
                                     Dim AN6 As Integer = CInt((ChordsDJList4.Items.Count))
                                     randomnum.Text = r12.Next(1, AN6 + 1)

@@ -130,7 +130,7 @@ Partial Public Class CreatePic5
                             Dim oRandom2 As Random
                             Dim Chord2 As Integer
                             Chord2 = ChordsDJList2.SelectedIndex
-                            oRandom2 = New Random
+                            oRandom2 = oRandom
                             Try
                                 iMaxRandomNumber2 = CStr(ChordsDJList2.Items.Count)
                                 randomnum.Text = oRandom2.Next(1, iMaxRandomNumber2 + 1)
@@ -145,7 +145,7 @@ Partial Public Class CreatePic5
                             Dim oRandom3 As Random
                             Dim Chord3 As Integer
                             Chord3 = ChordsDJList3.SelectedIndex
-                            oRandom3 = New Random
+                            oRandom3 = oRandom
                             Try
                                 iMaxRandomNumber3 = CStr(ChordsDJList3.Items.Count)
                                 randomnum.Text = oRandom3.Next(1, iMaxRandomNumber3 + 1)
@@ -160,7 +160,7 @@ Partial Public Class CreatePic5
                             Dim oRandom4 As Random
                             Dim Chord4 As Integer
                             Chord4 = ChordsDJList4.SelectedIndex
-                            oRandom4 = New Random
+                            oRandom4 = oRandom
                             Try
                                 iMaxRandomNumber4 = CStr(ChordsDJList4.Items.Count)
                                 randomnum.Text = oRandom4.Next(1, iMaxRandomNumber4 + 1)

@@ -322,9 +322,9 @@ Partial Public Class CreatePic5
                 If ChordsDJList1.Items.Count > 0 Then
 
                     Dim a3 As Integer = ChordsDJList1.SelectedIndex
-                    ' Each New Random is seeded from the system tick count. Instances created
-                    ' within the same tick produce the same value. All five lists hold the same
-                    ' items, so they often land on the same index.
+                    ' A New Random is seeded from the system tick count, so the lists below reuse
+                    ' this one generator instead of making new ones that could share its seed and
+                    ' land on the same index.
                     Dim RndNumber3 As New Random
                     ' A failed pick is swallowed here, so the timer start after this block still
                     ' runs.
@@ -343,7 +343,7 @@ Partial Public Class CreatePic5
                     ' Timer8 is started only after list 1 has its random selection.
                     Timer8.Enabled = True
                     Dim a4 As Integer = ChordsDJList2.SelectedIndex
-                    Dim RndNumber4 As New Random
+                    Dim RndNumber4 As Random = RndNumber3
                     Try
                         Dim RndTriseMax4 As Integer = CInt(ChordsDJList2.Items.Count.ToString)
                         ' randomnum is overwritten with this list's pick. The same text round trip
@@ -357,7 +357,7 @@ Partial Public Class CreatePic5
                     Timer12.Enabled = True
 
                     Dim a5 As Integer = ChordsDJList3.SelectedIndex
-                    Dim RndNumber5 As New Random
+                    Dim RndNumber5 As Random = RndNumber3
                     Try
                         Dim RndTriseMax5 As Integer = CInt(ChordsDJList3.Items.Count.ToString)
                         ' The same 1-to-Count pick, applied to list 3.
@@ -368,7 +368,7 @@ Partial Public Class CreatePic5
                     ' Timer14 follows the pick for list 3.
                     Timer14.Enabled = True
                     Dim a6 As Integer = ChordsDJList4.SelectedIndex
-                    Dim RndNumber6 As New Random
+                    Dim RndNumber6 As Random = RndNumber3
                     Try
                         Dim RndTriseMax6 As Integer = CInt(ChordsDJList4.Items.Count.ToString)
                         Me.randomnum.Text = RndNumber6.Next(1, RndTriseMax6 + 1)
@@ -379,7 +379,7 @@ Partial Public Class CreatePic5
                     Timer15.Enabled = True
                     Dim a7 As Integer = ChordsDJList5.SelectedIndex
                     ' List 5 gets a random pick in this pass, but no timer is enabled after it.
-                    Dim RndNumber7 As New Random
+                    Dim RndNumber7 As Random = RndNumber3
                     Try
                         Dim RndTriseMax7 As Integer = CInt(ChordsDJList5.Items.Count.ToString)
                         Me.randomnum.Text = RndNumber7.Next(1, RndTriseMax7 + 1)
@@ -723,8 +723,8 @@ Partial Public Class CreatePic5
             If ChordsDJList1.Items.Count > 0 Then
 
                 Dim a3 As Integer = ChordsDJList1.SelectedIndex
-                ' As in the XP pass, Random instances created in quick succession can share a
-                ' seed, so lists with the same items often get the same index.
+                ' As in the XP pass, the lists below reuse this one generator instead of new ones
+                ' that could share its seed and land on the same index.
                 Dim RndNumber3 As New Random
                 ' A failed pick is swallowed, so Timer8 still starts.
                 Try
@@ -739,7 +739,7 @@ Partial Public Class CreatePic5
                 ' Timer8 starts after list 1 has its random selection.
                 Timer8.Enabled = True
                 Dim a4 As Integer = ChordsDJList2.SelectedIndex
-                Dim RndNumber4 As New Random
+                Dim RndNumber4 As Random = RndNumber3
                 Try
                     Dim RndTriseMax4 As Integer = CInt(ChordsDJList2.Items.Count.ToString)
                     Me.randomnum.Text = RndNumber4.Next(1, RndTriseMax4 + 1)
@@ -751,7 +751,7 @@ Partial Public Class CreatePic5
                 Timer12.Enabled = True
 
                 Dim a5 As Integer = ChordsDJList3.SelectedIndex
-                Dim RndNumber5 As New Random
+                Dim RndNumber5 As Random = RndNumber3
                 Try
                     Dim RndTriseMax5 As Integer = CInt(ChordsDJList3.Items.Count.ToString)
                     Me.randomnum.Text = RndNumber5.Next(1, RndTriseMax5 + 1)
@@ -761,7 +761,7 @@ Partial Public Class CreatePic5
                 ' Timer14 starts after list 3's pick.
                 Timer14.Enabled = True
                 Dim a6 As Integer = ChordsDJList4.SelectedIndex
-                Dim RndNumber6 As New Random
+                Dim RndNumber6 As Random = RndNumber3
                 Try
                     Dim RndTriseMax6 As Integer = CInt(ChordsDJList4.Items.Count.ToString)
                     Me.randomnum.Text = RndNumber6.Next(1, RndTriseMax6 + 1)
