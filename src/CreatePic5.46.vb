@@ -5,8 +5,8 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Runs on a click of WebJukePictureBox. It switches to the fullscreen CreatePic12 player
     ''' behind a fade-in of this form. Both branches run the same switch, so the view changes
-    ''' whether or not ChordsDJWeb has items. The empty Catch means any failure leaves the view half
-    ''' switched with no message.
+    ''' whether or not ChordsDJWeb has items. On any failure the Catch restores the minimized and
+    ''' transparent form and shows the message, though the view may be left half switched.
     ''' </summary>
     Private Sub SilencePictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebJukePictureBox.Click
         Try
@@ -164,7 +164,9 @@ Partial Public Class CreatePic5
                 End If
             End If
         Catch ex As Exception
-
+            If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
+            Me.Opacity = 1
+            MsgBox(ex.Message)
         End Try
     End Sub
 
