@@ -487,7 +487,9 @@ Partial Public Class CreatePic5
 
     Private Sub NoneToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoneToolStripMenuItem2.Click
         Try
+            Dim oldImage As Image = MainMenuLayout.BackgroundImage
             MainMenuLayout.BackgroundImage = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         Catch ex As Exception
 
         End Try
