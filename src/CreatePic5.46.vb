@@ -311,7 +311,7 @@ Partial Public Class CreatePic5
             ' SetProcessWorkingSetSize exists only on NT-based Windows, so the call is skipped on
             ' other platforms.
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
+                SetProcessWorkingSetSizePtr(System.Diagnostics.Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
             End If
         Catch ex As Exception
 
@@ -323,7 +323,7 @@ Partial Public Class CreatePic5
             GC.Collect()
             GC.WaitForPendingFinalizers()
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
+                SetProcessWorkingSetSizePtr(System.Diagnostics.Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
             End If
         Catch ex As Exception
 
@@ -335,7 +335,7 @@ Partial Public Class CreatePic5
             GC.Collect()
             GC.WaitForPendingFinalizers()
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
+                SetProcessWorkingSetSizePtr(System.Diagnostics.Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
             End If
         Catch ex As Exception
 
@@ -347,7 +347,7 @@ Partial Public Class CreatePic5
             GC.Collect()
             GC.WaitForPendingFinalizers()
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                SetProcessWorkingSetSize(System.Diagnostics.Process.GetCurrentProcess.Handle, -1, -1)
+                SetProcessWorkingSetSizePtr(System.Diagnostics.Process.GetCurrentProcess.Handle, New IntPtr(-1), New IntPtr(-1))
             End If
         Catch ex As Exception
 
