@@ -80,6 +80,7 @@ Public Class CollageSenderTests
                    Dim co = Forms.coordinates
                    Assert.True(co.Visible)
                    Forms.CreateText1.Location = New Drawing.Point(123, 45)
+                   Forms.CreateText16.Location = New Drawing.Point(321, 77)
                    co.srtMfuncTimer.PerformClick()
                End Sub)
         Dim pic = Forms.CreatePic5
@@ -88,6 +89,8 @@ Public Class CollageSenderTests
                    Dim co = Forms.coordinates
                    Assert.Equal(CStr(pic.Height), co.MfuncYlb.Text)
                    Assert.Equal(CStr(pic.Location.X), co.Label7.Text)
+                   ' Row 5 of the picture frames is CreatePic5 too.
+                   Assert.Equal(CStr(pic.Location.X), co.Label15.Text)
                    Assert.Equal("123", co.Label188.Text)
                    Assert.Equal("45", co.Label189.Text)
                    co.stopMfuctimer.PerformClick()

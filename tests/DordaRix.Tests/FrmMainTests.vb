@@ -100,6 +100,12 @@ Public Class FrmMainTests
                    Assert.Contains(Forms.CreateText8.Text1.Text, lines)
                    Assert.Equal(Forms.CreateText8.Text1.Text, Forms.CreatePic5.RollingText8.Text)
                    Assert.True(player.Timer11.Enabled)
+                   ' A second file's load leaves none of the first file's links in the category lists.
+                   Dim others = lines.Select(Function(l) l.Replace("site", "other")).ToArray()
+                   IO.File.WriteAllLines(file, others)
+                   Answering(DialogResult.Yes, "", Sub() f.AddBodyTexts.PerformClick())
+                   Assert.Contains(others(30), player.ListBox15.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+                   Assert.DoesNotContain(lines(30), player.ListBox15.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
                    f.ClearAlTexts.PerformClick()
                    Assert.Equal(0, player.TransferGroupBox.Items.Count)
                    Assert.Equal(0, player.SenderGroupBoxs.Items.Count)
@@ -172,6 +178,9 @@ Public Class FrmMainTests
                    Assert.Equal({file}, web.Items.Cast(Of String))
                    Assert.Equal(0, web.SelectedIndex)
                    Assert.Equal("1", f.MainSelQty.Text)
+                   ' Next plays the one web item.
+                   Raise(f.NextSelection, "OnClick", EventArgs.Empty)
+                   Assert.Equal(file, Forms.CreatePic12.cmplayer12.URL)
                    f.MiddleSideSelections.PerformClick()
                    Assert.Equal(0, web.Items.Count)
                    Assert.Equal("0", f.MainSelQty.Text)

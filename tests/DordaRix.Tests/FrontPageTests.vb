@@ -109,6 +109,9 @@ Public Class FrontPageDialogTests
         File.Delete("C:\CmFiles\ClicUsersGuide.pdf")
         Dialogs.Answer(Sub() Ui.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
         Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
+        ' A second Help replaces the guide rather than appending to it.
+        Dialogs.Answer(Sub() Ui.Raise(front.Help, "OnClick", EventArgs.Empty), DialogResult.OK)
+        Assert.Equal(DordaRix.My.Resources.ClicUsersGuide, File.ReadAllBytes("C:\CmFiles\ClicUsersGuide.pdf"))
     End Sub
 
     ''' <summary>Double-clicking Panel4 gives all four panels the colour picked; double-clicking the picture opens the site.</summary>

@@ -225,6 +225,10 @@ Public Class MainWindowTests
         Program.Start()
         Ui.Run(Sub()
                    Dim m = Program.Main
+                   ' The two scanned files are enough for the juke box captions.
+                   m.RadioButton32.Text = "x"
+                   m.MusicSelectionsCollage()
+                   Assert.Equal(CStr(m.ListBox2.SelectedItem), m.RadioButton32.Text)
                    m.ListBox2.SelectedIndex = m.ListBox2.Items.Count - 1
                    m.ListBox1.SelectedIndex = 0
                    m.TrackBar1.Value = 50
@@ -271,6 +275,12 @@ Public Class MainWindowTests
                    m.GamePicSelect()
                    ' Served pictures are 48 x 48; the mascot that stands for a failed download is not.
                    Assert.Contains(games, Function(g) g.Image IsNot Nothing AndAlso g.Image.Size = New Size(48, 48))
+                   ' With the first slot hidden, the next visible one gets the picture.
+                   m.GamePictureBox1.Visible = False
+                   m.GamePictureBox2.Visible = True
+                   m.GamePictureBox2.Image = Nothing
+                   m.GamePicSelect()
+                   Assert.Equal(New Size(48, 48), m.GamePictureBox2.Image.Size)
                    m.GamePictureBox8.Visible = True
                    m.GamePictureBox8.Location = New Point(40, 100)
                    Raise(m.GamePictureBox8, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))

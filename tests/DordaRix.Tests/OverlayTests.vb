@@ -191,6 +191,12 @@ Public Class PostingTests
         Ui.Run(Sub()
                    Ui.Raise(post.Timer3, "OnTick", EventArgs.Empty)
                    Assert.False(post.UserTexting.ReadOnly)
+                   post.UserTexting.Text = ""
+               End Sub)
+        ' An empty post is refused and leaves the box open for typing.
+        Assert.Single(Dialogs.Answer(Sub() Ui.Raise(post.PostSomething, "OnClick", EventArgs.Empty), DialogResult.OK))
+        Ui.Run(Sub()
+                   Assert.False(post.UserTexting.ReadOnly)
                    post.Timer1.Enabled = False
                    DordaRix.My.MyProject.Forms.progressload.signout.PerformClick()
                    post.Hide()
