@@ -1,6 +1,6 @@
 ''' <summary>
-''' J27 collage sender (PlayerControl), J28 text links (CreateText1-8), J29 frames readout
-''' (coordinates) and J20 e-mail form (LinkSender), through the program's own handlers.
+''' The collage sender (PlayerControl), the text links (CreateText1-8), the frames readout
+''' (coordinates) and the e-mail form (LinkSender), through the program's own handlers.
 ''' </summary>
 Public Class CollageSenderTests
     Private Shared ReadOnly Property Forms As DordaRix.My.MyProject.MyForms
@@ -9,7 +9,7 @@ Public Class CollageSenderTests
         End Get
     End Property
 
-    ''' <summary>J27: "Links / Texts Options" opens the sender; a typed page and a dropped file join its list, reach the text links and are saved to a .txt.</summary>
+    ''' <summary>"Links / Texts Options" opens the sender; a typed page and a dropped file join its list, reach the text links and are saved to a .txt.</summary>
     <Fact>
     Public Sub SenderOpensFromTheMainMenuAndItsTypedAndDroppedListIsSavedToTxt()
         Dim dropped = Path.GetFullPath("sender-song.mp3")
@@ -47,7 +47,7 @@ Public Class CollageSenderTests
         Ui.Run(Sub() Forms.PlayerControl.Hide())
     End Sub
 
-    ''' <summary>J28: the right-click Google and Bing searches hand on the text alone.</summary>
+    ''' <summary>The right-click Google and Bing searches hand on the text alone.</summary>
     <Fact>
     Public Sub GoogleAndBingHandTheSearchUrlToTheBrowser()
         Dim urls = {"http://www.google.com/search?h1=en&q=dorda%20rix&aq=f&oq=", "http://www.bing.com/search?q=dorda%20rix&qs=ds&form=QBLH"}
@@ -61,7 +61,7 @@ Public Class CollageSenderTests
         Assert.Equal(urls.OrderBy(Function(u) u), Browser.Opened(2).OrderBy(Function(u) u))
     End Sub
 
-    ''' <summary>J29: the readout's "16" opens CreateText16, whose countdown starts and counts down.</summary>
+    ''' <summary>The readout's "16" opens CreateText16, whose countdown starts and counts down.</summary>
     <Fact>
     Public Sub SixteenOfTheReadoutOpensACountdownThatCounts()
         Ui.Run(Sub()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J24 and J25: the uMix panel (frmMain) and its caption windows. frmMain is opened directly, as a
+''' The uMix panel (frmMain) and its caption windows. frmMain is opened directly, as a
 ''' try begun behind the subscription check; every control a test uses must sit on the panel.
 ''' </summary>
 Public Class FrmMainTests
@@ -187,7 +187,7 @@ Public Class FrmMainTests
                End Sub)
     End Sub
 
-    ''' <summary>J26 from the panel: one colour for all four borders, their pictures hidden so it shows.</summary>
+    ''' <summary>The border frame from the panel: one colour for all four borders, their pictures hidden so it shows.</summary>
     <Fact>
     Public Sub OneColourForAllBorders()
         Ui.Run(Sub()
@@ -239,7 +239,7 @@ Public Class FrmMainTests
 End Class
 
 ''' <summary>
-''' J24's media and timed close, with the main window shown from the program's start (Program.Start),
+''' The panel's media and timed close, with the main window shown from the program's start (Program.Start),
 ''' apart from FrmMainTests, whose input and file boxes need the main window not shown.
 ''' </summary>
 Public Class UMixMediaTests
@@ -268,7 +268,7 @@ Public Class UMixMediaTests
                End Sub)
     End Sub
 
-    ''' <summary>The close set for the date and time that the panel's clock shows ends the main window, as its close does (J23).</summary>
+    ''' <summary>The close set for the date and time that the panel's clock shows ends the main window, as its close does.</summary>
     <Fact>
     Public Sub TimedCloseEndsTheMainWindow()
         Program.Start()

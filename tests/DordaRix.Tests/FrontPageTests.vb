@@ -1,4 +1,4 @@
-''' <summary>J2, J3, J4: the front page, reached from the program's start.</summary>
+''' <summary>The front page, reached from the program's start.</summary>
 Public Class FrontPageTests
     ''' <summary>Starts the program (Program.Start) and hands back FrontPage, shown again if an earlier test left it.</summary>
     Friend Shared Function StartFront() As DordaRix.FrontPage
@@ -43,7 +43,7 @@ Public Class FrontPageTests
                End Sub)
     End Sub
 
-    ''' <summary>J2: the scroller runs from load, PauseMsg stops it with the promo timer, StartMsg starts both again.</summary>
+    ''' <summary>The scroller runs from load, PauseMsg stops it with the promo timer, StartMsg starts both again.</summary>
     <Fact>
     Public Sub PauseAndStartTheScroller()
         Dim front = StartFront()
@@ -60,7 +60,7 @@ Public Class FrontPageTests
                End Sub)
     End Sub
 
-    ''' <summary>J2: the promo timer shows a message from the content server in the front page's scroller.</summary>
+    ''' <summary>The promo timer shows a message from the content server in the front page's scroller.</summary>
     <Fact>
     Public Sub PromoTimerShowsAServedMessage()
         Dim front = StartFront()
@@ -71,7 +71,7 @@ Public Class FrontPageTests
                End Sub)
     End Sub
 
-    ''' <summary>J4: a dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search.</summary>
+    ''' <summary>A dropped picture shows on the pane it was dropped on; the promo menu hands its label to the search.</summary>
     <Fact>
     Public Sub DropAndPromoSearch()
         Dim front = StartFront()
@@ -97,7 +97,7 @@ Public Class FrontPageTests
 End Class
 
 ''' <summary>
-''' J4's Help and colour, with FrontPage alone shown: Mono's WebBrowser throws from Refresh when a
+''' The front page's Help and colour, with FrontPage alone shown: Mono's WebBrowser throws from Refresh when a
 ''' message box or dialog disables a form whose browser has a window, as the main window's have once
 ''' the start shows it.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J7–J17, J22: the main window's jobs, from the program's start (Program.Start), which scans the
+''' The main window's jobs, from the program's start (Program.Start), which scans the
 ''' short WAV files it made in C:\CmMusic.
 ''' </summary>
 Public Class MainWindowTests
@@ -67,7 +67,7 @@ Public Class MainWindowTests
                    Dim m = Program.Main
                    Raise(m.Timer9, "OnTick", EventArgs.Empty)
                    Assert.Contains(m.CreatePictureBox1.ImageLocation, m.TransitionList.Items.Cast(Of String).Where(Function(f) f.EndsWith(".png")))
-                   ' J12: the rotation copies a text link (CreateText1-8, picked from the lists) into its ticker line.
+                   ' The rotation copies a text link (CreateText1-8, picked from the lists) into its ticker line.
                    DordaRix.My.MyProject.Forms.CreateText1.Text1.Text = "linkone.example"
                    DordaRix.My.MyProject.Forms.CreateText2.Text1.Text = "linktwo.example"
                    For i = 1 To 300
@@ -93,7 +93,7 @@ Public Class MainWindowTests
         Assert.Contains(opened.Single(Function(u) u <> site), Searches(word))
     End Sub
 
-    ''' <summary>J13: Enter in the address box opens a site address and searches any other text with one of the four engines.</summary>
+    ''' <summary>Enter in the address box opens a site address and searches any other text with one of the four engines.</summary>
     <Fact>
     Public Sub AddressBoxOpensASiteAndSearchesOtherText()
         Program.Start()
@@ -107,7 +107,7 @@ Public Class MainWindowTests
         OpenedSiteAndSearch("http://dordarix.net", "dordarix")
     End Sub
 
-    ''' <summary>J11: the picture scan's random pick can reach every picture it found.</summary>
+    ''' <summary>The picture scan's random pick can reach every picture it found.</summary>
     <Fact>
     Public Sub PictureScanCanPickEveryPicture()
         Program.Start()
@@ -126,7 +126,7 @@ Public Class MainWindowTests
         Assert.Equal(2, picked.Count)
     End Sub
 
-    ''' <summary>J11: the pictures scenario asks for pictures while the scan found none, and frames a scanned one once it has.</summary>
+    ''' <summary>The pictures scenario asks for pictures while the scan found none, and frames a scanned one once it has.</summary>
     <Fact>
     Public Sub PicturesScenarioAsksForPicturesUntilTheScanFindsSome()
         Program.Start()
@@ -148,7 +148,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J12: the news timer puts a message from the news server in the main window's scroller.</summary>
+    ''' <summary>The news timer puts a message from the news server in the main window's scroller.</summary>
     <Fact>
     Public Sub NewsTimerShowsAServedMessage()
         Program.Start()
@@ -159,7 +159,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J28, J12: the sender's "Set Text Pop Out Frames in Line Up Mode" shows the eight text links lined up, each with a link picked from the lists the start read from the servers.</summary>
+    ''' <summary>The sender's "Set Text Pop Out Frames in Line Up Mode" shows the eight text links lined up, each with a link picked from the lists the start read from the servers.</summary>
     <Fact>
     Public Sub SetTextFramesShowsTheTextLinksLinedUpWithServedPicks()
         Program.Start()
@@ -190,7 +190,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J14: the captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
+    ''' <summary>The category board's captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
     <Fact>
     Public Sub CategoryBoardCaptionOpensItsSiteOrIsSearched()
         Program.Start()
@@ -219,7 +219,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J15, behind its subscription check: a juke box button plays its own list's entry and starts the fade.</summary>
+    ''' <summary>Behind its subscription check, a juke box button plays its own list's entry and starts the fade.</summary>
     <Fact>
     Public Sub JukeBoxButtonPlaysItsListsEntry()
         Program.Start()
@@ -243,7 +243,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ''' <summary>J16's Web Digest, behind its subscription check: ten ticks after it starts, the current page is opened.</summary>
+    ''' <summary>The Web Digest, behind its subscription check: ten ticks after it starts, the current page is opened.</summary>
     <Fact>
     Public Sub WebDigestOpensTheCurrentPageAfterTenTicks()
         Program.Start()
@@ -262,7 +262,7 @@ Public Class MainWindowTests
         Assert.Equal({"http://digest.dordarix.net"}, Browser.Opened(1))
     End Sub
 
-    ''' <summary>J17, behind its subscription check: a game picture comes from the content server; the last one dragged off the top is saved.</summary>
+    ''' <summary>Behind its subscription check, a game picture comes from the content server; the last one dragged off the top is saved.</summary>
     <Fact>
     Public Sub GamePictureComesFromTheServerAndTheLastOneIsSaved()
         Program.Start()
@@ -306,7 +306,7 @@ Public Class MainWindowTests
     End Sub
 End Class
 
-''' <summary>J23: closing the main window resets the session's settings and stops the players.</summary>
+''' <summary>Closing the main window resets the session's settings and stops the players.</summary>
 Public Class CloseTests
     <Fact>
     Public Sub ExitButtonResetsTheSettingsAndClosesTheMainWindow()
@@ -324,7 +324,7 @@ Public Class CloseTests
 End Class
 
 ''' <summary>
-''' J22's dialog menus: the colour and font dialogs restyle the scrolling text.
+''' The main window's dialog menus: the colour and font dialogs restyle the scrolling text.
 ''' </summary>
 Public Class AppearanceDialogTests
     <Fact>

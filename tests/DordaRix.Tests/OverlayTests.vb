@@ -1,4 +1,4 @@
-''' <summary>J1's start flow after the version check, J19, J26, J30: the overlay windows, reached from the program's start.</summary>
+''' <summary>The start flow after the version check and the overlay windows, reached from the program's start.</summary>
 Public Class OverlayTests
     Private Shared Function Down(x As Integer, y As Integer) As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
@@ -23,7 +23,7 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J19, J30: the annotation's picture and comment reach UserMessage2, which shows them and closes itself.</summary>
+    ''' <summary>The annotation's picture and comment reach UserMessage2, which shows them and closes itself.</summary>
     <Fact>
     Public Sub AnnotationIsShownByUserMessage2WhichClosesItself()
         FrontPageTests.StartFront()
@@ -47,7 +47,7 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J30: UserMessage closes itself on its timer's first tick, 10 s after it shows.</summary>
+    ''' <summary>UserMessage closes itself on its timer's first tick, 10 s after it shows.</summary>
     <Fact>
     Public Sub UserMessageClosesAfterTenSeconds()
         FrontPageTests.StartFront()
@@ -61,7 +61,7 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J30: Timer17 takes the served interval and, for a user on no subscription list, brings UserMessage or UserMessage2.</summary>
+    ''' <summary>Timer17 takes the served interval and, for a user on no subscription list, brings UserMessage or UserMessage2.</summary>
     <Fact>
     Public Sub TimedPopUpsTakeTheServedIntervalAndShowForANonSubscriber()
         FrontPageTests.StartFront()
@@ -85,7 +85,7 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J26: borders on from frmMain, hold to grow, drag to size, a picture dropped on a hidden border, auto colours.</summary>
+    ''' <summary>Borders on from frmMain, hold to grow, drag to size, a picture dropped on a hidden border, auto colours.</summary>
     <Fact>
     Public Sub BorderFrame()
         FrontPageTests.StartFront()
@@ -121,7 +121,7 @@ Public Class OverlayTests
                End Sub)
     End Sub
 
-    ''' <summary>J26: the frame's hotkeys: Esc ends a scenario, Ctrl+N can play every scanned file, Ctrl+A shows the scanned pictures.</summary>
+    ''' <summary>The frame's hotkeys: Esc ends a scenario, Ctrl+N can play every scanned file, Ctrl+A shows the scanned pictures.</summary>
     <Fact>
     Public Sub BorderFrameHotkeys()
         Program.Start()
@@ -155,11 +155,11 @@ Public Class OverlayTests
 End Class
 
 ''' <summary>
-''' J19's posting, without the main window shown: Mono's WebBrowser throws from Refresh when a message
+''' Posting, without the main window shown: Mono's WebBrowser throws from Refresh when a message
 ''' box disables a form whose browser has a window, so no box could show once the start has shown it.
 ''' </summary>
 Public Class PostingTests
-    ''' <summary>J19: not signed in, the Post and Sell menus and the post box refuse and offer the sign-in.</summary>
+    ''' <summary>Not signed in, the Post and Sell menus and the post box refuse and offer the sign-in.</summary>
     <Fact>
     Public Sub PostingNeedsTheSignIn()
         For Each item In Ui.Get(Function() {DordaRix.My.MyProject.Forms.CreatePic5.PostToDordaRixToolStripMenuItem, DordaRix.My.MyProject.Forms.CreatePic5.ClicToSellSomethingToolStripMenuItem})
@@ -171,12 +171,12 @@ Public Class PostingTests
         Assert.Contains("Register or Login to Post.", Assert.Single(Dialogs.Answer(Sub() Ui.Raise(post, "OnClick", EventArgs.Empty), DialogResult.OK)))
     End Sub
 
-    ''' <summary>J19: a post is mailed with its file; a second one within 30 s is refused until Timer3 ends the lock.</summary>
+    ''' <summary>A post is mailed with its file; a second one within 30 s is refused until Timer3 ends the lock.</summary>
     <Fact>
     Public Sub PostIsMailedThenLockedForThirtySeconds()
         Dim post = Ui.Get(Function() DordaRix.My.MyProject.Forms.CreateText14)
         Ui.Run(Sub()
-                   ' The state progressload's sign-in leaves (J5).
+                   ' The state progressload's sign-in leaves.
                    DordaRix.My.MyProject.Forms.progressload.User.Text = "demo"
                    DordaRix.My.MyProject.Forms.progressload.User.ReadOnly = True
                    DordaRix.My.MyProject.Forms.progressload.Password.ReadOnly = True

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J5 sign-in, J6 subscription gate and J21 update check, through the program's own code and the
+''' The sign-in, the subscription gate and the update check, through the program's own code and the
 ''' stand-in server of stubs/ (started by .ci/run). Message boxes the program shows are answered
 ''' from a second thread, as a user would click them.
 ''' </summary>
@@ -33,7 +33,7 @@ Public Class ServerJobsTests
     End Sub
 
     <Fact>
-    Public Sub J5_SignInRefusesAWrongPasswordAcceptsTheDemoAccountAndSignsOut()
+    Public Sub SignInRefusesAWrongPasswordAcceptsTheDemoAccountAndSignsOut()
         Dim login = Ui.Get(Function() forms.progressload)
         Ui.Run(Sub()
                    login.Show()
@@ -63,7 +63,7 @@ Public Class ServerJobsTests
     End Sub
 
     <Fact>
-    Public Sub J6_UMixGateOffersThePriceRefusesAnUnlistedUserAndOpensFrmMainForAListedOne()
+    Public Sub UMixGateOffersThePriceRefusesAnUnlistedUserAndOpensFrmMainForAListedOne()
         Dim uMix = Ui.Get(Function() forms.CreatePic5.uMix)
         Dim login = Ui.Get(Function() forms.progressload)
         Ui.Run(Sub()
@@ -98,7 +98,7 @@ Public Class ServerJobsTests
     End Sub
 
     <Fact>
-    Public Sub J21_UpdateCheckOffersANewerVersionAndShowsPersonalForTheSame()
+    Public Sub UpdateCheckOffersANewerVersionAndShowsPersonalForTheSame()
         Dim timer = Ui.Get(Function() forms.CreatePic5.Timer251)
         Dim tick As Action = Sub() GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
         Ui.Run(Sub() forms.Personal.Close())
@@ -115,9 +115,9 @@ Public Class ServerJobsTests
         Assert.True(Ui.Get(Function() forms.Personal.Visible))
     End Sub
 
-    ''' <summary>J2: the selector files on the server decide what FrontPage's panes show; an empty one gives the built-in art.</summary>
+    ''' <summary>The selector files on the server decide what FrontPage's panes show; an empty one gives the built-in art.</summary>
     <Fact>
-    Public Sub J2_SelectorFilesDecideWhatThePanesShow()
+    Public Sub SelectorFilesDecideWhatThePanesShow()
         Dim promos = "files.photoboard.example/ClicBrowse/PROMOPICS/"
         ServingOwn(promos & "IndividualSelectors/FrontPageRightText.txt", "Own promo text",
                    Sub() Ui.Run(Sub()

@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>J1: the program's start, through My.Application as the program itself joins it.</summary>
+''' <summary>The program's start, through My.Application as the program itself joins it.</summary>
 Public Class StartTests
     <Fact>
     Public Sub StartShowsSplashThenMainWindowWhichShowsFrontPage()
