@@ -48,42 +48,17 @@ Partial Public Class FrontPage
                             ' text.
                             If My.Computer.Network.IsAvailable Then
                                 Dim img As System.Drawing.Image
-                                Dim request As System.Net.WebRequest
                                 ' In cases 1 to 30 the left cover is number 2 × case − 1. Here
-                                ' that is 2 × 1 − 1 = 1.
-                                request = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover1.jpg")
-                                ' Runs synchronously inside a Windows Forms timer tick. The form
-                                ' doesn't repaint or take input until the response arrives. For an
-                                ' HTTP error status such as 404, HttpWebRequest throws a
-                                ' WebException instead of returning.
-                                Dim response As WebResponse = request.GetResponse()
-                                Try
-                                    Dim responseStream As System.IO.Stream = response.GetResponseStream()
-                                    ' GDI+ keeps reading a bitmap's source stream for as long as the
-                                    ' bitmap lives, so the decoded picture is copied into one that
-                                    ' owns its pixels and the response is then closed.
-                                    Using decoded As New System.Drawing.Bitmap(responseStream)
-                                        img = New System.Drawing.Bitmap(decoded)
-                                    End Using
-                                Finally
-                                    response.Close()
-                                End Try
+                                ' that is 2 × 1 − 1 = 1. The download runs synchronously inside a
+                                ' Windows Forms timer tick, so the form doesn't repaint or take
+                                ' input until the response arrives; an HTTP error status such as
+                                ' 404 throws a WebException.
+                                img = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover1.jpg")
                                 ' The left box gets its new picture only after the right one is
                                 ' decoded too. If the right download or decode fails, both boxes
                                 ' keep their old pictures and the message isn't fetched.
-                                Dim request2 As System.Net.WebRequest
                                 ' The right cover is number 2 × case, here 2 × 1 = 2.
-                                request2 = WebRequest.Create("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover2.jpg")
-                                Dim response2 As WebResponse = request2.GetResponse()
-                                Dim img2 As System.Drawing.Image
-                                Try
-                                    Dim responseStream2 As System.IO.Stream = response2.GetResponseStream()
-                                    Using decoded2 As New System.Drawing.Bitmap(responseStream2)
-                                        img2 = New System.Drawing.Bitmap(decoded2)
-                                    End Using
-                                Finally
-                                    response2.Close()
-                                End Try
+                                Dim img2 As System.Drawing.Image = FetchCover("https://media.example/ClicBrowse/PROMOPICS/ClicNewsCover2.jpg")
 
                                 Dim oldLeft As System.Drawing.Image = FrontLeftPic.Image
                                 Dim oldRight As System.Drawing.Image = FrontRightPic.Image
@@ -127,15 +102,9 @@ Partial Public Class FrontPage
                                 Try
                                     ' The message number is the case number, here 1, in every
                                     ' case.
-                                    Dim req As HttpWebRequest = DirectCast(WebRequest.Create("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg1.txt"), HttpWebRequest)
-                                    Dim mottd As String
-                                    Using resp As HttpWebResponse = DirectCast(req.GetResponse(), HttpWebResponse)
-                                        ' Decoded as UTF-8 unless the file starts with a byte order
-                                        ' mark for another encoding.
-                                        Using reader As New System.IO.StreamReader(resp.GetResponseStream())
-                                            mottd = reader.ReadToEnd()
-                                        End Using
-                                    End Using
+                                    ' Decoded as UTF-8 unless the file starts with a byte order
+                                    ' mark for another encoding.
+                                    Dim mottd As String = FetchText("https://media.example/ClicBrowse/BODY/Messages/NewsClicFrontMsg1.txt")
                                     ' Option Compare Text is on for this file, so this is a text
                                     ' comparison. Only a reply with no characters at all takes the
                                     ' fallback. A reply of only spaces is shown as it is.
@@ -2388,6 +2357,11 @@ Partial Public Class FrontPage
 
         End Try
     End Sub
+    ''' <summary>
+    ''' Downloads a cover. GDI+ keeps reading a bitmap's source stream for as long as the bitmap
+    ''' lives, so the decoded picture is copied into one that owns its pixels before the response
+    ''' is closed.
+    ''' </summary>
     Private Function FetchCover(ByVal url As String) As System.Drawing.Image
         Using response As WebResponse = WebRequest.Create(url).GetResponse()
             Using decoded As New System.Drawing.Bitmap(response.GetResponseStream())
