@@ -70,7 +70,7 @@ Public Class progressload
                     Dim client As New WebClient()
                     all = User.Text + ":" + Password.Text
                     webpic = client.DownloadString("https://files.mediastudio.example/ULink/Body/userlogin.txt")
-                    If webpic.Contains(all) Then
+                    If webpic.Split({vbCrLf, vbLf}, StringSplitOptions.None).Contains(all) Then
                         CreateText14.Show()
 
                     Else
@@ -163,7 +163,7 @@ Public Class progressload
                 Dim client As New WebClient()
                 all = User.Text + ":" + Password.Text
                 webpic = client.DownloadString("https://files.mediastudio.example/ULink/Body/userlogin.txt")
-                If webpic.Contains(all) Then
+                If webpic.Split({vbCrLf, vbLf}, StringSplitOptions.None).Contains(all) Then
                     CreateText14.Show()
                     CreateText14.WindowState = FormWindowState.Normal
 

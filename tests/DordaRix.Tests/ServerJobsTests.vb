@@ -46,6 +46,15 @@ Public Class ServerJobsTests
         Assert.Contains(texts, Function(t) t.StartsWith("Invalid Login"))
         Assert.False(Ui.Get(Function() forms.CreateText14.Visible))
         Assert.NotEqual("Active", DordaRix.My.MySettings.Default.SignStatus)
+        ' A piece of the account's line is no account, by the button or by Enter.
+        For Each signIn As Action In {Sub() login.MouseClicSIgnIn.PerformClick(), Sub() Raise(login.Password, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))}
+            Ui.Run(Sub()
+                       login.User.Text = "emo"
+                       login.Password.Text = "demo20"
+                   End Sub)
+            Assert.Contains(Dialogs.Answer(signIn, DialogResult.OK), Function(t) t.StartsWith("Invalid Login"))
+            Assert.False(Ui.Get(Function() forms.CreateText14.Visible))
+        Next
 
         Ui.Run(Sub()
                    login.User.Text = "demo"
