@@ -80,52 +80,52 @@ Partial Public Class CreatePic5
                             ' Each launch has its own Try. If the browser fails to start, the
                             ' error is ignored here and never reaches the outer handler.
                             Try
-                                ' The control text is joined into the query string exactly as it
-                                ' stands. The same rule holds for every engine address in this
-                                ' method.
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText1.Text + "&aq=f&oq=")
+                                ' The control text is escaped into the query string, so an
+                                ' ampersand, hash or plus stays part of the search. The same rule
+                                ' holds for every engine address in this method.
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText1.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText1.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText1.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText1.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText1.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText1.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText1.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText1.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText1.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText1.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText1.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText1.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText1.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -142,49 +142,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText2.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText2.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText2.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText2.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText2.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText2.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText2.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText2.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText2.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText2.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText2.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText2.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText2.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText2.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -201,49 +201,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText3.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText3.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText3.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText3.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText3.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText3.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText3.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText3.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText3.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText3.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText3.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText3.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText3.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText3.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -261,49 +261,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText4.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText4.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText4.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText4.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText4.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText4.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText4.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText4.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText4.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText4.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText4.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText4.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText4.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText4.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -321,49 +321,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText5.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText5.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText5.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText5.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText5.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText5.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText5.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText5.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText5.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText5.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText5.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText5.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText5.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText5.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -380,35 +380,35 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText6.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText6.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText6.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText6.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText6.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText6.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText6.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText6.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText6.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText6.Text) + "&qs=ds&form=QBLH")
 
                             Catch ex As Exception
 
@@ -416,14 +416,14 @@ Partial Public Class CreatePic5
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText6.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText6.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText6.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText6.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -440,49 +440,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText7.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText7.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText7.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText7.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText7.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText7.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText7.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText7.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText7.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText7.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText7.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText7.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText7.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText7.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -499,49 +499,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText8.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText8.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText8.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText8.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + RollingText8.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(RollingText8.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + RollingText8.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(RollingText8.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText8.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText8.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + RollingText8.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(RollingText8.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + RollingText8.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(RollingText8.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
@@ -558,49 +558,49 @@ Partial Public Class CreatePic5
 
                         If (randomNumberfrombeyond = 1) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + CurrentWebPageDisp.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 2) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + CurrentWebPageDisp.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 3) Then
                             Try
-                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + CurrentWebPageDisp.Text + "&ql=")
+                                Process.Start("http://www.dogpile.com/search/web?fcoid=417&fcop=topnav&fpid=27&q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&ql=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 4) Then
                             Try
-                                Process.Start("https://duckduckgo.com/?q=" + CurrentWebPageDisp.Text + "&ia=")
+                                Process.Start("https://duckduckgo.com/?q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&ia=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 5) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + CurrentWebPageDisp.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 6) Then
                             Try
-                                Process.Start("http://www.google.com/search?h1=en&q=" + CurrentWebPageDisp.Text + "&aq=f&oq=")
+                                Process.Start("http://www.google.com/search?h1=en&q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&aq=f&oq=")
                             Catch ex As Exception
 
                             End Try
                         End If
                         If (randomNumberfrombeyond = 7) Then
                             Try
-                                Process.Start("http://www.bing.com/search?q=" + CurrentWebPageDisp.Text + "&qs=ds&form=QBLH")
+                                Process.Start("http://www.bing.com/search?q=" + Uri.EscapeDataString(CurrentWebPageDisp.Text) + "&qs=ds&form=QBLH")
                             Catch ex As Exception
 
                             End Try

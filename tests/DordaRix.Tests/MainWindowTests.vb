@@ -105,6 +105,13 @@ Public Class MainWindowTests
                    End Sub)
         Next
         OpenedSiteAndSearch("http://dordarix.net", "dordarix")
+        ' An ampersand in the text stays part of the search.
+        Browser.Expect(Searches("rock%26roll"))
+        Ui.Run(Sub()
+                   Program.Main.CurrentWebPageDisp.Text = "rock&roll"
+                   Raise(Program.Main.CurrentWebPageDisp, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+               End Sub)
+        Assert.Contains(Assert.Single(Browser.Opened(1)), Searches("rock%26roll"))
     End Sub
 
     ''' <summary>The picture scan's random pick can reach every picture it found.</summary>
