@@ -416,7 +416,7 @@ Partial Public Class CreatePic5
                 End Try
             ElseIf i = 9 Then
                 ' This branch checks GamePic9.txt, and when that file is not empty it loads
-                ' GamePic1.png.
+                ' GamePic9.png.
                 Try
                     Dim request As HttpWebRequest = HttpWebRequest.Create("https://content.example/gamepics/GamePic9.txt")
                     Dim response As HttpWebResponse = request.GetResponse
@@ -435,21 +435,21 @@ Partial Public Class CreatePic5
                         Exit Sub
                     End If
                     If GamePictureBox1.Visible = True Then
-                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox2.Visible = True Then
-                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox3.Visible = True Then
-                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox4.Visible = True Then
-                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox5.Visible = True Then
-                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox6.Visible = True Then
-                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox7.Visible = True Then
-                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic9.png")
                     ElseIf GamePictureBox8.Visible = True Then
-                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
+                        SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic9.png")
                     End If
                 Catch ex As Exception
                     GamePictureBox1.Image = My.Resources.MrClic
@@ -463,7 +463,7 @@ Partial Public Class CreatePic5
                 End Try
             ElseIf i = 10 Then
                 ' This branch checks GamePic10.txt, and when that file is not empty it loads
-                ' GamePic5.png.
+                ' GamePic10.png.
                 Try
                     Dim request As HttpWebRequest = HttpWebRequest.Create("https://content.example/gamepics/GamePic10.txt")
                     Dim response As HttpWebResponse = request.GetResponse
@@ -483,21 +483,21 @@ Partial Public Class CreatePic5
                         ' Here the download sits in an Else instead of following an Exit Sub. The
                         ' result is the same: nothing is downloaded when the text file is empty.
                         If GamePictureBox1.Visible = True Then
-                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic10.png")
                         End If
                     End If
                 Catch ex As Exception

@@ -507,21 +507,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic9.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic1.png")
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic9.png")
                         End If
 
                     End If
@@ -558,21 +558,21 @@ Partial Public Class CreatePic5
                     Else
 
                         If GamePictureBox1.Visible = True Then
-                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox1, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox2.Visible = True Then
-                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox2, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox3.Visible = True Then
-                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox3, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox4.Visible = True Then
-                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox4, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox5.Visible = True Then
-                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox5, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox6.Visible = True Then
-                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox6, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox7.Visible = True Then
-                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox7, "https://content.example/gamepics/GamePic10.png")
                         ElseIf GamePictureBox8.Visible = True Then
-                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic5.png")
+                            SetGamePic(GamePictureBox8, "https://content.example/gamepics/GamePic10.png")
                         End If
                     End If
                 Catch ex As Exception

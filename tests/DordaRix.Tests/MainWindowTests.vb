@@ -288,6 +288,32 @@ Public Class MainWindowTests
                    m.GamePictureBox2.Image = Nothing
                    m.GamePicSelect()
                    Assert.Equal(New Size(48, 48), m.GamePictureBox2.Image.Size)
+                   ' Draws 9 and 10 show pictures 9 and 10: served here in sizes of their own, with every other marker empty.
+                   Dim files = Enumerable.Range(1, 10).Select(Function(n) ServerJobsTests.Served("content.example/gamepics/GamePic" & n)).ToArray()
+                   Dim originals = files.Select(Function(f) {IO.File.ReadAllBytes(f & ".txt"), If(IO.File.Exists(f & ".png"), IO.File.ReadAllBytes(f & ".png"), Nothing)}).ToArray()
+                   Try
+                       For n = 0 To 7
+                           IO.File.WriteAllText(files(n) & ".txt", "")
+                       Next
+                       For Each side In {30, 20}
+                           Using own As New Bitmap(side, side)
+                               own.Save(files(If(side = 30, 8, 9)) & ".png", Imaging.ImageFormat.Png)
+                           End Using
+                       Next
+                       Dim seen As New HashSet(Of Size)
+                       For draw = 1 To 400
+                           m.GamePicSelect()
+                           seen.Add(m.GamePictureBox2.Image.Size)
+                           If seen.Contains(New Size(30, 30)) AndAlso seen.Contains(New Size(20, 20)) Then Exit For
+                       Next
+                       Assert.Contains(New Size(30, 30), seen)
+                       Assert.Contains(New Size(20, 20), seen)
+                   Finally
+                       For n = 0 To 9
+                           IO.File.WriteAllBytes(files(n) & ".txt", originals(n)(0))
+                           IO.File.WriteAllBytes(files(n) & ".png", originals(n)(1))
+                       Next
+                   End Try
                    m.GamePictureBox8.Visible = True
                    m.GamePictureBox8.Location = New Point(40, 100)
                    Raise(m.GamePictureBox8, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
