@@ -277,7 +277,7 @@ Partial Public Class CreatePic5
                         Opacity = 100
                         CreatePic12.Opacity = 100
                         CreateText13.Opacity = 100
-                        frmMain.CText13OpaTrackBar.Value = 100
+                        frmMain.CText13OpaTrackBar.Value = 0
 
                         CreateText13.AllowTransparency = True
 

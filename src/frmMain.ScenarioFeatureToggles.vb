@@ -205,7 +205,7 @@ Partial Public Class frmMain
                 Try
 
                     CreateText13.AllowTransparency = True
-                    Me.TransparencyKey = Color.Black
+                    CreateText13.TransparencyKey = Color.Black
 
 
                 Catch ex As Exception
@@ -219,7 +219,7 @@ Partial Public Class frmMain
                 CreateText13.BorderPictureBox3.AllowDrop = True
                 CreateText13.BorderPictureBox4.AllowDrop = True
 
-                CreateText13.Opacity = CText13OpaTrackBar.Value
+                CreateText13.Opacity = Val(CText13OpaTrackBar.Maximum - CText13OpaTrackBar.Value + 1) / 100
 
             Catch ex As Exception
 

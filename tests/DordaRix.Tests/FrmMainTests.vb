@@ -234,6 +234,16 @@ Public Class FrmMainTests
                    Raise(f.CText13OpaTrackBar, "OnScroll", EventArgs.Empty)
                    Assert.Equal("71%", f.LabelOpacity3.Text)
                    Assert.Equal(0.71, Forms.CreateText13.Opacity, 2)
+                   ' Activate puts the bar at 100 %; after transparency off, Deactivate brings the screen back at the bar's level with black see-through.
+                   ' The update check's timer is not this case's: stopped, so it does not come due during the fades.
+                   Forms.CreatePic5.Timer251.Stop()
+                   Raise(f.ActivateCollaging4, "OnClick", EventArgs.Empty)
+                   Raise(f.PicTransparencyOff, "OnClick", EventArgs.Empty)
+                   Raise(f.DeactivateCollaging4, "OnClick", EventArgs.Empty)
+                   Forms.CreatePic5.Timer21.Stop()
+                   Forms.CreateText13.Hide()
+                   Assert.Equal(1.0, Forms.CreateText13.Opacity, 2)
+                   Assert.Equal(Color.Black.ToArgb(), Forms.CreateText13.TransparencyKey.ToArgb())
                End Sub)
     End Sub
 End Class
