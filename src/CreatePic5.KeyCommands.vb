@@ -394,7 +394,7 @@ Partial Public Class CreatePic5
                     If rbWindow.Checked Then
                         DC = GetDC(hwnd)
                         m_GraphicsDC = g.GetHdc
-                        BitBlt(m_GraphicsDC.ToInt32, 0, 1363, sWidth, sHeight, DC, 0, 50, SRCCOPY)
+                        BitBlt(m_GraphicsDC.ToInt32, 0, 0, sWidth, sHeight, DC, 0, 0, SRCCOPY)
                     ElseIf rbDesktop.Checked Then
                         DC = GetDC(hwndDesk)
                         fromDesk = True

@@ -82,7 +82,7 @@ Partial Public Class CreatePic5
                 dc = GetDC(hwnd)
                 dp = g.GetHdc()
                 'screen buffer to bitmap buffer.
-                BitBlt(dp.ToInt32(), 0, 1363, sWidth, sHeight, dc, 0, 50, SRCCOPY) ' I had to hardcode the values into the bitblt because starting it as sWidth/sHeight was flicking back and forth?
+                BitBlt(dp.ToInt32(), 0, 0, sWidth, sHeight, dc, 0, 0, SRCCOPY)
                 'then you can either assign a normal picture box 'image' to this bitmap buffer and display the image 
                 'or you can copy the buffer to another bitmap and paint it with your own picture box using the code in the text box 
                 'above the piccanvas. Currently using the image method. 
