@@ -63,7 +63,8 @@ Partial Public Class CreatePic5
             PlayerControl.Label20.Text = PlayerControl.ListBox15.Items.Count()
 
 
-            ' Items.Count is never negative, so only a count of zero takes the Else branch.
+            ' Items.Count is never negative, so only a count of zero takes the Else branch, which
+            ' leaves the empty list with no selection.
             If CDbl(PlayerControl.PiclistboxLbQty1.Text) > 0 Then
                 Dim y As Integer
                 Dim rnd As New Random
@@ -74,7 +75,7 @@ Partial Public Class CreatePic5
                 ' list. Any handler on PlayerControl runs here, in the middle of this routine.
                 PlayerControl.SenderListBox.SelectedIndex = y
             Else
-                PlayerControl.SenderListBox.SelectedIndex = CInt(0)
+                PlayerControl.SenderListBox.SelectedIndex = -1
             End If
             ' The same size check and random pick repeat for each sender group box, A through s.
             ' Each box is paired with the label of the same letter that was filled above.
@@ -84,7 +85,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyA.Text))
                 PlayerControl.SenderGroupBoxA.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxA.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxA.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyb.Text) > 0 Then
                 Dim y As Integer
@@ -92,7 +93,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyb.Text))
                 PlayerControl.SenderGroupBoxb.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxb.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxb.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyc.Text) > 0 Then
                 Dim y As Integer
@@ -100,7 +101,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyc.Text))
                 PlayerControl.SenderGroupBoxc.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxc.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxc.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyd.Text) > 0 Then
                 Dim y As Integer
@@ -108,7 +109,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyd.Text))
                 PlayerControl.SenderGroupBoxd.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxd.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxd.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtye.Text) > 0 Then
                 Dim y As Integer
@@ -116,7 +117,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtye.Text))
                 PlayerControl.SenderGroupBoxE.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxE.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxE.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyf.Text) > 0 Then
                 Dim y As Integer
@@ -124,7 +125,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyf.Text))
                 PlayerControl.SenderGroupBoxF.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxF.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxF.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyg.Text) > 0 Then
                 Dim y As Integer
@@ -132,7 +133,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyg.Text))
                 PlayerControl.SenderGroupBoxG.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxG.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxG.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyh.Text) > 0 Then
                 Dim y As Integer
@@ -140,7 +141,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyh.Text))
                 PlayerControl.SenderGroupBoxH.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxH.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxH.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyi.Text) > 0 Then
                 Dim y As Integer
@@ -148,7 +149,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyi.Text))
                 PlayerControl.SenderGroupBoxi.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxi.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxi.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyj.Text) > 0 Then
                 Dim y As Integer
@@ -156,7 +157,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
                 PlayerControl.SenderGroupBoxj.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxj.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxj.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyk.Text) > 0 Then
                 Dim y As Integer
@@ -164,7 +165,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
                 PlayerControl.SenderGroupBoxk.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxk.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxk.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyl.Text) > 0 Then
                 Dim y As Integer
@@ -172,7 +173,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
                 PlayerControl.SenderGroupBoxl.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxl.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxl.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtym.Text) > 0 Then
                 Dim y As Integer
@@ -180,7 +181,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
                 PlayerControl.SenderGroupBoxm.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxm.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxm.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyn.Text) > 0 Then
                 Dim y As Integer
@@ -188,7 +189,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
                 PlayerControl.SenderGroupBoxn.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxn.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxn.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyo.Text) > 0 Then
                 Dim y As Integer
@@ -196,7 +197,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
                 PlayerControl.SenderGroupBoxo.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxo.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxo.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyp.Text) > 0 Then
                 Dim y As Integer
@@ -204,7 +205,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
                 PlayerControl.SenderGroupBoxp.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxp.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxp.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyq.Text) > 0 Then
                 Dim y As Integer
@@ -212,7 +213,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
                 PlayerControl.SenderGroupBoxq.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxq.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxq.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyr.Text) > 0 Then
                 Dim y As Integer
@@ -220,7 +221,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
                 PlayerControl.SenderGroupBoxr.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxr.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxr.SelectedIndex = -1
             End If
             If CDbl(PlayerControl.PiclistboxLbQtys.Text) > 0 Then
                 Dim y As Integer
@@ -228,7 +229,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
                 PlayerControl.SenderGroupBoxs.SelectedIndex = y
             Else
-                PlayerControl.SenderGroupBoxs.SelectedIndex = CInt(0)
+                PlayerControl.SenderGroupBoxs.SelectedIndex = -1
             End If
 
 
@@ -240,7 +241,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label11.Text))
                 PlayerControl.ListBox6.SelectedIndex = y
             Else
-                PlayerControl.ListBox6.SelectedIndex = CInt(0)
+                PlayerControl.ListBox6.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label12.Text) > 0 Then
@@ -249,7 +250,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label12.Text))
                 PlayerControl.ListBox7.SelectedIndex = y
             Else
-                PlayerControl.ListBox7.SelectedIndex = CInt(0)
+                PlayerControl.ListBox7.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label13.Text) > 0 Then
@@ -258,7 +259,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label13.Text))
                 PlayerControl.ListBox8.SelectedIndex = y
             Else
-                PlayerControl.ListBox8.SelectedIndex = CInt(0)
+                PlayerControl.ListBox8.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label14.Text) > 0 Then
@@ -267,7 +268,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label14.Text))
                 PlayerControl.ListBox9.SelectedIndex = y
             Else
-                PlayerControl.ListBox9.SelectedIndex = CInt(0)
+                PlayerControl.ListBox9.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label15.Text) > 0 Then
@@ -276,7 +277,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label15.Text))
                 PlayerControl.ListBox10.SelectedIndex = y
             Else
-                PlayerControl.ListBox10.SelectedIndex = CInt(0)
+                PlayerControl.ListBox10.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label16.Text) > 0 Then
@@ -285,7 +286,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label16.Text))
                 PlayerControl.ListBox11.SelectedIndex = y
             Else
-                PlayerControl.ListBox11.SelectedIndex = CInt(0)
+                PlayerControl.ListBox11.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label17.Text) > 0 Then
@@ -294,7 +295,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label17.Text))
                 PlayerControl.ListBox12.SelectedIndex = y
             Else
-                PlayerControl.ListBox12.SelectedIndex = CInt(0)
+                PlayerControl.ListBox12.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label18.Text) > 0 Then
@@ -303,7 +304,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label18.Text))
                 PlayerControl.ListBox13.SelectedIndex = y
             Else
-                PlayerControl.ListBox13.SelectedIndex = CInt(0)
+                PlayerControl.ListBox13.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label19.Text) > 0 Then
@@ -312,7 +313,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label19.Text))
                 PlayerControl.ListBox14.SelectedIndex = y
             Else
-                PlayerControl.ListBox14.SelectedIndex = CInt(0)
+                PlayerControl.ListBox14.SelectedIndex = -1
             End If
 
             If CDbl(PlayerControl.Label20.Text) > 0 Then
@@ -321,7 +322,7 @@ Partial Public Class CreatePic5
                 y = rnd.Next(0, CInt(PlayerControl.Label20.Text))
                 PlayerControl.ListBox15.SelectedIndex = y
             Else
-                PlayerControl.ListBox15.SelectedIndex = CInt(0)
+                PlayerControl.ListBox15.SelectedIndex = -1
             End If
 
             ' The count is stored in the label first and then read back as the upper bound of the
@@ -329,31 +330,31 @@ Partial Public Class CreatePic5
             PlayerControl.TransferPiclistboxLbQty1.Text = PlayerControl.TransferGroupBox.Items.Count()
             Dim rnd1 As New Random
             Dim one1 As Integer = rnd1.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty1.Text))
-            PlayerControl.TransferGroupBox.SelectedIndex = one1
+            If PlayerControl.TransferGroupBox.Items.Count > 0 Then PlayerControl.TransferGroupBox.SelectedIndex = one1
 
             PlayerControl.TransferPiclistboxLbQty2.Text = PlayerControl.TransferGroupBox2.Items.Count()
             Dim rnd2 As New Random
             Dim one2 As Integer = rnd2.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty2.Text))
-            PlayerControl.TransferGroupBox2.SelectedIndex = one2
+            If PlayerControl.TransferGroupBox2.Items.Count > 0 Then PlayerControl.TransferGroupBox2.SelectedIndex = one2
 
             PlayerControl.TransferPiclistboxLbQty3.Text = PlayerControl.TransferGroupBox3.Items.Count()
             Dim rnd3 As New Random
             Dim one3 As Integer = rnd1.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty3.Text))
-            PlayerControl.TransferGroupBox3.SelectedIndex = one3
+            If PlayerControl.TransferGroupBox3.Items.Count > 0 Then PlayerControl.TransferGroupBox3.SelectedIndex = one3
 
             ' These reads depend on the selections made above. SelectedItem reflects the index set
             ' earlier in this routine, so this block must stay after the selection steps.
-            CreateText1.Text1.Text = PlayerControl.SenderListBox.SelectedItem.ToString
+            CreateText1.Text1.Text = CStr(PlayerControl.SenderListBox.SelectedItem)
             ' Only SenderListBox and group boxes A through G feed CreateText1 to CreateText8. The
             ' picks for the later boxes and for ListBox6 through ListBox15 stay on the player
             ' screen only.
-            CreateText2.Text1.Text = PlayerControl.SenderGroupBoxA.SelectedItem.ToString
-            CreateText3.Text1.Text = PlayerControl.SenderGroupBoxb.SelectedItem.ToString
-            CreateText4.Text1.Text = PlayerControl.SenderGroupBoxc.SelectedItem.ToString
-            CreateText5.Text1.Text = PlayerControl.SenderGroupBoxd.SelectedItem.ToString
-            CreateText6.Text1.Text = PlayerControl.SenderGroupBoxE.SelectedItem.ToString
-            CreateText7.Text1.Text = PlayerControl.SenderGroupBoxF.SelectedItem.ToString
-            CreateText8.Text1.Text = PlayerControl.SenderGroupBoxG.SelectedItem.ToString
+            CreateText2.Text1.Text = CStr(PlayerControl.SenderGroupBoxA.SelectedItem)
+            CreateText3.Text1.Text = CStr(PlayerControl.SenderGroupBoxb.SelectedItem)
+            CreateText4.Text1.Text = CStr(PlayerControl.SenderGroupBoxc.SelectedItem)
+            CreateText5.Text1.Text = CStr(PlayerControl.SenderGroupBoxd.SelectedItem)
+            CreateText6.Text1.Text = CStr(PlayerControl.SenderGroupBoxE.SelectedItem)
+            CreateText7.Text1.Text = CStr(PlayerControl.SenderGroupBoxF.SelectedItem)
+            CreateText8.Text1.Text = CStr(PlayerControl.SenderGroupBoxG.SelectedItem)
 
         Catch ex As Exception
 

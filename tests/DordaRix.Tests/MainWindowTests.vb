@@ -195,6 +195,33 @@ Public Class MainWindowTests
                        form.Hide()
                    Next
                End Sub)
+        ' A refresh while the link list and the transfer lists are empty still makes the later lists' picks, and the eight texts are the picks.
+        Dim links = ServerJobsTests.Served("content.example/ULink/Body/FaceWorld.txt")
+        Dim original = IO.File.ReadAllText(links)
+        IO.File.WriteAllText(links, "")
+        Try
+            Ui.Run(Sub()
+                       Dim sender = DordaRix.My.MyProject.Forms.PlayerControl
+                       Dim emptied = {sender.SenderListBox, sender.TransferGroupBox, sender.TransferGroupBox2, sender.TransferGroupBox3}
+                       Dim kept = emptied.Select(Function(list) list.Items.Cast(Of Object).ToArray()).ToArray()
+                       For Each list In emptied
+                           list.Items.Clear()
+                       Next
+                       sender.ListBox15.SelectedIndex = -1
+                       Try
+                           Program.Main.Connect()
+                           Assert.NotEqual(-1, sender.ListBox15.SelectedIndex)
+                           Dim lists = {sender.SenderListBox, sender.SenderGroupBoxA, sender.SenderGroupBoxb, sender.SenderGroupBoxc, sender.SenderGroupBoxd, sender.SenderGroupBoxE, sender.SenderGroupBoxF, sender.SenderGroupBoxG}
+                           Assert.Equal(lists.Select(Function(list) If(CStr(list.SelectedItem), "")), texts())
+                       Finally
+                           For i = 0 To 3
+                               emptied(i).Items.AddRange(kept(i))
+                           Next
+                       End Try
+                   End Sub)
+        Finally
+            IO.File.WriteAllText(links, original)
+        End Try
     End Sub
 
     ''' <summary>The category board's captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
