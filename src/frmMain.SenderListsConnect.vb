@@ -85,7 +85,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty1.Text))
             PlayerControl.TransferGroupBox.SelectedIndex = tmp
         Else
-            PlayerControl.TransferGroupBox.SelectedIndex = 0
+            PlayerControl.TransferGroupBox.SelectedIndex = -1
         End If
 
         ' The same count-and-pick pattern repeats for each sender list, each paired with its own
@@ -97,7 +97,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxA.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxA.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxA.SelectedIndex = -1
 
         End If
 
@@ -107,7 +107,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxb.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxb.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxb.SelectedIndex = -1
 
         End If
 
@@ -117,7 +117,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxc.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxc.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxc.SelectedIndex = -1
 
         End If
 
@@ -127,7 +127,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxd.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxd.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxd.SelectedIndex = -1
 
         End If
 
@@ -137,7 +137,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxE.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxE.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxE.SelectedIndex = -1
 
         End If
 
@@ -147,7 +147,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxF.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxF.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxF.SelectedIndex = -1
 
         End If
 
@@ -157,7 +157,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxG.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxG.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxG.SelectedIndex = -1
 
         End If
 
@@ -167,7 +167,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxH.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxH.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxH.SelectedIndex = -1
 
         End If
 
@@ -177,7 +177,7 @@ Partial Public Class frmMain
             PlayerControl.SenderGroupBoxi.SelectedIndex = tmp
         Else
 
-            PlayerControl.SenderGroupBoxi.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxi.SelectedIndex = -1
 
         End If
 
@@ -186,7 +186,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
             PlayerControl.SenderGroupBoxj.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxj.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxj.SelectedIndex = -1
 
         End If
 
@@ -195,7 +195,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
             PlayerControl.SenderGroupBoxk.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxk.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxk.SelectedIndex = -1
 
         End If
 
@@ -204,7 +204,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
             PlayerControl.SenderGroupBoxl.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxl.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxl.SelectedIndex = -1
 
         End If
 
@@ -213,7 +213,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
             PlayerControl.SenderGroupBoxm.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxm.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxm.SelectedIndex = -1
 
         End If
 
@@ -222,7 +222,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
             PlayerControl.SenderGroupBoxn.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxn.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxn.SelectedIndex = -1
 
         End If
 
@@ -231,7 +231,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
             PlayerControl.SenderGroupBoxo.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxo.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxo.SelectedIndex = -1
 
         End If
 
@@ -240,7 +240,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
             PlayerControl.SenderGroupBoxp.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxp.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxp.SelectedIndex = -1
 
         End If
 
@@ -249,7 +249,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
             PlayerControl.SenderGroupBoxq.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxq.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxq.SelectedIndex = -1
 
         End If
 
@@ -258,7 +258,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
             PlayerControl.SenderGroupBoxr.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxr.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxr.SelectedIndex = -1
 
         End If
 
@@ -267,7 +267,7 @@ Partial Public Class frmMain
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
             PlayerControl.SenderGroupBoxs.SelectedIndex = tmp
         Else
-            PlayerControl.SenderGroupBoxs.SelectedIndex = 0
+            PlayerControl.SenderGroupBoxs.SelectedIndex = -1
 
         End If
 
@@ -279,7 +279,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox6.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox6.SelectedIndex = 0
+            PlayerControl.ListBox6.SelectedIndex = -1
 
         End If
 
@@ -289,7 +289,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox7.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox7.SelectedIndex = 0
+            PlayerControl.ListBox7.SelectedIndex = -1
 
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox8.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox8.SelectedIndex = 0
+            PlayerControl.ListBox8.SelectedIndex = -1
 
         End If
 
@@ -309,7 +309,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox9.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox9.SelectedIndex = 0
+            PlayerControl.ListBox9.SelectedIndex = -1
 
         End If
 
@@ -319,7 +319,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox10.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox10.SelectedIndex = 0
+            PlayerControl.ListBox10.SelectedIndex = -1
 
         End If
 
@@ -329,7 +329,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox11.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox11.SelectedIndex = 0
+            PlayerControl.ListBox11.SelectedIndex = -1
 
         End If
 
@@ -339,7 +339,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox12.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox12.SelectedIndex = 0
+            PlayerControl.ListBox12.SelectedIndex = -1
 
         End If
 
@@ -349,7 +349,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox13.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox13.SelectedIndex = 0
+            PlayerControl.ListBox13.SelectedIndex = -1
 
         End If
 
@@ -359,7 +359,7 @@ Partial Public Class frmMain
             PlayerControl.ListBox14.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox14.SelectedIndex = 0
+            PlayerControl.ListBox14.SelectedIndex = -1
 
         End If
 
@@ -369,16 +369,16 @@ Partial Public Class frmMain
             PlayerControl.ListBox15.SelectedIndex = tmp
         Else
 
-            PlayerControl.ListBox15.SelectedIndex = 0
+            PlayerControl.ListBox15.SelectedIndex = -1
 
         End If
 
         ' Only the picks from TransferGroupBox and SenderGroupBoxA to SenderGroupBoxG are sent out
         ' here. CreateTextN receives the entry from the Nth list in that order, so CreateText1
         ' gets TransferGroupBox and CreateText8 gets SenderGroupBoxG. SelectedItem.ToString needs
-        ' a selection in each of these eight lists, which the If blocks above set before this
-        ' point.
-        CreateText1.Text1.Text = PlayerControl.TransferGroupBox.SelectedItem.ToString
+        ' a selection in the seven sender lists, which the If blocks above set before this point;
+        ' an empty TransferGroupBox has none and gives an empty text.
+        CreateText1.Text1.Text = CStr(PlayerControl.TransferGroupBox.SelectedItem)
         CreateText2.Text1.Text = PlayerControl.SenderGroupBoxA.SelectedItem.ToString
         CreateText3.Text1.Text = PlayerControl.SenderGroupBoxb.SelectedItem.ToString
         CreateText4.Text1.Text = PlayerControl.SenderGroupBoxc.SelectedItem.ToString
@@ -389,7 +389,7 @@ Partial Public Class frmMain
         ' The banner gets the same eight picks in the same order, so RollingTextN always shows the
         ' same text as CreateTextN. Changing one mapping without the other makes the banner and
         ' the text displays disagree.
-        CreatePic5.RollingText1.Text = PlayerControl.TransferGroupBox.SelectedItem.ToString
+        CreatePic5.RollingText1.Text = CStr(PlayerControl.TransferGroupBox.SelectedItem)
         CreatePic5.RollingText2.Text = PlayerControl.SenderGroupBoxA.SelectedItem.ToString
         CreatePic5.RollingText3.Text = PlayerControl.SenderGroupBoxb.SelectedItem.ToString
         CreatePic5.RollingText4.Text = PlayerControl.SenderGroupBoxc.SelectedItem.ToString
