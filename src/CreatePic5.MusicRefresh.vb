@@ -282,10 +282,9 @@ Partial Public Class CreatePic5
                 End If
 
                 ' SelectedIndex is an Integer compared with a string. With implicit conversion,
-                ' "-1" is read as the number -1. If the scans found nothing, setting index "0" on
-                ' an empty list throws. The outer Catch then ends the method, so no counts are
-                ' shown and no timer starts.
-                If Me.ChordsDJList1.SelectedIndex = "-1" Then
+                ' "-1" is read as the number -1. If the scans found nothing, the empty list keeps
+                ' no selection, the counts show 0 and no timer starts.
+                If Me.ChordsDJList1.SelectedIndex = "-1" And Me.ChordsDJList1.Items.Count > 0 Then
                     Me.ChordsDJList1.SelectedIndex = "0"
                 End If
                 ' The Integer count is converted to text implicitly for the label.
@@ -298,22 +297,22 @@ Partial Public Class CreatePic5
                 ChordsDJList4.Items.AddRange(ChordsDJList1.Items)
                 ChordsDJList5.Items.AddRange(ChordsDJList1.Items)
                 ' Lists 2 to 5 get a starting selection before the random pick below replaces it.
-                If Me.ChordsDJList2.SelectedIndex = "-1" Then
+                If Me.ChordsDJList2.SelectedIndex = "-1" And Me.ChordsDJList2.Items.Count > 0 Then
                     Me.ChordsDJList2.SelectedIndex = "0"
                 End If
                 ' Each label shows the count of its own list, which includes any items that list
                 ' held before this call.
                 Me.PiclistboxLbQty2.Text = Me.ChordsDJList2.Items.Count
 
-                If Me.ChordsDJList3.SelectedIndex = "-1" Then
+                If Me.ChordsDJList3.SelectedIndex = "-1" And Me.ChordsDJList3.Items.Count > 0 Then
                     Me.ChordsDJList3.SelectedIndex = "0"
                 End If
                 Me.PiclistboxLbQty3.Text = Me.ChordsDJList3.Items.Count
-                If Me.ChordsDJList4.SelectedIndex = "-1" Then
+                If Me.ChordsDJList4.SelectedIndex = "-1" And Me.ChordsDJList4.Items.Count > 0 Then
                     Me.ChordsDJList4.SelectedIndex = "0"
                 End If
                 Me.PiclistboxLbQty4.Text = Me.ChordsDJList4.Items.Count
-                If Me.ChordsDJList5.SelectedIndex = "-1" Then
+                If Me.ChordsDJList5.SelectedIndex = "-1" And Me.ChordsDJList5.Items.Count > 0 Then
                     Me.ChordsDJList5.SelectedIndex = "0"
                 End If
                 Me.PiclistboxLbQty5.Text = Me.ChordsDJList5.Items.Count
@@ -687,9 +686,8 @@ Partial Public Class CreatePic5
                     ChordsDJList1.Items.AddRange(IO.Directory.GetFiles(PathName5, "*.wmv*"))
                 End If
             End If
-            ' As in the XP pass, an empty list makes this assignment throw, and the outer Catch
-            ' skips everything that follows.
-            If Me.ChordsDJList1.SelectedIndex = "-1" Then
+            ' As in the XP pass, an empty list keeps no selection.
+            If Me.ChordsDJList1.SelectedIndex = "-1" And Me.ChordsDJList1.Items.Count > 0 Then
                 Me.ChordsDJList1.SelectedIndex = "0"
             End If
             ' The count label for list 1 is set before lists 2 to 5 are filled.
@@ -701,21 +699,21 @@ Partial Public Class CreatePic5
             ChordsDJList4.Items.AddRange(ChordsDJList1.Items)
             ChordsDJList5.Items.AddRange(ChordsDJList1.Items)
             ' Default selection for list 2, replaced by the random pick further down.
-            If Me.ChordsDJList2.SelectedIndex = "-1" Then
+            If Me.ChordsDJList2.SelectedIndex = "-1" And Me.ChordsDJList2.Items.Count > 0 Then
                 Me.ChordsDJList2.SelectedIndex = "0"
             End If
             Me.PiclistboxLbQty2.Text = Me.ChordsDJList2.Items.Count
 
-            If Me.ChordsDJList3.SelectedIndex = "-1" Then
+            If Me.ChordsDJList3.SelectedIndex = "-1" And Me.ChordsDJList3.Items.Count > 0 Then
                 Me.ChordsDJList3.SelectedIndex = "0"
             End If
             Me.PiclistboxLbQty3.Text = Me.ChordsDJList3.Items.Count
-            If Me.ChordsDJList4.SelectedIndex = "-1" Then
+            If Me.ChordsDJList4.SelectedIndex = "-1" And Me.ChordsDJList4.Items.Count > 0 Then
                 Me.ChordsDJList4.SelectedIndex = "0"
             End If
             Me.PiclistboxLbQty4.Text = Me.ChordsDJList4.Items.Count
 
-            If Me.ChordsDJList5.SelectedIndex = "-1" Then
+            If Me.ChordsDJList5.SelectedIndex = "-1" And Me.ChordsDJList5.Items.Count > 0 Then
                 Me.ChordsDJList5.SelectedIndex = "0"
             End If
             Me.PiclistboxLbQty5.Text = Me.ChordsDJList5.Items.Count

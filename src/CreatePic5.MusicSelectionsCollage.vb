@@ -292,10 +292,9 @@ Partial Public Class CreatePic5
                     End If
                 End If
                 ' SelectedIndex is compared and set through implicit string-to-integer conversion.
-                ' When no file was found anywhere, the list is empty, and setting index 0 throws.
-                ' The outer Catch then ends the method here, so the counts, the players, the
-                ' thirty lists and the buttons are all left untouched.
-                If ChordsDJList1.SelectedIndex = "-1" Then
+                ' When no file was found anywhere, the list is empty and keeps no selection, so
+                ' the counts show 0 and the thirty lists and the buttons are still reached.
+                If ChordsDJList1.SelectedIndex = "-1" And ChordsDJList1.Items.Count > 0 Then
                     ChordsDJList1.SelectedIndex = "0"
                 End If
                 ' The count is converted to text implicitly. The same number goes to this form's
@@ -310,34 +309,34 @@ Partial Public Class CreatePic5
                 ChordsDJList3.Items.AddRange(ChordsDJList1.Items)
                 ChordsDJList4.Items.AddRange(ChordsDJList1.Items)
                 ChordsDJList5.Items.AddRange(ChordsDJList1.Items)
-                ' Lists 2 to 5 are non-empty whenever list 1 is, so these index-0 assignments do
-                ' not throw once the list 1 assignment has passed.
-                If ChordsDJList2.SelectedIndex = "-1" Then
+                ' Lists 2 to 5 are non-empty whenever list 1 is, and each index-0 assignment is
+                ' made only on a list that holds items.
+                If ChordsDJList2.SelectedIndex = "-1" And ChordsDJList2.Items.Count > 0 Then
                     ChordsDJList2.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty2.Text = (ChordsDJList2.Items.Count)
                 frmMain.LeftSideQty.Text = (ChordsDJList2.Items.Count)
 
-                If ChordsDJList3.SelectedIndex = "-1" Then
+                If ChordsDJList3.SelectedIndex = "-1" And ChordsDJList3.Items.Count > 0 Then
                     ChordsDJList3.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty3.Text = (ChordsDJList3.Items.Count)
                 frmMain.RightSideQty.Text = (ChordsDJList3.Items.Count)
 
-                If ChordsDJList4.SelectedIndex = "-1" Then
+                If ChordsDJList4.SelectedIndex = "-1" And ChordsDJList4.Items.Count > 0 Then
                     ChordsDJList4.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty4.Text = (ChordsDJList4.Items.Count)
                 frmMain.BottomRightQty.Text = (ChordsDJList4.Items.Count)
 
-                If ChordsDJList5.SelectedIndex = "-1" Then
+                If ChordsDJList5.SelectedIndex = "-1" And ChordsDJList5.Items.Count > 0 Then
                     ChordsDJList5.SelectedIndex = "0"
                 End If
                 ' List 5 gets a count but no player, no random pick and no timer.
                 PiclistboxLbQty5.Text = (ChordsDJList5.Items.Count)
 
-                ' This is always true when reached, because an empty list 1 has already thrown at
-                ' the index assignment above. The four players start only inside this block.
+                ' This is false only when no file was found. The four players start only inside
+                ' this block.
                 If ChordsDJList1.Items.Count > 0 Then
                     Dim iiy100011, maxitemsHereHere As Integer
                     iiy100011 = ChordsDJList1.SelectedIndex
@@ -756,9 +755,8 @@ Partial Public Class CreatePic5
                     End If
                 End If
 
-                ' As in the XP branch, this assignment throws on an empty list, and the outer
-                ' Catch ends the method.
-                If ChordsDJList1.SelectedIndex = "-1" Then
+                ' As in the XP branch, an empty list keeps no selection.
+                If ChordsDJList1.SelectedIndex = "-1" And ChordsDJList1.Items.Count > 0 Then
                     ChordsDJList1.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty1.Text = (ChordsDJList1.Items.Count)
@@ -767,25 +765,25 @@ Partial Public Class CreatePic5
                 ChordsDJList3.Items.AddRange(ChordsDJList1.Items)
                 ChordsDJList4.Items.AddRange(ChordsDJList1.Items)
                 ChordsDJList5.Items.AddRange(ChordsDJList1.Items)
-                If ChordsDJList2.SelectedIndex = "-1" Then
+                If ChordsDJList2.SelectedIndex = "-1" And ChordsDJList2.Items.Count > 0 Then
                     ChordsDJList2.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty2.Text = (ChordsDJList2.Items.Count)
                 frmMain.LeftSideQty.Text = (ChordsDJList2.Items.Count)
 
-                If ChordsDJList3.SelectedIndex = "-1" Then
+                If ChordsDJList3.SelectedIndex = "-1" And ChordsDJList3.Items.Count > 0 Then
                     ChordsDJList3.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty3.Text = (ChordsDJList3.Items.Count)
                 frmMain.RightSideQty.Text = (ChordsDJList3.Items.Count)
 
-                If ChordsDJList4.SelectedIndex = "-1" Then
+                If ChordsDJList4.SelectedIndex = "-1" And ChordsDJList4.Items.Count > 0 Then
                     ChordsDJList4.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty4.Text = (ChordsDJList4.Items.Count)
                 frmMain.BottomRightQty.Text = (ChordsDJList4.Items.Count)
 
-                If ChordsDJList5.SelectedIndex = "-1" Then
+                If ChordsDJList5.SelectedIndex = "-1" And ChordsDJList5.Items.Count > 0 Then
                     ChordsDJList5.SelectedIndex = "0"
                 End If
                 PiclistboxLbQty5.Text = (ChordsDJList5.Items.Count)
@@ -897,7 +895,7 @@ Partial Public Class CreatePic5
             ListBox30.Items.AddRange(ChordsDJList1.Items)
             ' ListBox n is set to index n - 1 when it holds at least n entries. A list with fewer
             ' keeps its current selection, and the button text and focus steps below still run.
-            ListBox1.SelectedIndex = "0"
+            If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = "0"
             If ListBox2.Items.Count > 1 Then ListBox2.SelectedIndex = "1"
             If ListBox3.Items.Count > 2 Then ListBox3.SelectedIndex = "2"
             If ListBox4.Items.Count > 3 Then ListBox4.SelectedIndex = "3"

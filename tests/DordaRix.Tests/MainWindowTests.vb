@@ -275,6 +275,30 @@ Public Class MainWindowTests
                    Assert.Equal(49, m.TrackBar1.Value)
                    m.Timer25.Stop()
                End Sub)
+        ' A scan that finds no media at all still shows its count, 0.
+        IO.Directory.Move("C:\CmMusic", "C:\CmMusic.away")
+        Try
+            Ui.Run(Sub()
+                       Dim m = Program.Main
+                       Dim lists = {m.ChordsDJList1, m.ChordsDJList2, m.ChordsDJList3, m.ChordsDJList4, m.ChordsDJList5}
+                       Dim kept = lists.Select(Function(list) list.Items.Cast(Of Object).ToArray()).ToArray()
+                       For Each list In lists
+                           list.Items.Clear()
+                       Next
+                       m.PiclistboxLbQty1.Text = "x"
+                       Try
+                           m.MusicSelectionsCollage()
+                           Assert.Equal("0", m.PiclistboxLbQty1.Text)
+                       Finally
+                           ' The other tests' scanned files.
+                           For i = 0 To 4
+                               lists(i).Items.AddRange(kept(i))
+                           Next
+                       End Try
+                   End Sub)
+        Finally
+            IO.Directory.Move("C:\CmMusic.away", "C:\CmMusic")
+        End Try
     End Sub
 
     ''' <summary>The Web Digest, behind its subscription check: ten ticks after it starts, the current page is opened.</summary>
