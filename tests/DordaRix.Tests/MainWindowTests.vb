@@ -196,11 +196,8 @@ Public Class MainWindowTests
                    Next
                End Sub)
         ' A refresh while the link list and the transfer lists are empty still makes the later lists' picks, and the eight texts are the picks.
-        Dim links = ServerJobsTests.Served("content.example/ULink/Body/FaceWorld.txt")
-        Dim original = IO.File.ReadAllText(links)
-        IO.File.WriteAllText(links, "")
-        Try
-            Ui.Run(Sub()
+        ServerJobsTests.ServingOwn("content.example/ULink/Body/FaceWorld.txt", "",
+            Sub() Ui.Run(Sub()
                        Dim sender = DordaRix.My.MyProject.Forms.PlayerControl
                        Dim emptied = {sender.SenderListBox, sender.TransferGroupBox, sender.TransferGroupBox2, sender.TransferGroupBox3}
                        Dim kept = emptied.Select(Function(list) list.Items.Cast(Of Object).ToArray()).ToArray()
@@ -218,10 +215,7 @@ Public Class MainWindowTests
                                emptied(i).Items.AddRange(kept(i))
                            Next
                        End Try
-                   End Sub)
-        Finally
-            IO.File.WriteAllText(links, original)
-        End Try
+                   End Sub))
     End Sub
 
     ''' <summary>The category board's captions come from the lists server; one that is a site address opens the site, any other is searched.</summary>
@@ -341,7 +335,7 @@ Public Class MainWindowTests
                    Assert.Equal(New Size(48, 48), m.GamePictureBox2.Image.Size)
                    ' Draws 9 and 10 show pictures 9 and 10: served here in sizes of their own, with every other marker empty.
                    Dim files = Enumerable.Range(1, 10).Select(Function(n) ServerJobsTests.Served("content.example/gamepics/GamePic" & n)).ToArray()
-                   Dim originals = files.Select(Function(f) {IO.File.ReadAllBytes(f & ".txt"), If(IO.File.Exists(f & ".png"), IO.File.ReadAllBytes(f & ".png"), Nothing)}).ToArray()
+                   Dim originals = files.Select(Function(f) {IO.File.ReadAllBytes(f & ".txt"), IO.File.ReadAllBytes(f & ".png")}).ToArray()
                    Try
                        For n = 0 To 7
                            IO.File.WriteAllText(files(n) & ".txt", "")

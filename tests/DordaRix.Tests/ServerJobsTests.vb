@@ -21,7 +21,7 @@ Public Class ServerJobsTests
     End Function
 
     ''' <summary>Serves the test's own text for the file while the action runs, then the file's own again.</summary>
-    Private Shared Sub ServingOwn(relative As String, text As String, action As Action)
+    Friend Shared Sub ServingOwn(relative As String, text As String, action As Action)
         Dim file = Served(relative)
         Dim original = IO.File.ReadAllText(file)
         IO.File.WriteAllText(file, text)
