@@ -226,7 +226,8 @@ Public Class CreateText14
             ElseIf UserTexting.ReadOnly = True And progressload.User.ReadOnly = True Then
                 MsgBox("Please wait 30 seconds to re-post", MsgBoxStyle.Information)
                 Exit Sub
-            Else
+            ElseIf UserTexting.Text = "Post something here. / Postear algo aquí." Then
+                ' Only the prompt is cleared; a click into the user's own draft keeps it.
                 UserTexting.Text = ""
             End If
         Catch ex As Exception

@@ -191,6 +191,13 @@ Public Class PostingTests
         Ui.Run(Sub()
                    Ui.Raise(post.Timer3, "OnTick", EventArgs.Empty)
                    Assert.False(post.UserTexting.ReadOnly)
+                   ' A click into a draft keeps it; a click on the prompt clears it.
+                   post.UserTexting.Text = "draft"
+                   Ui.Raise(post.UserTexting, "OnClick", EventArgs.Empty)
+                   Assert.Equal("draft", post.UserTexting.Text)
+                   post.UserTexting.Text = "Post something here. / Postear algo aquí."
+                   Ui.Raise(post.UserTexting, "OnClick", EventArgs.Empty)
+                   Assert.Equal("", post.UserTexting.Text)
                    post.UserTexting.Text = ""
                End Sub)
         ' An empty post is refused and leaves the box open for typing.
