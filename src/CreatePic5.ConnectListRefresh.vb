@@ -4,6 +4,9 @@ Partial Public Class CreatePic5
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
+    ' One generator for every pick: generators built within the same clock tick share their seed,
+    ' so lists of the same length would all get the same index.
+    Private ReadOnly ListPicks As New Random
 
     ''' <summary>
     ''' Refreshes the lists from the three text sources, shows each list's size, picks one random
@@ -67,7 +70,7 @@ Partial Public Class CreatePic5
             ' leaves the empty list with no selection.
             If CDbl(PlayerControl.PiclistboxLbQty1.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 ' Random.Next excludes its upper bound. With a count of 5, y falls in 0 to 4, so
                 ' it is always a valid index while the list is unchanged since it was counted.
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQty1.Text))
@@ -81,7 +84,7 @@ Partial Public Class CreatePic5
             ' Each box is paired with the label of the same letter that was filled above.
             If CDbl(PlayerControl.PiclistboxLbQtyA.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyA.Text))
                 PlayerControl.SenderGroupBoxA.SelectedIndex = y
             Else
@@ -89,7 +92,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyb.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyb.Text))
                 PlayerControl.SenderGroupBoxb.SelectedIndex = y
             Else
@@ -97,7 +100,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyc.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyc.Text))
                 PlayerControl.SenderGroupBoxc.SelectedIndex = y
             Else
@@ -105,7 +108,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyd.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyd.Text))
                 PlayerControl.SenderGroupBoxd.SelectedIndex = y
             Else
@@ -113,7 +116,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtye.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtye.Text))
                 PlayerControl.SenderGroupBoxE.SelectedIndex = y
             Else
@@ -121,7 +124,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyf.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyf.Text))
                 PlayerControl.SenderGroupBoxF.SelectedIndex = y
             Else
@@ -129,7 +132,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyg.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyg.Text))
                 PlayerControl.SenderGroupBoxG.SelectedIndex = y
             Else
@@ -137,7 +140,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyh.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyh.Text))
                 PlayerControl.SenderGroupBoxH.SelectedIndex = y
             Else
@@ -145,7 +148,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyi.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyi.Text))
                 PlayerControl.SenderGroupBoxi.SelectedIndex = y
             Else
@@ -153,7 +156,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyj.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
                 PlayerControl.SenderGroupBoxj.SelectedIndex = y
             Else
@@ -161,7 +164,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyk.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
                 PlayerControl.SenderGroupBoxk.SelectedIndex = y
             Else
@@ -169,7 +172,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyl.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
                 PlayerControl.SenderGroupBoxl.SelectedIndex = y
             Else
@@ -177,7 +180,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtym.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
                 PlayerControl.SenderGroupBoxm.SelectedIndex = y
             Else
@@ -185,7 +188,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyn.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
                 PlayerControl.SenderGroupBoxn.SelectedIndex = y
             Else
@@ -193,7 +196,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyo.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
                 PlayerControl.SenderGroupBoxo.SelectedIndex = y
             Else
@@ -201,7 +204,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyp.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
                 PlayerControl.SenderGroupBoxp.SelectedIndex = y
             Else
@@ -209,7 +212,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyq.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
                 PlayerControl.SenderGroupBoxq.SelectedIndex = y
             Else
@@ -217,7 +220,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtyr.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
                 PlayerControl.SenderGroupBoxr.SelectedIndex = y
             Else
@@ -225,7 +228,7 @@ Partial Public Class CreatePic5
             End If
             If CDbl(PlayerControl.PiclistboxLbQtys.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
                 PlayerControl.SenderGroupBoxs.SelectedIndex = y
             Else
@@ -237,7 +240,7 @@ Partial Public Class CreatePic5
             ' matching Label11 to Label20.
             If CDbl(PlayerControl.Label11.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label11.Text))
                 PlayerControl.ListBox6.SelectedIndex = y
             Else
@@ -246,7 +249,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label12.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label12.Text))
                 PlayerControl.ListBox7.SelectedIndex = y
             Else
@@ -255,7 +258,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label13.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label13.Text))
                 PlayerControl.ListBox8.SelectedIndex = y
             Else
@@ -264,7 +267,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label14.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label14.Text))
                 PlayerControl.ListBox9.SelectedIndex = y
             Else
@@ -273,7 +276,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label15.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label15.Text))
                 PlayerControl.ListBox10.SelectedIndex = y
             Else
@@ -282,7 +285,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label16.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label16.Text))
                 PlayerControl.ListBox11.SelectedIndex = y
             Else
@@ -291,7 +294,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label17.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label17.Text))
                 PlayerControl.ListBox12.SelectedIndex = y
             Else
@@ -300,7 +303,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label18.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label18.Text))
                 PlayerControl.ListBox13.SelectedIndex = y
             Else
@@ -309,7 +312,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label19.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label19.Text))
                 PlayerControl.ListBox14.SelectedIndex = y
             Else
@@ -318,7 +321,7 @@ Partial Public Class CreatePic5
 
             If CDbl(PlayerControl.Label20.Text) > 0 Then
                 Dim y As Integer
-                Dim rnd As New Random
+                Dim rnd As Random = ListPicks
                 y = rnd.Next(0, CInt(PlayerControl.Label20.Text))
                 PlayerControl.ListBox15.SelectedIndex = y
             Else
@@ -328,12 +331,12 @@ Partial Public Class CreatePic5
             ' The count is stored in the label first and then read back as the upper bound of the
             ' pick.
             PlayerControl.TransferPiclistboxLbQty1.Text = PlayerControl.TransferGroupBox.Items.Count()
-            Dim rnd1 As New Random
+            Dim rnd1 As Random = ListPicks
             Dim one1 As Integer = rnd1.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty1.Text))
             If PlayerControl.TransferGroupBox.Items.Count > 0 Then PlayerControl.TransferGroupBox.SelectedIndex = one1
 
             PlayerControl.TransferPiclistboxLbQty2.Text = PlayerControl.TransferGroupBox2.Items.Count()
-            Dim rnd2 As New Random
+            Dim rnd2 As Random = ListPicks
             Dim one2 As Integer = rnd2.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty2.Text))
             If PlayerControl.TransferGroupBox2.Items.Count > 0 Then PlayerControl.TransferGroupBox2.SelectedIndex = one2
 

@@ -3,6 +3,10 @@ Imports WMPLib
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    ' One generator for every pick: generators built within the same clock tick share their seed,
+    ' so lists of the same length would all get the same index.
+    Private ReadOnly ListPicks As New System.Random()
+
     ''' <summary>
     ''' Copies every entry of TransferGroupBox into the nineteen sender lists, writes each list's
     ''' item count into its label, picks a random entry in each list, then sends the first eight
@@ -81,7 +85,7 @@ Partial Public Class frmMain
         ' Generator.Next(0, n) returns a value from 0 to n - 1. With 4 entries the index is 0, 1,
         ' 2 or 3, so it is always a valid position while the label matches the list's count.
         If PlayerControl.TransferPiclistboxLbQty1.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.TransferPiclistboxLbQty1.Text))
             PlayerControl.TransferGroupBox.SelectedIndex = tmp
         Else
@@ -92,7 +96,7 @@ Partial Public Class frmMain
         ' PiclistboxLbQty label. Renaming or re-pairing a list and its label must be done in both
         ' the counting block and its If block.
         If PlayerControl.PiclistboxLbQtyA.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyA.Text))
             PlayerControl.SenderGroupBoxA.SelectedIndex = tmp
         Else
@@ -102,7 +106,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyb.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyb.Text))
             PlayerControl.SenderGroupBoxb.SelectedIndex = tmp
         Else
@@ -112,7 +116,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyc.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyc.Text))
             PlayerControl.SenderGroupBoxc.SelectedIndex = tmp
         Else
@@ -122,7 +126,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyd.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyd.Text))
             PlayerControl.SenderGroupBoxd.SelectedIndex = tmp
         Else
@@ -132,7 +136,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtye.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtye.Text))
             PlayerControl.SenderGroupBoxE.SelectedIndex = tmp
         Else
@@ -142,7 +146,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyf.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyf.Text))
             PlayerControl.SenderGroupBoxF.SelectedIndex = tmp
         Else
@@ -152,7 +156,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyg.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyg.Text))
             PlayerControl.SenderGroupBoxG.SelectedIndex = tmp
         Else
@@ -162,7 +166,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyh.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyh.Text))
             PlayerControl.SenderGroupBoxH.SelectedIndex = tmp
         Else
@@ -172,7 +176,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyi.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyi.Text))
             PlayerControl.SenderGroupBoxi.SelectedIndex = tmp
         Else
@@ -182,7 +186,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyj.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
             PlayerControl.SenderGroupBoxj.SelectedIndex = tmp
         Else
@@ -191,7 +195,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyk.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
             PlayerControl.SenderGroupBoxk.SelectedIndex = tmp
         Else
@@ -200,7 +204,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyl.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
             PlayerControl.SenderGroupBoxl.SelectedIndex = tmp
         Else
@@ -209,7 +213,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtym.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
             PlayerControl.SenderGroupBoxm.SelectedIndex = tmp
         Else
@@ -218,7 +222,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyn.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
             PlayerControl.SenderGroupBoxn.SelectedIndex = tmp
         Else
@@ -227,7 +231,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyo.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
             PlayerControl.SenderGroupBoxo.SelectedIndex = tmp
         Else
@@ -236,7 +240,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyp.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
             PlayerControl.SenderGroupBoxp.SelectedIndex = tmp
         Else
@@ -245,7 +249,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyq.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
             PlayerControl.SenderGroupBoxq.SelectedIndex = tmp
         Else
@@ -254,7 +258,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtyr.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
             PlayerControl.SenderGroupBoxr.SelectedIndex = tmp
         Else
@@ -263,7 +267,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.PiclistboxLbQtys.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
             PlayerControl.SenderGroupBoxs.SelectedIndex = tmp
         Else
@@ -274,7 +278,7 @@ Partial Public Class frmMain
         ' ListBox6 to ListBox15 use the same pick, bounded by Label11 to Label20 in order. Label11
         ' pairs with ListBox6 and Label20 with ListBox15.
         If PlayerControl.Label11.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label11.Text))
             PlayerControl.ListBox6.SelectedIndex = tmp
         Else
@@ -284,7 +288,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label12.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label12.Text))
             PlayerControl.ListBox7.SelectedIndex = tmp
         Else
@@ -294,7 +298,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label13.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label13.Text))
             PlayerControl.ListBox8.SelectedIndex = tmp
         Else
@@ -304,7 +308,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label14.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label14.Text))
             PlayerControl.ListBox9.SelectedIndex = tmp
         Else
@@ -314,7 +318,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label15.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label15.Text))
             PlayerControl.ListBox10.SelectedIndex = tmp
         Else
@@ -324,7 +328,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label16.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label16.Text))
             PlayerControl.ListBox11.SelectedIndex = tmp
         Else
@@ -334,7 +338,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label17.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label17.Text))
             PlayerControl.ListBox12.SelectedIndex = tmp
         Else
@@ -344,7 +348,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label18.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label18.Text))
             PlayerControl.ListBox13.SelectedIndex = tmp
         Else
@@ -354,7 +358,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label19.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label19.Text))
             PlayerControl.ListBox14.SelectedIndex = tmp
         Else
@@ -364,7 +368,7 @@ Partial Public Class frmMain
         End If
 
         If PlayerControl.Label20.Text > 0 Then
-            Dim Generator As System.Random = New System.Random()
+            Dim Generator As System.Random = ListPicks
             Dim tmp As Integer = Generator.Next(0, CInt(PlayerControl.Label20.Text))
             PlayerControl.ListBox15.SelectedIndex = tmp
         Else
