@@ -198,7 +198,6 @@ Public Class PostingTests
                    post.UserTexting.Text = "Post something here. / Postear algo aquí."
                    Ui.Raise(post.UserTexting, "OnClick", EventArgs.Empty)
                    Assert.Equal("", post.UserTexting.Text)
-                   post.UserTexting.Text = ""
                End Sub)
         ' An empty post is refused and leaves the box open for typing.
         Assert.Single(Dialogs.Answer(Sub() Ui.Raise(post.PostSomething, "OnClick", EventArgs.Empty), DialogResult.OK))
